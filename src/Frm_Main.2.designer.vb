@@ -1,0 +1,57 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FichierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuitterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AideÀLutilisationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SiteDeMyRadiomatismeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VérifierLesMisesÀJourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AProposToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lbl_temps_total As System.Windows.Forms.Label
+    Friend WithEvents lbl_temps_restant As System.Windows.Forms.Label
+    Friend WithEvents VolBar As System.Windows.Forms.TrackBar
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cb_loop As System.Windows.Forms.CheckBox
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents cb_MuteOut As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents lbl_nbr_flux As System.Windows.Forms.Label
+    Friend WithEvents lbl_temps_pl As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents TabControl_Conf As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents nud_NumFilesPl As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents lbl_sec_enchaine As System.Windows.Forms.Label
+    Friend WithEvents Nud_FadeTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents cb_soundcards As System.Windows.Forms.ComboBox
+    Friend WithEvents playlist As System.Windows.Forms.DataGridView
+    Friend WithEvents jingleHoverMusic As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Timer_Position As System.Windows.Forms.Timer
+    Friend WithEvents Label_Day As System.Windows.Forms.Label
+    Friend WithEvents Label_Hour As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cb_DAMP As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ViderCart8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViderCart9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViderCart10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViderCart11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViderCart12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lbl_temps_ecoule As System.Windows.Forms.Label
+    Friend WithEvents Timer_Enchaine As System.Windows.Forms.Timer
+    Friend WithEvents pb_progress As ProgBar.ProgressBar
+    Friend WithEvents lbl_diffuse As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents cb_rules As System.Windows.Forms.ComboBox
+    Friend WithEvents DAMPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayCart12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CartoucheurChargementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadCart12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents TopToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents ModulesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,66 @@
+Partial Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BaseDeDonnéesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RèglesDeRotationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiffusionSurInternetToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EvènementsHorairesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlagesDePublicitéToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbl_state_mic As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MicroToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pb_plm As ProgBar.ProgressBar
+    Friend WithEvents pl_Titre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Artiste As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Album As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Genre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Année As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Is_Jingle As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents pl_jingleHoverMusic As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents pl_Debut As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Fin As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Hook As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Pl_Categorie As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents pl_Fichier As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents pb_out As ProgBar.ProgressBar
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Timer_Publicite As System.Windows.Forms.Timer
+    Friend WithEvents Timer_Cartouche As System.Windows.Forms.Timer
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtLogDirectory As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents cbLogFiles As System.Windows.Forms.CheckBox
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents cbExportTitle As System.Windows.Forms.CheckBox
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtExportDirectory As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents txtExportTags As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents lblWaitPlease As System.Windows.Forms.Label
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents cbExportToFTP As System.Windows.Forms.CheckBox
+    Friend WithEvents Button21 As System.Windows.Forms.Button
+    Friend WithEvents lbl_rot_rules As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,100 @@
+Imports Un4seen.Bass
+Imports Un4seen.Bass.Misc
+Imports ProgBar
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Math
+Imports System.Threading
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Frm_Main
+    Inherits System.Windows.Forms.Form
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents a_suivre As System.Windows.Forms.Label
+    Friend WithEvents en_diff As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelTSSMAJ As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer_MAJ As System.Windows.Forms.Timer
+    Friend WithEvents Timer_BDDSecurity As System.Windows.Forms.Timer
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents lblEndPlay As System.Windows.Forms.Label
+    Friend WithEvents lbl_damp_curamp As System.Windows.Forms.Label
+
+    'Variables généraux--------------------
+    '--------------------------------------------------------------------------------------------------
+    '------------------------------------------------PLMs et gains-----------------------------------
+    '--------------------------------------------------------------------------------------------------
+    Public _gainAud As DSP_Gain  'Gain Automatique
+    Public _gainMic As DSP_Gain  'Gain Micro
+    '--------------------------------------------------------------------------------------------------
+    '-------------------------------------------------------Autres-------------------------------------
+    '--------------------------------------------------------------------------------------------------
+    Dim ofd As OpenFileDialog 'Fenêtre d'ajout de sources de fichiers audio
+    Dim fbd As FolderBrowserDialog 'Fenêtre d'ajout de dossiers
+    Dim tags As MRM_Tags
+    '--------------------------------------------------------------------------------------------------
+    '-------------------------------------------------------Variables Globales-------------------------
+    '--------------------------------------------------------------------------------------------------
+    Dim chanTemp As Integer 'Channel actuellement en cours de lecture dans la BASS
+    Dim objTab() As Object 'Variable de collecte des valeurs SQL
+    ''' <summary>
+    ''' All sixteen names take the one As Single, so each is a Single. Whole numbers above
+    ''' 16,777,216 are not exact in a Single and get rounded when stored here.
+    ''' </summary>
+    Dim i11, i12, i41, i42, i43, i51, i52, i53, i71, i72, i74, i81, i82, i91, i101, i111 As Single
+    Dim stateInfoDiff As Integer 'Variable de test sur les temps de diffusion de la radio en ligne
+    Dim tempChannel As Integer
+    ''' <summary>
+    ''' All four are Long, the 64-bit signed type, so whole values pass through them unchanged.
+    ''' </summary>
+    Dim l11, l21, l33, l72 As Long
+    ''' <summary>
+    ''' Both are ULong and cannot hold a negative value. With integer overflow checks on, which is
+    ''' the Visual Basic default, a result below zero throws OverflowException rather than wrapping.
+    ''' </summary>
+    Dim l31, l32 As ULong
+    ''' <summary>
+    ''' All three are Single; the As clause applies to the whole list.
+    ''' </summary>
+    Dim s1, s2, s3 As Single
+    ''' <summary>
+    ''' Each of the three names is an array of String, and each is Nothing until it is assigned.
+    ''' </summary>
+    Dim table_str2(), table_str41(), table_str42() As String
+
+    ''' <summary>
+    ''' All five are String and start as Nothing; calling a String method on one before it is
+    ''' assigned throws NullReferenceException.
+    ''' </summary>
+    Dim str11, str21, str31, str41, str51 As String
+    ''' <summary>
+    ''' Held at class level, this reader keeps its source open from one method to the next until it
+    ''' is closed or disposed.
+    ''' </summary>
+    Dim reader As StreamReader
+    Dim strReader As StringReader
+    ''' <summary>
+    ''' Both names are DataGridViewRow. A row taken from the grid stays tied to that grid, so it
+    ''' cannot be added to another one as it is.
+    ''' </summary>
+    Dim dgv_row, dgv_row2 As DataGridViewRow
+    ''' <summary>
+    ''' The byte array is Nothing until it is assigned, as is buff below.
+    ''' </summary>
+    Dim b1() As Byte
+    Dim bool1 As Boolean
+    Dim list1 As ListView
+    Dim ftpup As FtpUpload
+    Dim tempLength As Long
+    Dim level As Integer
+    Dim tempMinusVolume As Integer
+    Dim tempDampS As Single
+    '--------------------------------------------------
+    Dim current_rule As String
+End Class
