@@ -7,6 +7,440 @@ Partial Public Class Dts_Config
         Private tableConfig As ConfigDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableConfig = CType(Me.Table,ConfigDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Aud_Loop() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Aud_LoopColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Aud_Loop' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Aud_LoopColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Aud_Mute() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Aud_MuteColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Aud_Mute' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Aud_MuteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Aud_Vol() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Aud_VolColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Aud_Vol' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Aud_VolColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Mic_Vol() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Mic_VolColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mic_Vol' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Mic_VolColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Mic_Gain() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Mic_GainColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mic_Gain' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Mic_GainColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Mic_Card() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Mic_CardColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Mic_Card' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Mic_CardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DAMP_Actived() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.DAMP_ActivedColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'DAMP_Actived' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.DAMP_ActivedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Conf_Soundcard() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Conf_SoundcardColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Conf_Soundcard' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Conf_SoundcardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Conf_FadeOut() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Conf_FadeOutColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Conf_FadeOut' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Conf_FadeOutColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Conf_FilesInPl() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Conf_FilesInPlColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Conf_FilesInPl' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Conf_FilesInPlColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Conf_Rule() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Conf_RuleColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Conf_Rule' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Conf_RuleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Log_isActive() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Log_isActiveColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Log_isActive' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Log_isActiveColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Log_Directory() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Log_DirectoryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Log_Directory' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Log_DirectoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Export_isActive() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Export_isActiveColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Export_isActive' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Export_isActiveColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Export_Directory() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Export_DirectoryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Export_Directory' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Export_DirectoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Export_Tags() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Export_TagsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Export_Tags' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Export_TagsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Export_ToFTP() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Export_ToFTPColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Export_ToFTP' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Export_ToFTPColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FTP_Serveur() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.FTP_ServeurColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'FTP_Serveur' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.FTP_ServeurColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FTP_User() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.FTP_UserColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'FTP_User' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.FTP_UserColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FTP_Pass() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.FTP_PassColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'FTP_Pass' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.FTP_PassColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property FTP_Directory() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.FTP_DirectoryColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'FTP_Directory' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.FTP_DirectoryColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Cartouches_Liste() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig.Cartouches_ListeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("La valeur pour la colonne 'Cartouches_Liste' dans la table 'Config' est DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig.Cartouches_ListeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAud_LoopNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Aud_LoopColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAud_LoopNull()
+            Me(Me.tableConfig.Aud_LoopColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAud_MuteNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Aud_MuteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAud_MuteNull()
+            Me(Me.tableConfig.Aud_MuteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsAud_VolNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Aud_VolColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetAud_VolNull()
+            Me(Me.tableConfig.Aud_VolColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMic_VolNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Mic_VolColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMic_VolNull()
+            Me(Me.tableConfig.Mic_VolColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMic_GainNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Mic_GainColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMic_GainNull()
+            Me(Me.tableConfig.Mic_GainColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMic_CardNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Mic_CardColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMic_CardNull()
+            Me(Me.tableConfig.Mic_CardColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDAMP_ActivedNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.DAMP_ActivedColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDAMP_ActivedNull()
+            Me(Me.tableConfig.DAMP_ActivedColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsConf_SoundcardNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Conf_SoundcardColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetConf_SoundcardNull()
+            Me(Me.tableConfig.Conf_SoundcardColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsConf_FadeOutNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Conf_FadeOutColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetConf_FadeOutNull()
+            Me(Me.tableConfig.Conf_FadeOutColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsConf_FilesInPlNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Conf_FilesInPlColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetConf_FilesInPlNull()
+            Me(Me.tableConfig.Conf_FilesInPlColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsConf_RuleNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Conf_RuleColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetConf_RuleNull()
+            Me(Me.tableConfig.Conf_RuleColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsLog_isActiveNull() As Boolean
+            Return Me.IsNull(Me.tableConfig.Log_isActiveColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetLog_isActiveNull()
+            Me(Me.tableConfig.Log_isActiveColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsLog_DirectoryNull() As Boolean
             Return Me.IsNull(Me.tableConfig.Log_DirectoryColumn)
         End Function

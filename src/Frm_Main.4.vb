@@ -138,9 +138,9 @@ L2:
                                 'Si c'est une musique
 
                                 'On vérifie la date d'ajout à la playlist
-                                If DateDiff(DateInterval.Hour, Data.Musiques.Item(i).Mus_LastOnPlaylist, Date.Now) > 1 Then
+                                If DateDiff(DateInterval.Hour, CDate(Data.Musiques.Item(i).Mus_LastOnPlaylist), Date.Now) > 1 Then
                                     'Si elle a été jouée il y a plus d'une heure
-                                    If DateDiff(DateInterval.Hour, Data.Musiques.Item(i).Mus_LastDiff, Date.Now) > 1 Then
+                                    If DateDiff(DateInterval.Hour, CDate(Data.Musiques.Item(i).Mus_LastDiff), Date.Now) > 1 Then
                                         'Si elle a été jouée à l'antenne il y a plus d'une heure
                                         If playlist.Rows.Count > 0 Then
                                             'Si la playlist n'est pas vide
@@ -199,9 +199,9 @@ L2:
                 i = CInt(Int((j * Rnd()) + 1)) - 1
 
                 'On vérifie la date d'ajout à la playlist
-                If Data.Musiques.Item(i).Mus_IsJingle = False AndAlso DateDiff(DateInterval.Hour, Data.Musiques.Item(i).Mus_LastOnPlaylist, Date.Now) > 1 Then
+                If Data.Musiques.Item(i).Mus_IsJingle = False AndAlso DateDiff(DateInterval.Hour, CDate(Data.Musiques.Item(i).Mus_LastOnPlaylist), Date.Now) > 1 Then
                     'Si elle a été jouée il y a plus d'une heure
-                    If DateDiff(DateInterval.Hour, Data.Musiques.Item(i).Mus_LastDiff, Date.Now) > 1 Then
+                    If DateDiff(DateInterval.Hour, CDate(Data.Musiques.Item(i).Mus_LastDiff), Date.Now) > 1 Then
                         'Si elle a été jouée à l'antenne il y a plus d'une heure
 
                         If playlist.Rows.Count > 0 Then

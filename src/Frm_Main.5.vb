@@ -162,7 +162,8 @@ Partial Public Class Frm_Main
 
         Load_Cartouches(Data.Config(0).Cartouches_Liste)
 
-        WindowState = FormWindowState.Minimized
+        ' Sous Mono, une fenêtre montrée réduite depuis son Load attend sans fin d'être affichée.
+        If Type.GetType("Mono.Runtime") Is Nothing Then WindowState = FormWindowState.Minimized
         Me.Show()
 
         ' Init_Jours must run before Label_Day is built below, which reads NumToDay and
@@ -182,6 +183,7 @@ Partial Public Class Frm_Main
         Timer_Cartouche.Start()
         Timer_Enchaine.Start()
         Timer_MAJ.Start()
+        Timer_BDDSecurity.Start()
 
         TimerFree.Interval = 1000
         TimerFree.Start()
@@ -370,6 +372,44 @@ Partial Public Class Frm_Main
             Return ex.Message
         End Try
 
+    End Function
+
+    Private Sub Load_Cartouches(ByVal liste As String)
+        'Charge dans les cartouches les fichiers de la liste (une ligne par cartouche, vide = cartouche vide)
+        Dim fichiers() As String = liste.Split(vbLf)
+        For i As Integer = 0 To Math.Min(11, fichiers.Length - 1)
+            Load_CartFile(i, fichiers(i), True)
+        Next
+    End Sub
+
+    Private Sub Verify_Encodeurs()
+        'Vérifie la présence des encodeurs de la diffusion Internet dans le dossier Encodeurs
+        For i As Integer = 0 To encodeurs.Length - 1
+            Frm_Initialisation.lblState.Text = "Vérification des encodeurs (" & encodeurs_liste(i) & ")..."
+            Frm_Initialisation.pbProgress.Value = values_encodeurs_loading(i)
+            Application.DoEvents()
+            If Not File.Exists(My.Application.Info.DirectoryPath & "\Encodeurs\" & encodeurs(i)) Then
+                Logger.LogMessage("Encodeur " & encodeurs_liste(i) & " introuvable : " & encodeurs(i))
+            End If
+        Next
+    End Sub
+
+    Private Function Verify_MAJ(ByVal silent As Boolean) As Boolean
+        'Lit le numéro de la dernière version dans le dossier de mise à jour (échec de la requête = pas de mise à jour)
+        Dim derniere As Version = Nothing
+        Dim reponse As String = MRM_Lib.Get_request(My.Settings.MAJ_Dossier & "version.txt")
+        Dim nouvelle As Boolean = reponse <> Nothing AndAlso Version.TryParse(reponse.Trim, derniere) AndAlso derniere > My.Application.Info.Version
+        If nouvelle Then next_ver = derniere.ToString
+        If Not silent Then
+            If nouvelle Then
+                MessageBox.Show("Une nouvelle version de My Radiomatisme est disponible (" & next_ver & ")." & vbNewLine & "Cliquez sur le message de la barre d'état pour l'installer.", "Mise à jour de My Radiomatisme", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ElseIf derniere Is Nothing Then
+                MessageBox.Show("Impossible de vérifier les mises à jour.", "Mise à jour de My Radiomatisme", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Else
+                MessageBox.Show("Vous utilisez la dernière version de My Radiomatisme (" & My.Application.Info.Version.ToString & ").", "Mise à jour de My Radiomatisme", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End If
+        Return nouvelle
     End Function
 
     Private Sub Loading_Playlist()

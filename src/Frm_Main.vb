@@ -97,4 +97,5 @@ Partial Public Class Frm_Main
     Dim tempDampS As Single
     '--------------------------------------------------
     Dim current_rule As String
+    Dim fichlog As String 'Fichier journal du jour des titres diffusés
 End Class

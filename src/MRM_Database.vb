@@ -22,6 +22,7 @@ Module MRM_Database
     End Sub
 
     Sub Load_Database()
+        Frm_Main.Data.Clear()
         Frm_Main.Data.ReadXml(DatabaseFilePath, XmlReadMode.IgnoreSchema)
     End Sub
 

@@ -12,7 +12,7 @@ Namespace My
             'but before the startup form is created.
             'parse the command line and set our feature flags
             If IsArray(e.CommandLine) Then
-                For i As Integer = 0 To e.CommandLine.Count
+                For i As Integer = 0 To e.CommandLine.Count - 1
                     Me.VerifyCommandLine(e.CommandLine(i))
                 Next
             End If

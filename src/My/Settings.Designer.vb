@@ -43,6 +43,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>
+        '''  Dossier de mise à jour : il contient version.txt (numéro de la dernière version) et l'installeur.
+        '''</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://downloads.example/downs/")> _
+        Public ReadOnly Property MAJ_Dossier() As String
+            Get
+                Return CType(Me("MAJ_Dossier"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
