@@ -66,6 +66,27 @@ Public Module Programme
         If erreur IsNot Nothing Then ExceptionDispatchInfo.Capture(erreur).Throw()
     End Sub
 
+    ''' <summary>
+    ''' Écrit un WAV 44100 Hz stéréo 16 bits : silence, puis un son de 440 Hz, puis silence (durées en
+    ''' secondes), dans le dossier des tests ; rend son chemin.
+    ''' </summary>
+    Public Function CreerWav(ByVal nom As String, ByVal avant As Double, ByVal son As Double, ByVal apres As Double) As String
+        Dim fichier = Path.Combine(Dossier, "Sons", nom)
+        Directory.CreateDirectory(Path.GetDirectoryName(fichier))
+        Dim n = CInt((avant + son + apres) * 44100)
+        Using w As New BinaryWriter(File.Create(fichier))
+            w.Write("RIFF".ToCharArray) : w.Write(36 + n * 4) : w.Write("WAVEfmt ".ToCharArray)
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(2)) : w.Write(44100) : w.Write(44100 * 4) : w.Write(CShort(4)) : w.Write(CShort(16))
+            w.Write("data".ToCharArray) : w.Write(n * 4)
+            For i = 0 To n - 1
+                Dim t = i / 44100
+                Dim v As Short = If(t >= avant AndAlso t < avant + son, CShort(Math.Sin(2 * Math.PI * 440 * t) * 16000), 0S)
+                w.Write(v) : w.Write(v)
+            Next
+        End Using
+        Return fichier
+    End Function
+
     ''' <summary>Laisse tourner la boucle de messages (minuteries) pendant la durée donnée.</summary>
     Public Sub Attendre(ByVal ms As Integer)
         Dim fin = Date.Now.AddMilliseconds(ms)

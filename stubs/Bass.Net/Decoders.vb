@@ -248,7 +248,7 @@ Namespace Un4seen.Bass
         ''' <summary>A network stream goes on with the next chained stream (a new title) of the same format.</summary>
         Private Function NextChainedStream() As Boolean
             If path IsNot Nothing OrElse Not vr.FindNextStream() Then Return False
-            vr.SwitchStreams(vr.StreamCount - 1)
+            vr.SwitchStreams(vr.Streams.Count - 1)
             Return vr.Channels = Chans AndAlso vr.SampleRate = Freq
         End Function
 

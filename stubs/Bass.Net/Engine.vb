@@ -239,14 +239,12 @@ Namespace Un4seen.Bass
             Return BASSActive.BASS_ACTIVE_PLAYING
         End Function
 
+        ''' <summary>Sets the volume at once (no ramp); a negative value stops the channel.</summary>
         Public Sub SetVolume(v As Single)
             sliding = False
-            If v < 0 Then
-                Volume = 0
-                Engine.StopChan(Me)
-            Else
-                Volume = v
-            End If
+            Volume = Math.Max(v, 0)
+            lastVol = Volume
+            If v < 0 Then Engine.StopChan(Me)
         End Sub
 
         ''' <summary>Slides the volume over real time; a negative target fades to 0 then stops the channel.</summary>
@@ -276,7 +274,14 @@ Namespace Un4seen.Bass
         Public Function Render(buf As Short(), frames As Integer) As Integer
             UpdateSlide()
             If Freed OrElse Ended Then PeakL = 0 : PeakR = 0 : Return 0
-            Dim n As Integer = ReadData(buf, frames)
+            Dim n As Integer
+            Try
+                n = ReadData(buf, frames)
+            Catch
+                ' Data that can't be decoded ends this channel only (not the mixer that reads it).
+                n = 0
+                Ended = True
+            End Try
             Dim cnt As Integer = n * Chans
             For Each d In Dsps
                 d.Apply(buf, cnt)
@@ -438,6 +443,7 @@ Namespace Un4seen.Bass
         Private aheadCount As Integer, aheadPos As Integer
         Private prev As Single(), cur As Single()
         Private frac As Double = 2
+        Private [Step] As Double
 
         Public Sub MixInto(acc As Single(), frames As Integer, m As MixerChan)
             Dim mc As Integer = m.Chans, sc As Integer = Chan.Chans
@@ -466,8 +472,6 @@ Namespace Un4seen.Bass
                 frac += [Step]
             Next
         End Sub
-
-        Private [Step] As Double
 
         Private Function NextFrame(want As Integer, mc As Integer) As Boolean
             If aheadPos >= aheadCount Then
