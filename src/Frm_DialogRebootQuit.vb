@@ -15,7 +15,7 @@ Public Class Frm_DialogRebootQuit
 
     Private Sub LinkLabel1_LinkClicked_1(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' Opens the link's own text, so editing LinkLabel1.Text changes the target.
-        Process.Start(sender.Text)
+        MRM_Lib.Ouvrir_Page(sender.Text)
     End Sub
 
 	Private Sub Frm_DialogRebootQuit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -34,6 +34,6 @@ Public Class Frm_DialogRebootQuit
 	End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Process.Start("http://forum.example/forum/index.php?page=post&ids=427")
+        MRM_Lib.Ouvrir_Page("http://forum.example/forum/index.php?page=post&ids=427")
     End Sub
 End Class

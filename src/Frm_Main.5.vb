@@ -297,6 +297,100 @@ Partial Public Class Frm_Main
 
     End Sub
 
+    Private Sub QuitterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitterToolStripMenuItem.Click
+        'La fermeture passe par Frm_Main_FormClosing (question si diffusion, sauvegardes)
+        Me.Close()
+    End Sub
+
+#End Region
+
+#Region "Options : journal, export et FTP"
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        'Dossier des fichiers journaliers des titres diffusés
+        fbd = New FolderBrowserDialog()
+        fbd.Description = "Sélectionnez le dossier d'enregistrement des fichiers diffusés"
+        fbd.SelectedPath = txtLogDirectory.Text
+        If fbd.ShowDialog = DialogResult.OK Then
+            txtLogDirectory.Text = fbd.SelectedPath
+        End If
+        fbd.Dispose()
+        fbd = Nothing
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        'Fichier réécrit à chaque titre (txtExportDirectory en garde le chemin complet)
+        Dim sfd As New SaveFileDialog
+        sfd.Title = "Fichier d'export du titre en diffusion"
+        sfd.Filter = "Fichiers texte (*.txt)|*.txt|Tous les fichiers (*.*)|*.*"
+        sfd.OverwritePrompt = False
+        sfd.FileName = txtExportDirectory.Text
+        If sfd.ShowDialog = DialogResult.OK Then
+            txtExportDirectory.Text = sfd.FileName
+        End If
+        sfd.Dispose()
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        ' Shown from the playlist's top left corner: Mono keeps no tip on screen, and the Options tab lies at the
+        ' right edge of the window.
+        ToolTip.ToolTipTitle = "Aide de My Radiomatisme"
+        ToolTip.ToolTipIcon = ToolTipIcon.Info
+        ToolTip.Show("A chaque changement de titre, le fichier de destination est réécrit avec la syntaxe de remplacement." & vbCrLf & _
+                     "Pour cela, utilisez un des mots-clés suivants :" & vbCrLf & _
+                     "     {{TITRE}} sera remplacé par le titre de la musique en diffusion" & vbCrLf & _
+                     "     {{ARTISTE}} sera remplacé par l'artiste de la musique en diffusion" & vbCrLf & _
+                     "     {{ALBUM}} sera remplacé par l'album de l'artiste en diffusion" & vbCrLf & _
+                     "     {{TITRE_SUIVANT}} sera remplacé par le titre du fichier à suivre" & vbCrLf & _
+                     "     {{ARTISTE_SUIVANT}} sera remplacé par l'artiste du fichier à suivre" & vbCrLf & _
+                     "     {{ALBUM_SUIVANT}} sera remplacé par l'album du fichier à suivre" & vbCrLf & _
+                     "     Tout autre texte ne sera pas modifié." & vbCrLf & vbCrLf & _
+                     "Exemple : {{ARTISTE}} - {{TITRE}}" & vbCrLf & vbCrLf & _
+                     "Cliquez sur ce message pour le masquer.", playlist, 0, 0)
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        'Serveur FTP où le fichier d'export est envoyé (lu par ExportToFile et FtpUpload)
+        Dim serveur As String = InputBox("Serveur FTP (ex. : ftp.monsite.fr:21) :", "Configuration FTP", Data.Config(0).FTP_Serveur).Trim
+        ' InputBox gives "" on cancel: the FTP settings are then left as they were.
+        If serveur = "" Then Exit Sub
+        Dim utilisateur As String = InputBox("Nom d'utilisateur FTP :", "Configuration FTP", Data.Config(0).FTP_User).Trim
+        Dim motdepasse As String = InputBox("Mot de passe FTP :", "Configuration FTP", Data.Config(0).FTP_Pass)
+        Dim dossier As String = InputBox("Dossier sur le serveur (ex. : /www/) :", "Configuration FTP", Data.Config(0).FTP_Directory).Trim
+        ' FtpUpload joins server, folder and file name as they stand, so the folder starts and ends with "/".
+        If Not dossier.StartsWith("/") Then dossier = "/" & dossier
+        If Not dossier.EndsWith("/") Then dossier &= "/"
+        With Data.Config(0)
+            .FTP_Serveur = serveur
+            .FTP_User = utilisateur
+            .FTP_Pass = motdepasse
+            .FTP_Directory = dossier
+        End With
+        ExportToFile()
+    End Sub
+
+#End Region
+
+#Region "Menu Aide"
+
+    Private Sub AideÀLutilisationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AideÀLutilisationToolStripMenuItem.Click
+        MRM_Lib.Ouvrir_Page("http://forum.example/forum/")
+    End Sub
+
+    Private Sub SiteDeMyRadiomatismeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SiteDeMyRadiomatismeToolStripMenuItem.Click
+        MRM_Lib.Ouvrir_Page("http://downloads.example/")
+    End Sub
+
+    Private Sub VérifierLesMisesÀJourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VérifierLesMisesÀJourToolStripMenuItem.Click
+        LabelTSSMAJ.Visible = Verify_MAJ(False)
+        ToolStripStatusLabel3.Visible = LabelTSSMAJ.Visible
+        LabelTSSMAJ.Text = "Une nouvelle version est disponible (" & next_ver & ")"
+    End Sub
+
+    Private Sub AProposToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AProposToolStripMenuItem.Click
+        MessageBox.Show("My Radiomatisme" & vbNewLine & "Version " & My.Application.Info.Version.ToString & vbNewLine & vbNewLine & My.Application.Info.Description, "A propos de My Radiomatisme", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
 #End Region
 
 #Region "Initialisations"

@@ -34,7 +34,7 @@ Public Class FtpUpload
 
     Private Sub FTPThread()
         Try
-            My.Computer.Network.UploadFile(fichier, "ftp://" & serveur & distant & fichier.Substring(fichier.LastIndexOf("\") + 1), user, pass)
+            My.Computer.Network.UploadFile(fichier, "ftp://" & serveur & distant & IO.Path.GetFileName(fichier), user, pass)
             Dispose()
         Catch ex As Exception
             ' On failure the message goes to the log and Dispose is not called.

@@ -117,6 +117,15 @@ Module MRM_Lib
 
     End Function
 
+    Sub Ouvrir_Page(ByVal url As String)
+        'Ouvre la page dans le navigateur ; sous Mono, Process.Start d'une adresse échoue ("Cannot find the specified file") : xdg-open s'en charge
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Process.Start(url)
+        Else
+            Process.Start("xdg-open", url)
+        End If
+    End Sub
+
     Function Get_Filter() As String
 
         Dim plugins As New Dictionary(Of Integer, String)()
