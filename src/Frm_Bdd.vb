@@ -24,7 +24,11 @@ Public Class Frm_Bdd
 
     Private Sub MAJ_Categories(Optional ByVal forCats As Boolean = True, Optional ByVal forceMAJ As Boolean = False)
         If forCats Then
+            ' Sous Mono, la grille lève SelectionChanged avant d'ôter ses lignes : la ligne 0 que le
+            ' gestionnaire resélectionnerait resterait sélectionnée hors de la grille.
+            RemoveHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
             list_cats.Rows.Clear()
+            AddHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
             For i1 = 0 To Frm_main.Data.Categories.Count - 1
                 With Frm_main.Data.Categories(i1)
                     objTab = CheckForDBNull(.ItemArray)
@@ -240,6 +244,7 @@ renommer:
                 With Frm_main.Data.Musiques(i1)
                     If .Mus_Cat = Catégorie Then
                         objTab = CheckForDBNull(.ItemArray)
+                        ' Une valeur par colonne de la grille (13) : Mono refuse les valeurs en trop.
                         dgv_musiques.Rows.Add(objTab(0), _
                                               objTab(1), _
                                               objTab(2), _
@@ -252,8 +257,7 @@ renommer:
                                               objTab(9), _
                                               objTab(10), _
                                               objTab(11), _
-                                              objTab(12), _
-                                              objTab(13))
+                                              objTab(12))
                     End If
                 End With
             Next
@@ -491,6 +495,8 @@ renommer:
     Private Sub Frm_Bdd_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing this form also closes the editor it feeds.
         Frm_EditFiles.Close()
+        ' La grille est aussi vidée à la libération de la fenêtre (voir MAJ_Categories).
+        RemoveHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
         Frm_main.Focus()
     End Sub
 
@@ -509,6 +515,9 @@ renommer:
                 AddToMusicList(Fichiers(i))
             End If
         Next
+        ' Comme l'ajout par fichiers : la base est enregistrée et le total mis à jour.
+        Save_Database()
+        MajNumFiles()
         Fichiers = Nothing
     End Sub
 

@@ -27,6 +27,9 @@ Public Class Frm_EditFiles
         ' Rows are copied cell by cell in the grid's column order: 0 title to 11 file, with 7 to 9
         ' start, end and hook in seconds and 10 the category.
         If Fichiers.Count <> 0 Then
+            ' Sous Mono, la ligne ajoutée est sélectionnée avant de recevoir ses valeurs : le premier
+            ' titre est chargé une fois la liste remplie, comme le fait la sélection sous Windows.
+            RemoveHandler dgv_files.SelectionChanged, AddressOf dgv_files_SelectionChanged
             For i1 = 0 To (Fichiers.Count - 1)
                 With Fichiers.Item(i1)
                     dgv_files.Rows.Add( _
@@ -46,6 +49,8 @@ Public Class Frm_EditFiles
                 ' Keeps the window responsive while many rows are added.
                 System.Windows.Forms.Application.DoEvents()
             Next
+            AddHandler dgv_files.SelectionChanged, AddressOf dgv_files_SelectionChanged
+            Change_File()
         End If
         Me.Show()
     End Sub

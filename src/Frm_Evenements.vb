@@ -13,14 +13,20 @@ Public Class Frm_Evenements
         ' into the data table.
         If Frm_Main.Data.Evenements.Count > 0 Then
             Adding = True
+            ' Sous Mono, la ligne ajoutée est sélectionnée avant de recevoir ses valeurs : la ligne
+            ' sélectionnée est chargée une fois la liste remplie.
+            RemoveHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
             For i2 = 0 To Frm_Main.Data.Evenements.Count - 1
                 With Frm_Main.Data.Evenements.Item(i2)
                     ' Rows are added in table order, so grid index i matches Evenements index i.
                     objTab = CheckForDBNull(.ItemArray)
-                    lv_events.Rows.Add(objTab)
+                    ' Une valeur par colonne de la grille : Mono refuse les valeurs en trop.
+                    lv_events.Rows.Add(objTab.Take(lv_events.ColumnCount).ToArray)
                 End With
             Next
+            AddHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
             Adding = False
+            Call Change_Event()
         End If
     End Sub
     Private Sub Load_Rules()
@@ -32,18 +38,22 @@ Public Class Frm_Evenements
         If Not IO.Directory.Exists(My.Application.Info.DirectoryPath & "\Playlists\") Then IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Playlists\")
         table_str1 = IO.Directory.GetFiles(My.Application.Info.DirectoryPath & "\Playlists")
         For i1 = 0 To table_str1.Length - 1
-            cb_rules.Items.Add(table_str1(i1).Substring(table_str1(i1).LastIndexOf("\") + 1).Replace(".mrp", Nothing))
+            cb_rules.Items.Add(IO.Path.GetFileName(table_str1(i1)).Replace(".mrp", Nothing))
         Next
     End Sub
     Private Sub Add_Event()
         ' A new event starts at the current time, with type 0 (files), an empty parameter and all
         ' three options off.
+        ' Comme au chargement de la liste (voir Load_Events).
+        RemoveHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
         lv_events.Rows.Add("Nouvel évènement", "", Format(Now.Hour, "00") & ":" & Format(Now.Minute, "00") & ":" & Format(Now.Second, "00"), False, False, False, 0, "")
+        AddHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
         With lv_events.Rows.Item(lv_events.Rows.Count - 1)
             ' The data row is appended at the same moment as the grid row, which keeps both lists
             ' at the same index.
             Frm_Main.Data.Evenements.AddEvenementsRow(.Cells(0).Value, .Cells(1).Value, .Cells(2).Value, .Cells(3).Value, .Cells(4).Value, .Cells(5).Value, .Cells(6).Value, .Cells(7).Value, False, False)
         End With
+        Call Change_Event()
     End Sub
     Private Sub Change_Event()
         If lv_events.SelectedRows.Count > 0 Then

@@ -87,9 +87,9 @@ Partial Public Class Frm_Main
                     End If
                 Else 'Local
                     reader = New StreamReader(Fichier)
-                    ' The folder keeps its trailing backslash so it can be used directly as a
-                    ' prefix. A path with no backslash gives an empty prefix.
-                    Open_Playlist(reader, Path.GetExtension(Fichier), Fichier.Substring(0, Fichier.LastIndexOf("\") + 1))
+                    ' The folder keeps its trailing separator so it can be used directly as a
+                    ' prefix. A bare file name gives an empty prefix.
+                    Open_Playlist(reader, Path.GetExtension(Fichier), Fichier.Substring(0, Fichier.Length - Path.GetFileName(Fichier).Length))
                     reader.Close()
                 End If
             Else

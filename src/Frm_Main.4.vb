@@ -659,6 +659,36 @@ L0:
         End If
     End Sub
 
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click, BaseDeDonnéesToolStripMenuItem.Click, BaseDeDonnéesToolStripMenuItem1.Click
+        Show_BDD()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, RotationsToolStripMenuItem.Click, RèglesDeRotationToolStripMenuItem.Click
+        Show_Rotation()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click, EvènementsHorairesToolStripMenuItem.Click, EvènementsHorairesToolStripMenuItem1.Click
+        Show_Evenements()
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click, PlagesDePublicitéToolStripMenuItem.Click, PlagesDePublicitéToolStripMenuItem1.Click
+        Show_Pub()
+    End Sub
+
+    'Menu Micro : la fenêtre du micro
+    Private Sub MicroToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MicroToolStripMenuItem.Click
+        If Not Frm_Mic.Visible Then
+            Frm_Mic.Show()
+        Else
+            Frm_Mic.Focus()
+        End If
+    End Sub
+
+    'Raccourci Micro (Ctrl+M) : micro ouvert ou coupé, comme le clic sur lbl_state_mic
+    Private Sub MicroToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MicroToolStripMenuItem1.Click
+        Active_Mic()
+    End Sub
+
 
 #End Region
 

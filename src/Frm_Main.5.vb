@@ -566,17 +566,18 @@ Partial Public Class Frm_Main
         'Check if files exists
         i12 = Data.Musiques.Count - 1
 
-        For i11 = 0 To i12
+        ' From the last row, since Delete removes the row at once and the next one takes its index.
+        For i11 = i12 To 0 Step -1
 
             objTab = CheckForDBNull(Data.Musiques(i11).ItemArray)
 
-            ' Music entries whose file (column 11) no longer exists are removed from the table.
-            If File.Exists(objTab(11)) = False Then
+            ' Music entries whose file (column 11) no longer exists are removed from the table; streams are kept.
+            If Not objTab(11).ToString.ToLower.StartsWith("http://") AndAlso File.Exists(objTab(11)) = False Then
                 Data.Musiques(i11).Delete()
             End If
 
             If i12 <> 0 Then
-                Frm_Initialisation.pbProgress.Value = i11 / i12 * 100
+                Frm_Initialisation.pbProgress.Value = (i12 - i11) / i12 * 100
             End If
             Application.DoEvents()
 

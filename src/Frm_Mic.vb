@@ -110,4 +110,13 @@ Public Class Frm_Mic
         Me.tb_gain_mic.Value = Frm_Main.Data.Config(0).Mic_Gain
     End Sub
 
+    Private Sub Frm_Mic_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Fermée par l'utilisateur, la fenêtre est seulement cachée : Frm_Main enregistre en quittant le
+        ' volume et le gain lus sur ses curseurs, qu'une nouvelle fenêtre remettrait aux valeurs de départ.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
+    End Sub
+
 End Class

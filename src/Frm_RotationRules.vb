@@ -224,7 +224,7 @@ Public Class Frm_RotationRules
         For i1 = 0 To files.Length - 1
             ' The rule name is the file name without its folder or ".mrp". For example,
             ' "...\Playlists\Matin.mrp" gives "Matin".
-            cb_rules.Items.Add(files(i1).Substring(files(i1).LastIndexOf("\") + 1).Replace(".mrp", Nothing))
+            cb_rules.Items.Add(IO.Path.GetFileName(files(i1)).Replace(".mrp", Nothing))
         Next
         ' An index past the end leaves nothing selected. With no .mrp files, the default 0 also
         ' gives -1.

@@ -320,7 +320,7 @@ Partial Class Frm_Main
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel2.Controls.Add(Me.Button3, 1, 0)
-        Me.TableLayoutPanel2.Controls.Add(Me.Button9, 5, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Button9, 4, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Button8, 3, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Button6, 2, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.Button4, 0, 0)
