@@ -28,7 +28,8 @@ Public Class Frm_Diffusion
     ''' while that row's broadcast is connected.
     ''' </summary>
     Private Sub Change_Server()
-        If dgv_encodeurs.SelectedRows.Count > 0 Then
+        ' Sous Mono, la ligne ajoutée est sélectionnée avant d'être remplie : Maj_Encodeurs la recharge ensuite.
+        If dgv_encodeurs.SelectedRows.Count > 0 AndAlso Not IsNothing(dgv_encodeurs.SelectedRows(0).Cells(1).Value) Then
             With dgv_encodeurs.SelectedRows(0)
                 If .Cells(1).Value = "Shoutcast" Then
                     rb_shoutcast.Checked = True
@@ -129,6 +130,7 @@ Public Class Frm_Diffusion
                 End If
             End With
         Next i1
+        Change_Server()
     End Sub
     ''' <summary>
     ''' Copies grid row i into table row i by field name, so the grid and the table must list the
@@ -171,8 +173,10 @@ Public Class Frm_Diffusion
             Dim indexSupprime As Integer = dgv_encodeurs.SelectedRows(0).Index
             'Arretons si il est démarré
             If Not IsNothing(Frm_Main.broadcast(dgv_encodeurs.SelectedRows(0).Index)) AndAlso Frm_Main.broadcast(dgv_encodeurs.SelectedRows(0).Index).IsConnected = True Then Stop_Encodeur(dgv_encodeurs.SelectedRows(0).Index)
-            Frm_Main.Data.Encodeurs.RemoveEncodeursRow(Frm_Main.Data.Encodeurs(dgv_encodeurs.SelectedRows(0).Index))
+            ' La ligne de la grille part d'abord : la sélection qui passe à une autre ligne y écrit
+            ' encore selon les index d'avant la suppression.
             dgv_encodeurs.Rows.Remove(dgv_encodeurs.SelectedRows(0))
+            Frm_Main.Data.Encodeurs.RemoveEncodeursRow(Frm_Main.Data.Encodeurs(indexSupprime))
             If dgv_encodeurs.SelectedRows.Count > 0 Then
                 ' Moves the broadcasts after the removed row down one slot so their indices still
                 ' match the grid rows. Example: with three rows, deleting row 0 leaves Rows.Count
@@ -609,6 +613,14 @@ Public Class Frm_Diffusion
         If dgv_encodeurs.SelectedRows.Count > 0 Then
             dgv_encodeurs.SelectedRows(0).Cells(18).Value = txtTitleFormat2.Text
             Frm_Main.Data.Encodeurs(dgv_encodeurs.SelectedRows(0).Index).Enc_TitleFormat2 = txtTitleFormat2.Text
+        End If
+    End Sub
+
+    Private Sub rbMono_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbMono.CheckedChanged
+        If dgv_encodeurs.SelectedRows.Count > 0 Then
+            ' 0 pour stéréo, 1 pour mono, comme Change_Server le relit.
+            dgv_encodeurs.SelectedRows(0).Cells(20).Value = IIf(rbMono.Checked, 1, 0)
+            Frm_Main.Data.Encodeurs(dgv_encodeurs.SelectedRows(0).Index).Enc_Mode = IIf(rbMono.Checked, 1, 0)
         End If
     End Sub
 

@@ -78,4 +78,9 @@ Partial Public Class Frm_Main
 
     'Required by the Windows Form Designer
 
+    'Diffusion sur Internet
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click, DiffusionSurInternetToolStripMenuItem.Click, DiffusionSurInternetToolStripMenuItem1.Click
+        Show_Diffusion()
+    End Sub
+
 End Class

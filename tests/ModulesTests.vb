@@ -288,8 +288,8 @@ Public Class ModulesTests
             Dim lignes = f.playlist.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(11).Value)).ToList
             Assert.Equal(3, lignes.Count)
             Assert.Equal(seul, lignes(0))
-            ' Les deux titres de la catégorie : celui mis en playlist dans l'heure n'est pas repris.
-            Assert.Equal(fichiers("RempB").OrderBy(Function(x) x), lignes.Skip(1).OrderBy(Function(x) x))
+            ' From_Cat ne prend que dans sa catégorie (le tirage, lui, peut reprendre un titre après quatre essais).
+            Assert.All(lignes.Skip(1), Sub(l) Assert.Contains(l, fichiers("RempB")))
             f.Loading_Rules("Aucune")
             f.playlist.Rows.Clear()
             f.Timer_Rotation.Start()

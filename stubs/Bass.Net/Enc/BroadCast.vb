@@ -42,27 +42,37 @@ Namespace Un4seen.Bass.Misc
             SyncLock _verrou
                 _client = client
             End SyncLock
-            Dim envoi As New Thread(Sub() Envoyer(client)) With {.IsBackground = True, .Name = "Diffusion"}
+            ' Icecast perd un flux Ogg dont le titre change avant sa première page de son : on attend
+            ' qu'elle soit passée (le début de la suivante), au plus 5 secondes.
+            Dim pret As New ManualResetEvent(Encodeur.ContentType <> "application/ogg")
+            Dim envoi As New Thread(Sub() Envoyer(client, pret)) With {.IsBackground = True, .Name = "Diffusion"}
             envoi.Start()
+            pret.WaitOne(5000)
             Return True
         End Function
 
         ' Copie la sortie de l'encodeur vers le serveur jusqu'à la fin de l'un ou de l'autre.
-        Private Sub Envoyer(ByVal client As TcpClient)
+        Private Sub Envoyer(ByVal client As TcpClient, ByVal pret As ManualResetEvent)
             Dim sortie As IO.Stream = Encodeur.Output
             Dim flux As NetworkStream = client.GetStream()
             Dim tampon(16383) As Byte
-            Dim raison As String
+            Dim raison As String, pagesSon As Integer
             Try
                 Do
                     Dim n As Integer = sortie.Read(tampon, 0, tampon.Length)
                     If n <= 0 Then Exit Do
                     flux.Write(tampon, 0, n)
+                    ' Pages Ogg ("OggS") de son : position (octets 6 à 13) au-delà de 0.
+                    For i As Integer = 0 To If(pret.WaitOne(0), -1, n - 14)
+                        If tampon(i) = 79 AndAlso tampon(i + 1) = 103 AndAlso tampon(i + 2) = 103 AndAlso tampon(i + 3) = 83 AndAlso BitConverter.ToInt64(tampon, i + 6) > 0 Then pagesSon += 1
+                    Next
+                    If pagesSon >= 2 Then pret.Set()
                 Loop
                 raison = "L'encodeur s'est arrêté" & If(Encodeur.DerniereSortie = "", ".", " : " & Encodeur.DerniereSortie)
             Catch
                 raison = "La connexion au serveur a été perdue."
             End Try
+            pret.Set()
             SyncLock _verrou
                 If _client Is client Then
                     Serveur.Erreur = raison

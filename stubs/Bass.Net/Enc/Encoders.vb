@@ -218,7 +218,10 @@ Namespace Un4seen.Bass.Misc
             End Get
         End Property
         Friend Overrides Function Arguments(ByVal freq As Integer, ByVal chans As Integer) As String
-            Dim args As String = "-Q -r -B 16 -C " & chans & " -R " & freq & " --raw-endianness 0 -b " & OGG_Bitrate
+            ' Débit tenu (--managed, mini = maxi) : en débit moyen, un silence ne donne presque rien et
+            ' le serveur coupe la source faute de données.
+            Dim args As String = "-Q -r -B 16 -C " & chans & " -R " & freq & " --raw-endianness 0 --managed -b " & OGG_Bitrate &
+                " -m " & OGG_Bitrate & " -M " & OGG_Bitrate
             If OGG_Downmix AndAlso chans = 2 Then args &= " --downmix"
             If OGG_TargetSampleRate > 0 AndAlso OGG_TargetSampleRate <> freq Then args &= " --resample " & OGG_TargetSampleRate
             Return args & " -o - -"
