@@ -21,4 +21,11 @@ Public Class DemarrageTests
                            End Sub)
     End Sub
 
+    <Fact>
+    Public Sub L_argument_startaudio_demande_la_lecture_au_demarrage()
+        Dim appli As New Global.MyRadiomatisme.My.MyApplication
+        appli.Startup(Nothing, New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({"/STARTAUDIO"})))
+        Assert.True(appli.StartAudio)
+    End Sub
+
 End Class

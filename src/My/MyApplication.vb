@@ -11,7 +11,7 @@ Namespace My
             'The code here executes after the application is ready to show its startup form,
             'but before the startup form is created.
             'parse the command line and set our feature flags
-            If IsArray(e.CommandLine) Then
+            If Not IsNothing(e.CommandLine) Then
                 For i As Integer = 0 To e.CommandLine.Count - 1
                     Me.VerifyCommandLine(e.CommandLine(i))
                 Next
