@@ -10,4 +10,4 @@ fi
 export MONO_IOMAP=all
 dotnet build tests/MyRadiomatisme.Tests.vbproj -nologo -v q || exit 1
 cd tests/bin/Debug/net48
-timeout 1800 xvfb-run -a mono xunit.console.exe MyRadiomatisme.Tests.dll -parallel none -noshadow "$@"
+timeout 1200 xvfb-run -a mono xunit.console.exe MyRadiomatisme.Tests.dll -parallel none -noshadow -noappdomain "$@"

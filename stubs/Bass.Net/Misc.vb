@@ -36,7 +36,7 @@ Namespace Un4seen.Bass.Misc
 
     ''' <summary>
     ''' Measures the peaks of what its channel plays (after its DSPs and volume) and, every UpdateTime
-    ''' seconds of played audio, sets LevelL/LevelR (0..32768) and their dB values, then raises
+    ''' seconds of played audio, sets LevelL/LevelR (0..32768), then raises
     ''' Notification on the engine's thread. CalcRMS is accepted; the levels are peaks.
     ''' </summary>
     Public Class DSP_PeakLevelMeter
@@ -49,18 +49,6 @@ Namespace Un4seen.Bass.Misc
         Public Property UpdateTime As Single = 0.1F
         Public ReadOnly Property LevelL As Integer
         Public ReadOnly Property LevelR As Integer
-
-        Public ReadOnly Property LevelL_dBV As Double
-            Get
-                Return Utils.LevelToDB(LevelL, 32768)
-            End Get
-        End Property
-
-        Public ReadOnly Property LevelR_dBV As Double
-            Get
-                Return Utils.LevelToDB(LevelR, 32768)
-            End Get
-        End Property
 
         Public Sub New(channel As Integer, priority As Integer)
             handle = channel
