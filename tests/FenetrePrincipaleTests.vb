@@ -25,7 +25,7 @@ Public Class FenetrePrincipaleTests
 
     ''' <summary>Déclenche un évènement d'un contrôle comme le ferait l'utilisateur (OnDragDrop, OnMouseDown...).</summary>
     Private Shared Sub Declencher(ByVal ctl As Control, ByVal methode As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(methode, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {args})
+        Programme.Appeler(ctl, methode, args)
     End Sub
 
     Private Shared Function Depot(ByVal ParamArray fichiers() As String) As DragEventArgs

@@ -40,18 +40,18 @@ Public Class ModulesTests
 
     ''' <summary>Appelle une méthode privée de la fenêtre principale (gestionnaires des minuteries).</summary>
     Private Shared Sub Appeler(ByVal nom As String, ParamArray ByVal args() As Object)
-        GetType(Frm_Main).GetMethod(nom, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Programme.Principale, args)
+        Programme.Appeler(Programme.Principale, nom, args)
     End Sub
 
     ''' <summary>Clic sur un contrôle sans PerformClick (image).</summary>
     Private Shared Sub Cliquer(ByVal cible As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cible, {EventArgs.Empty})
+        Programme.Appeler(cible, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>Dépose des fichiers sur un contrôle, comme un glisser-déposer de l'explorateur.</summary>
     Private Shared Sub Deposer(ByVal cible As Control, ByVal ParamArray fichiers() As String)
         Dim e As New DragEventArgs(New DataObject(DataFormats.FileDrop, fichiers), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cible, {e})
+        Programme.Appeler(cible, "OnDragDrop", e)
     End Sub
 
 #End Region
@@ -454,7 +454,7 @@ Public Class ModulesTests
             Assert.True(mic.Visible)
             mic.cb_Mic.Checked = True
             mic.MicBar.Value = 25
-            GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mic.MicBar, {EventArgs.Empty})
+            Programme.Appeler(mic.MicBar, "OnScroll", EventArgs.Empty)
             mic.cb_Mic.Checked = False
             Assert.Equal(25, CInt(f.Data.Config(0).Mic_Vol))
             mic.Close()

@@ -160,7 +160,7 @@ Public Class OptionsTests
                                f.Add_To_Playlist(wav)
                                Try
                                    ' Le chemin de FormClosing sans fermer la fenêtre partagée par les autres tests.
-                                   GetType(Frm_Main).GetMethod("Frm_Main_FormClosing", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f, New FormClosingEventArgs(CloseReason.UserClosing, False)})
+                                   Programme.Appeler(f, "Frm_Main_FormClosing", f, New FormClosingEventArgs(CloseReason.UserClosing, False))
                                    Dim base As New Dts_Config
                                    base.ReadXml(Path.Combine(Programme.Dossier, "Database", "Database.mrm"), XmlReadMode.IgnoreSchema)
                                    Assert.Equal(1, base.Playlist.Count)
@@ -173,13 +173,13 @@ Public Class OptionsTests
     End Sub
 
     Private Shared Function VerifierMaj(ByVal f As Frm_Main) As Boolean
-        Return GetType(Frm_Main).GetMethod("Verify_MAJ", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {True})
+        Return Programme.Appeler(f, "Verify_MAJ", True)
     End Function
 
     ''' <summary>Arrête la lecture et vide la playlist, puis attend que plus rien ne joue.</summary>
     Private Shared Sub Vider(ByVal f As Frm_Main)
         f.playlist.Rows.Clear()
-        GetType(Frm_Main).GetMethod("Stopper_Lecture", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {0D})
+        Programme.Appeler(f, "Stopper_Lecture", 0D)
         Dim fin = Date.Now.AddSeconds(10)
         Do While Date.Now < fin AndAlso f.Channels.Any(Function(c) Bass.BASS_ChannelIsActive(c) = BASSActive.BASS_ACTIVE_PLAYING)
             Programme.Attendre(50)

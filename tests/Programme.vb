@@ -40,7 +40,9 @@ Public Module Programme
             hote = New Control
             hote.CreateControl()
             Dim h = hote.Handle
-            If Directory.Exists(Path.Combine(Dossier, "Database")) Then Directory.Delete(Path.Combine(Dossier, "Database"), True)
+            For Each dossierBase In {"Database", "Database Save"}
+                If Directory.Exists(Path.Combine(Dossier, dossierBase)) Then Directory.Delete(Path.Combine(Dossier, dossierBase), True)
+            Next
             Principale.Show()
         Catch ex As Exception
             erreurDemarrage = ex
@@ -85,6 +87,14 @@ Public Module Programme
             Next
         End Using
         Return fichier
+    End Function
+
+    ''' <summary>
+    ''' Appelle une méthode non publique de l'objet (gestionnaire, minuterie, ou OnClick, OnDragDrop…
+    ''' d'un contrôle, comme le ferait l'utilisateur) ; rend sa valeur.
+    ''' </summary>
+    Public Function Appeler(ByVal cible As Object, ByVal nom As String, ByVal ParamArray args() As Object) As Object
+        Return cible.GetType().GetMethod(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cible, args)
     End Function
 
     ''' <summary>Laisse tourner la boucle de messages (minuteries) pendant la durée donnée.</summary>
