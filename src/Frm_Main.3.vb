@@ -57,10 +57,9 @@ Partial Public Class Frm_Main
                     ' Same numbering rule as the string version: the cut length comes from i101,
                     ' not from where the "=" sits.
                     str41 = str41.Substring(Len("File" & i101 & "="))
-                    ' A drive letter followed by ":/" or ":\" marks an absolute path. Anything
-                    ' else is joined to the playlist folder, e.g. "D:\Lists\" + "Music\a.mp3". The
-                    ' entry must be at least three characters long here.
-                    If str41.Substring(1, 2) <> ":/" AndAlso str41.Substring(1, 2) <> ":\" Then
+                    ' An absolute path (drive letter, or "/" under Mono) is kept as it stands. Anything
+                    ' else is joined to the playlist folder, e.g. "D:\Lists\" + "Music\a.mp3".
+                    If Not IO.Path.IsPathRooted(str41) Then
                         str41 = Path + str41
                     End If
                     Add_To_Playlist(str41)

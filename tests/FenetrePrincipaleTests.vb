@@ -77,11 +77,16 @@ Public Class FenetrePrincipaleTests
                                File.WriteAllText(m3u, "#EXTM3U" & vbCrLf & Programme.CreerWav("db.wav", 0, 1, 0) & vbCrLf)
                                Dim texte = Path.Combine(Programme.Dossier, "Sons", "note.txt")
                                File.WriteAllText(texte, "x")
+                               ' Un .pls d'un autre dossier : entrée absolue gardée telle quelle, entrée relative jointe à son dossier.
+                               Programme.CreerWav(Path.Combine("pl", "dd.wav"), 0, 1, 0)
+                               Dim pls = Path.Combine(Programme.Dossier, "Sons", "pl", "liste.pls")
+                               File.WriteAllText(pls, "[playlist]" & vbCrLf & "File1=" & Programme.CreerWav("dc.wav", 0, 1, 0) & vbCrLf & "File2=dd.wav" & vbCrLf)
                                Dim arrivee = Depot(son, texte, m3u)
                                Declencher(f.playlist, "OnDragEnter", arrivee)
                                Assert.Equal(DragDropEffects.Copy, arrivee.Effect)
-                               Declencher(f.playlist, "OnDragDrop", Depot(son, texte, m3u))
-                               Assert.Equal("da,db", Titres(f))
+                               Declencher(f.playlist, "OnDragDrop", Depot(son, texte, m3u, pls))
+                               Assert.Equal("da,db,dc,dd", Titres(f))
+                               Assert.True(f.playlist.Rows.Cast(Of DataGridViewRow).All(Function(r) File.Exists(CStr(r.Cells(11).Value)) AndAlso CInt(r.Cells(8).Value) > 0))
                            End Sub)
     End Sub
 
