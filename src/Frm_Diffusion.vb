@@ -394,14 +394,7 @@ Public Class Frm_Diffusion
         ToolTip.ToolTipTitle = "Aide de My Radiomatisme"
         ToolTip.ToolTipIcon = ToolTipIcon.Info
         ToolTip.Show("Le titre en diffusion peut être ""taggé"" avec les informations du titre." & vbCrLf & _
-                     "Pour cela, utilisez un des mots-clés suivants :" & vbCrLf & _
-                     "     {{TITRE}} sera remplacé par le titre de la musique en diffusion" & vbCrLf & _
-                     "     {{ARTISTE}} sera remplacé par l'artiste de la musique en diffusion" & vbCrLf & _
-                     "     {{ALBUM}} sera remplacé par l'album de l'artiste en diffusion" & vbCrLf & _
-                     "     {{TITRE_SUIVANT}} sera remplacé par le titre du fichier à suivre" & vbCrLf & _
-                     "     {{ARTISTE_SUIVANT}} sera remplacé par l'artiste du fichier à suivre" & vbCrLf & _
-                     "     {{ALBUM_SUIVANT}} sera remplacé par l'album du fichier à suivre" & vbCrLf & _
-                     "     Tout autre texte ne sera pas modifié." & vbCrLf & vbCrLf & _
+                     Frm_Main.AIDE_DIFFTAGS & _
                      "Cliquez sur ce message pour le masquer.", Me.Label19)
     End Sub
     ''' <summary>

@@ -505,6 +505,17 @@ L0:
 
 
     End Sub
+    'Aide des mots-clés remplacés par Replace_DiffTags (titre diffusé et fichier d'export)
+    Friend Const AIDE_DIFFTAGS As String = _
+        "Pour cela, utilisez un des mots-clés suivants :" & vbCrLf & _
+        "     {{TITRE}} sera remplacé par le titre de la musique en diffusion" & vbCrLf & _
+        "     {{ARTISTE}} sera remplacé par l'artiste de la musique en diffusion" & vbCrLf & _
+        "     {{ALBUM}} sera remplacé par l'album de l'artiste en diffusion" & vbCrLf & _
+        "     {{TITRE_SUIVANT}} sera remplacé par le titre du fichier à suivre" & vbCrLf & _
+        "     {{ARTISTE_SUIVANT}} sera remplacé par l'artiste du fichier à suivre" & vbCrLf & _
+        "     {{ALBUM_SUIVANT}} sera remplacé par l'album du fichier à suivre" & vbCrLf & _
+        "     Tout autre texte ne sera pas modifié." & vbCrLf & vbCrLf
+
     'Modification de la méthode utilisée par la diffusion pour les tags
     Private Function Replace_DiffTags(ByVal texte As String) As String
         texte = texte.Replace("{{TITRE}}", currentRow(currentChannel).Cells(0).Value)

@@ -337,14 +337,7 @@ Partial Public Class Frm_Main
         ToolTip.ToolTipTitle = "Aide de My Radiomatisme"
         ToolTip.ToolTipIcon = ToolTipIcon.Info
         ToolTip.Show("A chaque changement de titre, le fichier de destination est réécrit avec la syntaxe de remplacement." & vbCrLf & _
-                     "Pour cela, utilisez un des mots-clés suivants :" & vbCrLf & _
-                     "     {{TITRE}} sera remplacé par le titre de la musique en diffusion" & vbCrLf & _
-                     "     {{ARTISTE}} sera remplacé par l'artiste de la musique en diffusion" & vbCrLf & _
-                     "     {{ALBUM}} sera remplacé par l'album de l'artiste en diffusion" & vbCrLf & _
-                     "     {{TITRE_SUIVANT}} sera remplacé par le titre du fichier à suivre" & vbCrLf & _
-                     "     {{ARTISTE_SUIVANT}} sera remplacé par l'artiste du fichier à suivre" & vbCrLf & _
-                     "     {{ALBUM_SUIVANT}} sera remplacé par l'album du fichier à suivre" & vbCrLf & _
-                     "     Tout autre texte ne sera pas modifié." & vbCrLf & vbCrLf & _
+                     AIDE_DIFFTAGS & _
                      "Exemple : {{ARTISTE}} - {{TITRE}}" & vbCrLf & vbCrLf & _
                      "Cliquez sur ce message pour le masquer.", playlist, 0, 0)
     End Sub
