@@ -54,13 +54,9 @@ Namespace Un4seen.Bass
         Public driver As String = ""
     End Class
 
-    ''' <summary>Registration: the stand-in only records the arguments.</summary>
+    ''' <summary>Registration: the stand-in has nothing to unlock and keeps nothing.</summary>
     Public NotInheritable Class BassNet
-        Public Shared Property RegisteredEmail As String
-        Public Shared Property RegisteredKey As String
         Public Shared Sub Registration(eMail As String, registrationKey As String)
-            RegisteredEmail = eMail
-            RegisteredKey = registrationKey
         End Sub
     End Class
 
@@ -146,7 +142,6 @@ Namespace Un4seen.Bass
     Public NotInheritable Class Bass
         Private Const OutputName As String = "Sortie audio virtuelle (aucun son)"
         Private Const InputName As String = "Entrée audio virtuelle (silence)"
-        Private Shared ReadOnly config As New Dictionary(Of BASSConfig, Integer)
 
 #Region "Device"
         ''' <summary>Device -1 (default), 0 (no sound) or 1 (the stand-in output); any other number fails.</summary>
@@ -168,7 +163,6 @@ Namespace Un4seen.Bass
         End Function
 
         Public Shared Function BASS_SetConfig(opt As BASSConfig, newValue As Integer) As Boolean
-            config(opt) = newValue
             If opt = BASSConfig.BASS_CONFIG_UPDATEPERIOD AndAlso newValue > 0 Then Engine.UpdatePeriod = Math.Max(5, Math.Min(100, newValue))
             Return True
         End Function

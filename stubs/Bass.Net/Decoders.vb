@@ -23,11 +23,26 @@ Namespace Un4seen.Bass
         End Function
         Public MustOverride Sub Dispose() Implements IDisposable.Dispose
 
-        Protected Shared Function ToShort(f As Single) As Short
-            Dim v As Integer = CInt(f * 32767.0F)
-            If v > 32767 Then v = 32767
-            If v < -32768 Then v = -32768
-            Return CShort(v)
+        Private fbuf As Single() = New Single(-1) {}
+
+        ''' <summary>
+        ''' Fills buf from a source of floats (NLayer, NVorbis); when it runs dry, goOn may open what
+        ''' follows on a network stream. Returns whole frames' worth of samples.
+        ''' </summary>
+        Protected Function ReadFloats(buf As Short(), offset As Integer, count As Integer,
+                                      source As Func(Of Single(), Integer, Integer, Integer), goOn As Func(Of Boolean)) As Integer
+            If fbuf.Length < count Then fbuf = New Single(count - 1) {}
+            Dim got As Integer = 0, k As Integer
+            Do While got < count
+                k = source(fbuf, got, count - got)
+                If k <= 0 AndAlso Not goOn() Then Exit Do
+                If k > 0 Then got += k
+            Loop
+            got -= got Mod Chans
+            For i As Integer = 0 To got - 1
+                buf(offset + i) = Chan.Clip(fbuf(i) * 32767.0F)
+            Next
+            Return got
         End Function
 
         ''' <summary>Opens a file by its content (RIFF/WAVE, OggS, else MPEG audio); Nothing if it can't.</summary>
@@ -154,7 +169,6 @@ Namespace Un4seen.Bass
         Inherits Decoder
         Private mp As NLayer.MpegFile
         Private ReadOnly net As IcyStream
-        Private fbuf As Single() = New Single(-1) {}
 
         ''' <summary>A file, or a network stream (net) on which decoding starts again after something it can't parse.</summary>
         Public Sub New(file As NLayer.MpegFile, Optional netStream As IcyStream = Nothing)
@@ -172,18 +186,7 @@ Namespace Un4seen.Bass
         End Property
 
         Public Overrides Function Read(buf As Short(), offset As Integer, count As Integer) As Integer
-            If fbuf.Length < count Then fbuf = New Single(count - 1) {}
-            Dim got As Integer = 0, k As Integer
-            Do While got < count
-                k = mp.ReadSamples(fbuf, got, count - got)
-                If k <= 0 AndAlso Not Resync() Then Exit Do
-                If k > 0 Then got += k
-            Loop
-            got -= got Mod Chans
-            For i As Integer = 0 To got - 1
-                buf(offset + i) = ToShort(fbuf(i))
-            Next
-            Return got
+            Return ReadFloats(buf, offset, count, Function(b, o, c) mp.ReadSamples(b, o, c), AddressOf Resync)
         End Function
 
         Private Function Resync() As Boolean
@@ -213,7 +216,6 @@ Namespace Un4seen.Bass
         Private vr As NVorbis.VorbisReader
         Private ReadOnly path As String
         Private ReadOnly total As Long = -1
-        Private fbuf As Single() = New Single(-1) {}
 
         ''' <summary>A file (seekable, when path is given) or a network stream (not seekable).</summary>
         Public Sub New(reader As NVorbis.VorbisReader, Optional filePath As String = Nothing)
@@ -231,18 +233,7 @@ Namespace Un4seen.Bass
         End Property
 
         Public Overrides Function Read(buf As Short(), offset As Integer, count As Integer) As Integer
-            If fbuf.Length < count Then fbuf = New Single(count - 1) {}
-            Dim got As Integer = 0, k As Integer
-            Do While got < count
-                k = vr.ReadSamples(fbuf, got, count - got)
-                If k <= 0 AndAlso Not NextChainedStream() Then Exit Do
-                If k > 0 Then got += k
-            Loop
-            got -= got Mod Chans
-            For i As Integer = 0 To got - 1
-                buf(offset + i) = ToShort(fbuf(i))
-            Next
-            Return got
+            Return ReadFloats(buf, offset, count, Function(b, o, c) vr.ReadSamples(b, o, c), AddressOf NextChainedStream)
         End Function
 
         ''' <summary>A network stream goes on with the next chained stream (a new title) of the same format.</summary>

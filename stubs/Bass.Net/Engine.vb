@@ -138,7 +138,7 @@ Namespace Un4seen.Bass
                     Catch
                     End Try
                 Next
-                Thread.Sleep(Math.Max(5, Math.Min(100, UpdatePeriod)))
+                Thread.Sleep(UpdatePeriod)
             Loop
         End Sub
 
@@ -156,10 +156,8 @@ Namespace Un4seen.Bass
                 c.Render(buf, n)
                 c.ClockFrames += n
                 due -= n
-                If c.Ended Then
-                    StopChan(c)
-                    If c.AutoFree Then Free(c)
-                End If
+                ' StopChan frees an AUTOFREE channel as it leaves the device.
+                If c.Ended Then StopChan(c)
             Loop
             Return buf
         End Function
