@@ -128,10 +128,7 @@ Public Class DiffusionTests
 
     <Fact>
     Public Sub Sans_serveur_la_ligne_reste_arretee_avec_la_raison()
-        Dim libre As New TcpListener(IPAddress.Loopback, 0)
-        libre.Start()
-        Dim port = CType(libre.LocalEndpoint, IPEndPoint).Port
-        libre.Stop()
+        Dim port = Programme.PortLibre()
         Programme.Executer(Sub()
                                Dim f = Programme.Principale
                                Dim diff = OuvrirAvecUneLigne(port)

@@ -28,10 +28,6 @@ Public Class FenetrePrincipaleTests
         Programme.Appeler(ctl, methode, args)
     End Sub
 
-    Private Shared Function Depot(ByVal ParamArray fichiers() As String) As DragEventArgs
-        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, fichiers), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-    End Function
-
     Private Shared Function Titres(ByVal f As Frm_Main) As String
         Return String.Join(",", f.playlist.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)))
     End Function

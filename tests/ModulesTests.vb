@@ -50,8 +50,7 @@ Public Class ModulesTests
 
     ''' <summary>Dépose des fichiers sur un contrôle, comme un glisser-déposer de l'explorateur.</summary>
     Private Shared Sub Deposer(ByVal cible As Control, ByVal ParamArray fichiers() As String)
-        Dim e As New DragEventArgs(New DataObject(DataFormats.FileDrop, fichiers), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
-        Programme.Appeler(cible, "OnDragDrop", e)
+        Programme.Appeler(cible, "OnDragDrop", Programme.Depot(fichiers))
     End Sub
 
 #End Region

@@ -205,13 +205,6 @@ Public Class OptionsTests
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mrm_" & nom & "_" & Guid.NewGuid.ToString("N"))).FullName
     End Function
 
-    Private Shared Function PortLibre() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        PortLibre = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
-    End Function
-
     Private Shared Function Ecoute(ByVal port As Integer) As Boolean
         Try
             Using c As New TcpClient

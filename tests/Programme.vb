@@ -1,3 +1,5 @@
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Threading
 Imports System.Runtime.ExceptionServices
 
@@ -95,6 +97,19 @@ Public Module Programme
     ''' </summary>
     Public Function Appeler(ByVal cible As Object, ByVal nom As String, ByVal ParamArray args() As Object) As Object
         Return cible.GetType().GetMethod(nom, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cible, args)
+    End Function
+
+    ''' <summary>Des fichiers déposés sur un contrôle, comme un glisser-déposer de l'explorateur.</summary>
+    Public Function Depot(ByVal ParamArray fichiers() As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, fichiers), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+    End Function
+
+    ''' <summary>Un port TCP où rien n'écoute, sur la boucle locale.</summary>
+    Public Function PortLibre() As Integer
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        PortLibre = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
     End Function
 
     ''' <summary>Laisse tourner la boucle de messages (minuteries) pendant la durée donnée.</summary>
