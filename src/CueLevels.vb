@@ -95,8 +95,8 @@ Public Class CueLevels
             End If
             System.Windows.Forms.Application.DoEvents()
         Loop While Un4seen.Bass.Bass.BASS_ChannelGetPosition(Channel) > 0
-        ' If the start is reached without a hit, the channel length from BASS is returned.
-        Return Un4seen.Bass.Bass.BASS_ChannelGetLength(Channel)
+        ' If the start is reached without a hit, the channel length is returned, in seconds.
+        Return CSng(Un4seen.Bass.Bass.BASS_ChannelBytes2Seconds(Channel, Un4seen.Bass.Bass.BASS_ChannelGetLength(Channel)))
     End Function
 
     ''' <summary>

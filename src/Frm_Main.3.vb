@@ -18,9 +18,9 @@ Partial Public Class Frm_Main
         Do
             str41 = strReader.ReadLine
 
-            ' In Visual Basic, comparing a String with = Nothing is also true for an empty string,
-            ' so a blank line ends the read just as the end of the content does.
-            If str41 = Nothing Then 'Arrêt de la lecture lorsque la ligne de lecture est vide (null)
+            ' Only the end of the content ends the read; a blank line reaches Add_To_Playlist, which
+            ' ignores it.
+            If str41 Is Nothing Then 'Arrêt de la lecture à la fin du contenu (null)
                 Exit Do
             End If
 
@@ -88,8 +88,11 @@ Partial Public Class Frm_Main
                     reader = New StreamReader(Fichier)
                     ' The folder keeps its trailing separator so it can be used directly as a
                     ' prefix. A bare file name gives an empty prefix.
-                    Open_Playlist(reader, Path.GetExtension(Fichier), Fichier.Substring(0, Fichier.Length - Path.GetFileName(Fichier).Length))
-                    reader.Close()
+                    Try
+                        Open_Playlist(reader, Path.GetExtension(Fichier), Fichier.Substring(0, Fichier.Length - Path.GetFileName(Fichier).Length))
+                    Finally
+                        reader.Close()
+                    End Try
                 End If
             Else
                 tags = New MRM_Tags(Fichier, 0)
@@ -99,8 +102,8 @@ Partial Public Class Frm_Main
                 ' A duration given by the user, in seconds, replaces the detected cue-out.
                 If Durée <> -1 Then i12 = Durée 'Si l'utilisateur à saisie un temps arbitraire
                 If isJingle = False Then
-                    'Détection automatique du jingle
-                    If i12 - i11 <= 45 Then isJingle = True
+                    'Détection automatique du jingle (un flux n'en est jamais un : sa fin vaut 0 ou -1)
+                    If i12 - i11 <= 45 AndAlso Not Fichier.ToLower.StartsWith("http://") Then isJingle = True
                 End If
                 If Position = -1 Then
                     ' Other code reads these columns by index: 0 title, 1 artist, 5 jingle, 7
@@ -292,25 +295,15 @@ Partial Public Class Frm_Main
                     If playlist.Rows.Count > 0 Then
                         ' With Loop off, the played row is removed. With Loop on, it is removed
                         ' only when forced; otherwise it stays in the list.
+                        ' position is a byte offset in the stream, not a row index: the row
+                        ' played is the one removed.
                         If cb_loop.Checked = False Then
                             'Loop désactivée
-                            If position = -1 Then
-                                playlist.Rows.Remove(Row)
-                            Else
-                                If position < playlist.Rows.Count Then
-                                    playlist.Rows.RemoveAt(position)
-                                End If
-                            End If
+                            playlist.Rows.Remove(Row)
                         Else
                             'Loop activé
                             If Forced = True Then
-                                If position = -1 Then
-                                    playlist.Rows.Remove(Row)
-                                Else
-                                    If position < playlist.Rows.Count Then
-                                        playlist.Rows.RemoveAt(position)
-                                    End If
-                                End If
+                                playlist.Rows.Remove(Row)
                             End If
                         End If
                     End If

@@ -145,13 +145,13 @@ L2:
                                         If playlist.Rows.Count > 0 Then
                                             'Si la playlist n'est pas vide
                                             Dim numOfLastRow As Integer = playlist.Rows.Count - 1
-                                            If playlist.Rows(numOfLastRow).Cells(3).Value = Data.Musiques.Item(i).Mus_Fichier Then
+                                            If playlist.Rows(numOfLastRow).Cells(11).Value = Data.Musiques.Item(i).Mus_Fichier Then
 
                                                 ' After four misses the same file is queued even if
                                                 ' it repeats the last row.
                                                 If loopRandomize < 4 Then
 
-                                                    GoTo L2
+                                                    GoTo L3
 
                                                 End If
                                             End If
@@ -167,7 +167,7 @@ L2:
                                             GoTo L1
                                         End If
                                     Else
-                                        GoTo L2
+                                        GoTo L3
                                     End If
                                 Else
                                     Exit For
@@ -189,13 +189,13 @@ L2:
 
         Else
 
-            j = Data.Musiques.Count - 1
+            j = Data.Musiques.Count
 
             If j > 0 Then
 
                 Randomize()
-                ' Gives i from 0 to j - 1. Example: 10 songs give j = 9, and Rnd 0.5 gives
-                ' Int(4.5)+1-1 = 4.
+                ' Gives i from 0 to j - 1, any song. Example: 10 songs give j = 10, and Rnd 0.5 gives
+                ' Int(5)+1-1 = 5.
                 i = CInt(Int((j * Rnd()) + 1)) - 1
 
                 'On vérifie la date d'ajout à la playlist
@@ -207,11 +207,11 @@ L2:
                         If playlist.Rows.Count > 0 Then
                             'Si la playlist n'est pas vide
                             Dim numOfLastRow As Integer = playlist.Rows.Count - 1
-                            If playlist.Rows(numOfLastRow).Cells(3).Value = Data.Musiques.Item(i).Mus_Fichier Then
+                            If playlist.Rows(numOfLastRow).Cells(11).Value = Data.Musiques.Item(i).Mus_Fichier Then
 
                                 If loopRandomize < 4 Then
 
-                                    GoTo L2
+                                    GoTo L3
 
                                 End If
                             End If
@@ -227,7 +227,7 @@ L2:
                         End If
 
                     Else
-                        GoTo L2
+                        GoTo L3
                     End If
                 End If
 
@@ -236,8 +236,9 @@ L2:
             End If
         End If
 
-        ' Only rejections that fall through to here are counted; a song played on air within the
-        ' hour goes straight back to L2 without counting.
+        ' Every rejection is counted here: a song added or played on air within the hour, or one
+        ' that repeats the last row.
+L3:
         loopRandomize = loopRandomize + 1
 
         'on remet les labels à zéro au bout de 4 fois
@@ -407,9 +408,8 @@ L1:
 
         i41 = 0
         ' When no title was sent (jingle row, nothing loaded), connected encoders are counted
-        ' again only for the label. If broadcast is Nothing this loop raises an error that goes to
-        ' L0, so the label is not updated.
-        If i42 = 0 Then
+        ' again only for the label; with no encoder at all the label shows that nothing is sent.
+        If i42 = 0 AndAlso Not IsNothing(broadcast) Then
             i41 = 0
             Do While i41 <= broadcast.Length - 1
 

@@ -226,12 +226,11 @@ Partial Public Class Frm_Main
 
         ' When e is Nothing, the close was called directly and the confirmation prompt is skipped.
         If e IsNot Nothing Then
-            ' And binds tighter than Or, so this reads (mustStop = False And channel 0 playing) Or
-            ' channel 1 playing.
+            ' The prompt comes while either channel plays, unless mustStop is set.
             If _
             mustStop = False And _
-            Bass.BASS_ChannelIsActive(Channels(0)) = BASSActive.BASS_ACTIVE_PLAYING Or _
-            Bass.BASS_ChannelIsActive(Channels(1)) = BASSActive.BASS_ACTIVE_PLAYING _
+            (Bass.BASS_ChannelIsActive(Channels(0)) = BASSActive.BASS_ACTIVE_PLAYING Or _
+            Bass.BASS_ChannelIsActive(Channels(1)) = BASSActive.BASS_ACTIVE_PLAYING) _
             Then
                 If MessageBox.Show("Attention !" & vbNewLine & vbNewLine & "My Radiomatisme est en train de diffuser." & vbNewLine & "Si vous fermez le logiciel maintenant, la diffusion sera interrompue." & vbNewLine & vbNewLine & "Voulez-vous vraiment quitter ?", "Fermeture de My Radiomatisme", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                     e.Cancel = True
@@ -546,15 +545,24 @@ Partial Public Class Frm_Main
     End Function
 
     Private Sub Init_Config()
-        ' Any error here is ignored and execution continues with the next statement.
+        ' Any error here but the database's is ignored and execution continues with the next
+        ' statement.
         On Error Resume Next
 
         Frm_Initialisation.lblState.Text = "Vérification de la base de données..."
         Frm_Initialisation.pbProgress.Value = 0
         Application.DoEvents()
 
+        Err.Clear()
         MRM_Database.Verify_Database()
         MRM_Database.Load_Database()
+        ' A database that cannot be created or read stops the start before anything is written
+        ' over it; the dialog offers to restart or to quit.
+        If Err.Number <> 0 Then
+            Frm_DialogRebootQuit.Message = Err.Description
+            If Frm_DialogRebootQuit.ShowDialog() = Windows.Forms.DialogResult.Yes Then Application.Restart()
+            End
+        End If
 
         'Check if files exists
         i12 = Data.Musiques.Count - 1

@@ -10,8 +10,10 @@ Module MRM_Database
                 System.IO.Directory.CreateDirectory(DatabasePath)
             End If
         Catch
-            ' A failure here only shows a message; the file check below still runs.
+            ' A failure shows a message and writes nothing; the failed load that follows stops the
+            ' start.
             MessageBox.Show("Impossible de créer la base de données.")
+            Exit Sub
         End Try
 
         ' First run: one default Config row is written so Load_Database finds a file to read.

@@ -15,6 +15,7 @@ Module MRM_Lib
         Dim _streamreader As StreamReader
         Dim retstring As String = ""
         Dim _streamwriter As StreamWriter
+        Dim response As HttpWebResponse = Nothing
 
         Try
             'Build the webrequest
@@ -51,7 +52,7 @@ Module MRM_Lib
             _streamwriter.Close()
 
             'Get the response
-            Dim response As HttpWebResponse = req.GetResponse()
+            response = req.GetResponse()
 
             'Stream the results back
             _streamreader = New StreamReader(response.GetResponseStream())
@@ -66,11 +67,13 @@ Module MRM_Lib
 
             Return retstring
         Catch ex As Exception
+            ' The response is closed, so the connection is released.
+            If response IsNot Nothing Then response.Close()
             _streamreader = Nothing
             _streamwriter = Nothing
             Logger.LogMessage("Impossible de récupérer un flux HTTP/POST : """ & ex.Message & """")
-            ' Failures return the exception message, so a caller sees it like a response body.
-            Return ex.Message.ToString()
+            ' Any failure is logged and yields Nothing, as for Get_request.
+            Return Nothing
         End Try
 
     End Function
@@ -78,6 +81,7 @@ Module MRM_Lib
     Function Get_request(ByVal url As String, Optional ByVal cookies As String = "", Optional ByVal proxy As String = Nothing, Optional ByVal proxyport As Integer = 0, Optional ByVal timeout As Integer = 5000, Optional ByVal login As String = "", Optional ByVal pass As String = "") As String
 
         Dim _streamreader As StreamReader
+        Dim response As HttpWebResponse = Nothing
         Try
             'Build the webrequest
             Dim req As HttpWebRequest = WebRequest.Create(url)
@@ -98,7 +102,7 @@ Module MRM_Lib
                 req.CookieContainer.SetCookies(New Uri(url.Substring(0, url.IndexOf("/", 8))), cookies)
             End If
 
-            Dim response As HttpWebResponse = req.GetResponse()
+            response = req.GetResponse()
 
             _streamreader = New StreamReader(response.GetResponseStream())
             Dim Render As String = ""
@@ -109,6 +113,8 @@ Module MRM_Lib
 
             Return Render
         Catch ex As Exception
+            ' The response is closed, so the connection is released.
+            If response IsNot Nothing Then response.Close()
             _streamreader = Nothing
             Logger.LogMessage("Impossible de récupérer un flux HTTP/GET : """ & ex.Message & """")
             ' Any failure is logged and yields Nothing.

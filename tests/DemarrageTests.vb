@@ -1,3 +1,4 @@
+Imports System.Threading
 Imports MyRadiomatisme
 
 Public Class DemarrageTests
@@ -37,6 +38,35 @@ Public Class DemarrageTests
                                    f.Data.Config(0).Conf_Soundcard = carte
                                End Try
                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Une_base_illisible_arrete_le_demarrage_sans_etre_ecrasee()
+        ' Le programme copié dans un dossier à part, avec une base abîmée et un dossier de mise à jour
+        ' où rien n'écoute.
+        Dim dossier = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mrm_base_" & Guid.NewGuid.ToString("N"))).FullName
+        For Each fichier In Directory.GetFiles(Programme.Dossier, "*.dll").Append(Path.Combine(Programme.Dossier, "MyRadiomatisme.exe"))
+            File.Copy(fichier, Path.Combine(dossier, Path.GetFileName(fichier)))
+        Next
+        File.WriteAllText(Path.Combine(dossier, "MyRadiomatisme.exe.config"), File.ReadAllText(Path.Combine(Programme.Dossier, "MyRadiomatisme.exe.config")).Replace("http://downloads.example/", "http://localhost:" & Programme.PortLibre() & "/"))
+        Dim base = Path.Combine(dossier, "Database", "Database.mrm")
+        Directory.CreateDirectory(Path.GetDirectoryName(base))
+        File.WriteAllText(base, "<Dts_Config><Config><Aud_Vol>42")
+        Using programme = Process.Start(New ProcessStartInfo("mono", "MyRadiomatisme.exe") With {.WorkingDirectory = dossier, .UseShellExecute = False})
+            Try
+                ' Le programme s'arrête sur la fenêtre « Redémarrer / Quitter » : la base reste telle quelle.
+                Dim fin = Date.Now.AddSeconds(8)
+                Do While Date.Now < fin AndAlso File.ReadAllText(base).Length = 31
+                    Thread.Sleep(200)
+                Loop
+                Assert.False(programme.HasExited)
+                Assert.Equal("<Dts_Config><Config><Aud_Vol>42", File.ReadAllText(base))
+                Assert.False(Directory.Exists(Path.Combine(dossier, "Database Save")))
+            Finally
+                programme.Kill()
+            End Try
+        End Using
+        Directory.Delete(dossier, True)
     End Sub
 
     <Fact>

@@ -1,3 +1,4 @@
+Imports System.Net
 Imports System.Reflection
 Imports MyRadiomatisme
 Imports Un4seen.Bass
@@ -84,6 +85,36 @@ Public Class FenetrePrincipaleTests
                                Assert.Equal("da,db,dc,dd", Titres(f))
                                Assert.True(f.playlist.Rows.Cast(Of DataGridViewRow).All(Function(r) File.Exists(CStr(r.Cells(11).Value)) AndAlso CInt(r.Cells(8).Value) > 0))
                            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Une_playlist_web_et_un_flux_s_ajoutent_entiers()
+        Dim adresse = "http://" & IPAddress.Loopback.ToString & ":" & Programme.PortLibre() & "/"
+        Dim entrees = Programme.CreerWav("wa.wav", 0, 1, 0) & vbCrLf & vbCrLf & Programme.CreerWav("wb.wav", 0, 1, 0) & vbCrLf
+        Dim http As New HttpListener
+        http.Prefixes.Add(adresse)
+        http.Start()
+        ' La playlist web a une ligne vide entre ses deux entrées.
+        http.BeginGetContext(Sub(r)
+                                 Dim c = http.EndGetContext(r)
+                                 Dim corps = Text.Encoding.UTF8.GetBytes(entrees)
+                                 c.Response.OutputStream.Write(corps, 0, corps.Length)
+                                 c.Response.Close()
+                             End Sub, Nothing)
+        Try
+            Programme.Executer(Sub()
+                                   Dim f = Preparer()
+                                   f.Add_To_Playlist(adresse & "liste.m3u")
+                                   Assert.Equal("wa,wb", Titres(f))
+                                   ' Un flux lu jusqu'à son arrêt (durée 0) n'est pas un jingle : il sera annoncé.
+                                   f.Add_To_Playlist("http://127.0.0.1:9/direct", Durée:=0)
+                                   Assert.False(CBool(f.playlist.Rows(2).Cells(5).Value))
+                                   Assert.Equal("1", f.lbl_nbr_flux.Text)
+                                   f.playlist.Rows.Clear()
+                               End Sub)
+        Finally
+            http.Close()
+        End Try
     End Sub
 
     <Fact>

@@ -295,6 +295,30 @@ Public Class ModulesTests
         End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Le_tirage_reprend_un_titre_passe_dans_l_heure_au_lieu_de_bloquer()
+        Programme.Executer(Sub()
+            Dim f = Programme.Principale
+            Dim fichiers = DeuxCategories("RecA", "RecB")
+            ' Tous les titres de la base sont passés à l'antenne il y a moins d'une heure.
+            For Each m As Dts_Config.MusiquesRow In f.Data.Musiques.Rows
+                m.Mus_LastDiff = Date.Now.ToString
+            Next
+            Directory.CreateDirectory(Path.Combine(Programme.Dossier, "Playlists"))
+            File.WriteAllLines(Path.Combine(Programme.Dossier, "Playlists", "Recents.mrp"), {"From_CatRandom()", "From_Cat(RecA)"})
+            f.Timer_Rotation.Stop()
+            f.playlist.Rows.Clear()
+            f.Loading_Rules("Recents")
+            Appeler("Timer_Rotation_Tick", Nothing, EventArgs.Empty)
+            Appeler("Timer_Rotation_Tick", Nothing, EventArgs.Empty)
+            Assert.Equal(2, f.playlist.Rows.Count)
+            Assert.Contains(CStr(f.playlist.Rows(1).Cells(11).Value), fichiers("RecA"))
+            f.Loading_Rules("Aucune")
+            f.playlist.Rows.Clear()
+            f.Timer_Rotation.Start()
+        End Sub)
+    End Sub
+
 #End Region
 
 #Region "Evènements et publicité"
@@ -322,9 +346,12 @@ Public Class ModulesTests
             f.Data.Evenements.Clear()
             f.Data.Evenements.AddEvenementsRow("Top", f.NumToDay(heure.DayOfWeek), heure.ToString("HH:mm:ss"), True, False, False, 0, a & ";" & b, "False", False)
             f.Data.Evenements.AddEvenementsRow("Autre jour", f.NumToDay((heure.DayOfWeek + 1) Mod 7), heure.ToString("HH:mm:ss"), False, False, False, 0, autre, "False", False)
+            ' Un évènement dont tous les fichiers ont été retirés échoue sans arrêter la rotation.
+            f.Data.Evenements.AddEvenementsRow("Sans fichier", f.NumToDay(heure.DayOfWeek), heure.ToString("HH:mm:ss"), False, False, False, 0, Nothing, "False", False)
             f.Add_To_Playlist(autre)
             Passer(heure, "Timer_Events_Tick")
             Assert.Equal({a, b}, Fichiers())
+            Assert.True(f.Timer_Rotation.Enabled)
             f.Data.Evenements.Clear()
             f.playlist.Rows.Clear()
         End Sub)
