@@ -331,8 +331,8 @@ renommer:
     Private Sub AddToMusicList(ByVal Fichier As String)
         Dim s1, e1 As Single
         ' Contains tests a substring of the extensions filter text, so ".mp3" matches inside a
-        ' pattern list.
-        If Frm_main.extensions.Contains(IO.Path.GetExtension(Fichier)) Then
+        ' pattern list. A file without extension, which any text would contain, is not added.
+        If IO.Path.GetExtension(Fichier) <> "" AndAlso Frm_main.extensions.Contains(IO.Path.GetExtension(Fichier)) Then
             ' s1 and e1 start at 0 and are stored as start and end points after this call.
             Frm_main.GetSilenceLength(Fichier, s1, e1)
             tags = New MRM_Tags(Fichier, 0)
@@ -525,13 +525,14 @@ renommer:
     Dim h As String
     Private Function GetTime()
         h = DateTime.Now.ToString.Replace(":", Nothing)
-        Return str.Replace("/", Nothing).Replace(" ", Nothing)
+        Return h.Replace("/", Nothing).Replace(" ", Nothing)
     End Function
 
 
     Private Sub Pb_BackCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pb_BackCat.Click
         If list_cats.SelectedRows.Count > 0 Then
-            ColorDialog1.ShowDialog()
+            ' Cancelling the dialog changes nothing.
+            If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             Pb_BackCat.BackColor = ColorDialog1.Color
             list_cats.SelectedRows(0).DefaultCellStyle.BackColor = ColorDialog1.Color
             ' Categories are indexed by list_cats row index. This holds only because
@@ -542,6 +543,8 @@ renommer:
                     Frm_main.playlist.Rows(i31).DefaultCellStyle.BackColor = ColorDialog1.Color
                 End If
             Next
+            ' Saved at once, like every other change to the categories.
+            Save_Database()
         End If
     End Sub
 

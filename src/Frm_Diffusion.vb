@@ -177,14 +177,12 @@ Public Class Frm_Diffusion
             ' encore selon les index d'avant la suppression.
             dgv_encodeurs.Rows.Remove(dgv_encodeurs.SelectedRows(0))
             Frm_Main.Data.Encodeurs.RemoveEncodeursRow(Frm_Main.Data.Encodeurs(indexSupprime))
-            If dgv_encodeurs.SelectedRows.Count > 0 Then
-                ' Moves the broadcasts after the removed row down one slot so their indices still
-                ' match the grid rows. Example: with three rows, deleting row 0 leaves Rows.Count
-                ' at 2, so slots 1 and 2 move to 0 and 1.
-                For i1 = indexSupprime + 1 To dgv_encodeurs.Rows.Count
-                    Frm_Main.broadcast(i1 - 1) = Frm_Main.broadcast(i1)
-                Next
-            End If
+            ' Moves the broadcasts after the removed row down one slot so their indices still
+            ' match the grid rows, whether a row is left selected or not. Example: with three rows,
+            ' deleting row 0 leaves Rows.Count at 2, so slots 1 and 2 move to 0 and 1.
+            For i1 = indexSupprime + 1 To dgv_encodeurs.Rows.Count
+                Frm_Main.broadcast(i1 - 1) = Frm_Main.broadcast(i1)
+            Next
             ' An upper bound of Length - 2 drops one slot, so a length of 3 becomes 2.
             ReDim Preserve Frm_Main.broadcast(Frm_Main.broadcast.Length - 2)
         End If
@@ -195,6 +193,12 @@ Public Class Frm_Diffusion
             ' CreateEncoder parses the selected format and bitrate items, so both must be chosen
             ' before starting.
             If cb_format.SelectedIndex = -1 Or cb_debit.SelectedIndex = -1 Then Return
+            ' The port must be a number from 1 to 65535; it is checked before the panels are locked.
+            Dim port As Integer
+            If Not Integer.TryParse(txtPort.Text, port) OrElse port < 1 OrElse port > 65535 Then
+                MsgBox("Le port du serveur doit être un nombre de 1 à 65535.")
+                Return
+            End If
             ' The panels are locked before connecting, and DoEvents lets them repaint as disabled
             ' before the connection calls run.
             Me.Panel1.Enabled = False
@@ -231,12 +235,15 @@ Public Class Frm_Diffusion
                         Panel2.Enabled = True
                     End If
                 End With
-            Catch
+            Catch ex As Exception
                 Panel1.Enabled = True
                 Panel2.Enabled = True
+                ' The failure is told, and no title is sent for a broadcast that did not start.
+                MsgBox("Erreur générale : " & vbCrLf & ex.Message)
                 If Not IsNothing(Frm_Main.broadcast) Then
                     Frm_Main.broadcast(i1).AutoReconnect = False
                 End If
+                Return
             End Try
             ' Sends an initial title of "Vous écoutez" plus the station name. Any exception here
             ' is ignored.
@@ -473,8 +480,8 @@ Public Class Frm_Diffusion
     Private Sub txtPort_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPort.TextChanged
         If dgv_encodeurs.SelectedRows.Count > 0 Then
             dgv_encodeurs.SelectedRows(0).Cells(3).Value = txtPort.Text
-            If txtPort.Text = vbNullString Then
-                ' An empty port is stored as 0.
+            If Not Integer.TryParse(txtPort.Text, Nothing) Then
+                ' An empty port, or pasted text that is not a number, is stored as 0.
                 Frm_Main.Data.Encodeurs(dgv_encodeurs.SelectedRows(0).Index).Enc_ServPort = 0
             Else : Frm_Main.Data.Encodeurs(dgv_encodeurs.SelectedRows(0).Index).Enc_ServPort = Int(txtPort.Text)
             End If

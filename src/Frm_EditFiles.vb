@@ -214,7 +214,7 @@ Public Class Frm_EditFiles
     Private Sub Stop_Test(Optional ByVal Unload As Boolean = False)
         Me.Timer_Time.Stop()
         If Frm_Main.cb_MuteOut.Checked = False Then
-            Un4seen.Bass.Bass.BASS_ChannelSlideAttribute(modAudio.ChannelMix, Un4seen.Bass.BASSAttribute.BASS_ATTRIB_VOL, 1, -101)
+            Un4seen.Bass.Bass.BASS_ChannelSlideAttribute(modAudio.ChannelMix, Un4seen.Bass.BASSAttribute.BASS_ATTRIB_VOL, 1, 400)
         Else
             ' With the output muted, the main mix stays at 0.
             Un4seen.Bass.Bass.BASS_ChannelSetAttribute(modAudio.ChannelMix, Un4seen.Bass.BASSAttribute.BASS_ATTRIB_VOL, 0)
@@ -443,28 +443,21 @@ Public Class Frm_EditFiles
         If Loading = True Then
             Exit Sub
         End If
-        ' Hours, minutes and seconds are compared field by field against the end time.
-        ' Milliseconds are not compared.
-        If start_heure.Value > fin_heure.Value Then
+        ' The start time, in hours, minutes and seconds, is compared as a whole with the end time
+        ' and takes its value when it lies after it. Milliseconds are not compared.
+        If Time_To_Seconds(start_heure.Value, start_minute.Value, start_seconde.Value, 0) > Time_To_Seconds(fin_heure.Value, fin_minute.Value, fin_seconde.Value, 0) Then
             start_heure.Value = fin_heure.Value
-        End If
-        If start_minute.Value > fin_minute.Value Then
             start_minute.Value = fin_minute.Value
-        End If
-        If start_seconde.Value > fin_seconde.Value Then
             start_seconde.Value = fin_seconde.Value
         End If
     End Sub
 
     Private Sub Test_NUDHook()
-        ' This has no Loading check of its own. Its callers check it.
-        If hook_heure.Value > fin_heure.Value Then
+        ' This has no Loading check of its own. Its callers check it. Same whole-time rule as
+        ' Test_NUDStart.
+        If Time_To_Seconds(hook_heure.Value, hook_minute.Value, hook_seconde.Value, 0) > Time_To_Seconds(fin_heure.Value, fin_minute.Value, fin_seconde.Value, 0) Then
             hook_heure.Value = fin_heure.Value
-        End If
-        If hook_minute.Value > fin_minute.Value Then
             hook_minute.Value = fin_minute.Value
-        End If
-        If hook_seconde.Value > fin_seconde.Value Then
             hook_seconde.Value = fin_seconde.Value
         End If
     End Sub

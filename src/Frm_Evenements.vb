@@ -72,6 +72,9 @@ Public Class Frm_Evenements
                 ' tab, 1 is the URL tab (TabPage3) and 2 is the rules tab (TabPage2). Reordering
                 ' the tabs changes what stored types mean.
                 TC_Type.SelectedIndex = .Cells(6).Value
+                ' Same rule as TC_Type_SelectedIndexChanged, which Adding keeps from running here.
+                cb_firstplay.Enabled = .Cells(6).Value < 2
+                cb_toppl.Enabled = cb_firstplay.Enabled
                 ' The tab is selected before the parameter is parsed, and both use the same type
                 ' value.
                 ParseParam(.Cells(6).Value, .Cells(7).Value)
@@ -160,10 +163,10 @@ Public Class Frm_Evenements
             End If
         Next
         Check = Nothing
-        ' The leading comma is dropped. When no day is checked the function returns Nothing rather
-        ' than an empty string.
+        ' The leading comma is dropped. When no day is checked the function returns an empty
+        ' string, as a new event has.
         If Not IsNothing(str1) Then Return str1.Substring(1)
-        Return Nothing
+        Return ""
     End Function
     Private Sub TextToNUD(ByVal Heure As String)
         ' Expects "HH:mm:ss" with three numeric parts, as written by NUDToHeure and Add_Event.

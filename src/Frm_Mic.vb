@@ -48,6 +48,7 @@ Public Class Frm_Mic
         Bass.BASS_ChannelSlideAttribute(Frm_Main.Channels(Frm_Main.currentChannel), BASSAttribute.BASS_ATTRIB_VOL, Frm_Main.VolBar.Value / 100, 500)
         Me.cb_Mic.Checked = False
         Frm_Main._gainMic.Stop()
+        Frm_Main._gainMic.Dispose()
         Me.pb_mic.Value = 0
         Me.cb_Mic.Checked = False
         Me.cb_Mic.Text = "Activer le micro"
@@ -71,6 +72,9 @@ Public Class Frm_Mic
     Private Sub cb_cartes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_cartes.SelectedIndexChanged
         ' Index -1 means no selection; choosing the current card again skips reopening the device.
         If cb_cartes.SelectedIndex > -1 AndAlso Me.selectedCard <> cb_cartes.SelectedIndex Then
+            ' A microphone that is on is switched off before its card is freed, and on again after.
+            Dim actif As Boolean = cb_Mic.Checked
+            If actif Then cb_Mic.Checked = False
             Bass.BASS_RecordFree()
             ' On failure, selectedCard and Mic_Card keep the previous card.
             If Bass.BASS_RecordInit(Me.cb_cartes.SelectedIndex) = False Then
@@ -79,6 +83,7 @@ Public Class Frm_Mic
                 Me.selectedCard = Me.cb_cartes.SelectedIndex
                 Frm_Main.Data.Config(0).Mic_Card = Me.selectedCard
             End If
+            If actif Then cb_Mic.Checked = True
         End If
     End Sub
 
@@ -105,7 +110,8 @@ Public Class Frm_Mic
         For i = 0 To info.Length - 1
             cb_cartes.Items.Add(info(i).name)
         Next
-        cb_cartes.SelectedIndex = Frm_Main.Data.Config(0).Mic_Card
+        ' A saved card that is no longer listed leaves the choice empty.
+        If Frm_Main.Data.Config(0).Mic_Card < cb_cartes.Items.Count Then cb_cartes.SelectedIndex = Frm_Main.Data.Config(0).Mic_Card
         Me.MicBar.Value = Frm_Main.Data.Config(0).Mic_Vol
         Me.tb_gain_mic.Value = Frm_Main.Data.Config(0).Mic_Gain
     End Sub

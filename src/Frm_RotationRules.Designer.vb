@@ -104,7 +104,7 @@ Partial Class Frm_RotationRules
 		'
 		'Button13
 		'
-		Me.Button13.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+		Me.Button13.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
 		Me.Button13.BackgroundImage = My.Resources.Resources.Flechehaut
 		Me.Button13.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
 		Me.Button13.Location = New System.Drawing.Point(343, 8)
@@ -115,7 +115,7 @@ Partial Class Frm_RotationRules
 		'
 		'Button14
 		'
-		Me.Button14.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+		Me.Button14.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
 		Me.Button14.BackgroundImage = My.Resources.Resources.Flechebas
 		Me.Button14.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
 		Me.Button14.Location = New System.Drawing.Point(343, 30)

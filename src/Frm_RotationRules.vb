@@ -35,15 +35,15 @@ Public Class Frm_RotationRules
                     ' selected out of the 4 reloaded.
                     Load_Cb_Rules(cb_rules.Items.Count - 1)
                 End If
+                ' This counts every file in Playlists, not only .mrp files. When the new rule is the
+                ' only file in the folder, it is made active right away.
+                If Directory.GetFiles(My.Application.Info.DirectoryPath & "\Playlists\").Length = 1 Then
+                    Frm_Main.Loading_Rules(str)
+                    bt_Active.Enabled = False
+                End If
             Else
                 MessageBox.Show("La règle de rotation éxiste déjà." & vbNewLine & "Veuillez choisir un autre nom.", "Règles de rotation")
             End If
-        End If
-        ' This counts every file in Playlists, not only .mrp files. When the folder holds exactly
-        ' one file, the rule is made active right away.
-        If Directory.GetFiles(My.Application.Info.DirectoryPath & "\Playlists\").Length = 1 Then
-            Frm_Main.Loading_Rules(str)
-            bt_Active.Enabled = False
         End If
         str = Nothing
     End Sub
@@ -109,10 +109,11 @@ Public Class Frm_RotationRules
                 Frm_Main.rule = 0
                 Frm_Main.lbl_rot_rules.Text = "Aucune"
             End If
-            ' Load_Cb_Rules sets current to Nothing and selects index 0, which raises
-            ' SelectedIndexChanged.
-            Load_Cb_Rules()
+            ' The deleted rule is no longer current and its lines go. Load_Cb_Rules then selects
+            ' index 0, which raises SelectedIndexChanged and loads that rule.
+            current = Nothing
             lb_rules.Items.Clear()
+            Load_Cb_Rules()
             If cb_rules.Items.Count = 0 Then
                 cb_rules.SelectedIndex = -1
                 current = Nothing
@@ -167,6 +168,8 @@ Public Class Frm_RotationRules
                 Next
                 Saved = False
             End If
+            ofd.Dispose()
+            ofd = Nothing
         End If
 
     End Sub
@@ -214,9 +217,10 @@ Public Class Frm_RotationRules
     End Sub
 
     Private Sub Load_Cb_Rules(Optional ByVal SelectedIndex As Integer = 0)
+        ' current keeps the rule being edited, so that the save prompt raised by the new
+        ' selection still writes it.
         cb_rules.Items.Clear()
         cb_rules.Text = Nothing
-        current = Nothing
         If Not Directory.Exists(My.Application.Info.DirectoryPath & "\Playlists\") Then
             Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\Playlists\")
         End If
@@ -332,7 +336,8 @@ Public Class Frm_RotationRules
 
     Private Sub cb_rules_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_rules.SelectedIndexChanged
         If cb_rules.SelectedIndex <> -1 Then
-            If cb_rules.SelectedItem.ToString <> current Then
+            ' The same rule selected again by a reload also asks first when it has unsaved changes.
+            If cb_rules.SelectedItem.ToString <> current OrElse Not Saved Then
                 If Not Saved Then
                     DialogResult = MessageBox.Show("Attention !" & vbNewLine & "Vous n'avez pas sauvé la règle de rotation en cours. Voulez-vous le faire maintenant ?", "Règles de rotation", MessageBoxButtons.YesNoCancel)
                     If DialogResult = Windows.Forms.DialogResult.Yes Then

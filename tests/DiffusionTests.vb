@@ -144,9 +144,13 @@ Public Class DiffusionTests
                                                               End Sub
                                    fermeture.Start()
                                    diff.Button4.PerformClick()
+                                   ' Un port collé qui n'est pas un nombre : enregistré comme 0, et refusé au lancement.
+                                   diff.txtPort.Text = "abc"
+                                   diff.Button4.PerformClick()
                                End Using
                                Try
-                                   Assert.Equal(1, boites)
+                                   Assert.Equal(2, boites)
+                                   Assert.Equal(0, f.Data.Encodeurs(ligne).Enc_ServPort)
                                    Assert.False(f.broadcast(ligne).IsConnected)
                                    Assert.Contains("connexion refusée", f.broadcast(ligne).Server.LastErrorMessage)
                                    Assert.Equal("Lancer la diffusion", diff.Button4.Text)

@@ -121,10 +121,18 @@ Public Class ModulesTests
                                              ed.dgv_files.ClearSelection()
                                              ligne(b).Selected = True
                                              lu.AddRange({ed.title.Text, ligne(a).Cells(0).Value})
+                                             ' Début et crochet avant la fin, mais aux secondes plus grandes que les siennes :
+                                             ' changer la fin les laisse tels quels.
+                                             ed.fin_minute.Value = 1
+                                             ed.start_seconde.Value = 50
+                                             ed.hook_seconde.Value = 40
+                                             ed.fin_seconde.Value = 5
+                                             lu.AddRange({ed.start_seconde.Value, ed.hook_seconde.Value})
+                                             Repondre("Sauvegarde", "Non")
                                              ed.Close()
                                          End Sub)
             bdd.Button6.PerformClick()
-            Assert.Equal({"A", 3D, "B", "Titre modifié"}, lu)
+            Assert.Equal({"A", 3D, "B", "Titre modifié", 50D, 40D}, lu)
             bdd.Close()
 
             MRM_Database.Load_Database()
@@ -167,6 +175,14 @@ Public Class ModulesTests
             Repondre("Color", "OK")
             Cliquer(bdd.Pb_BackCat)
             Assert.Equal(Color.SteelBlue.ToArgb, CInt(f.Data.Categories.Rows.Cast(Of Dts_Config.CategoriesRow).Single(Function(c) c.Cat_Nom = "Jazz manouche").Cat_Fond))
+            Assert.Equal(Color.SteelBlue.ToArgb, f.playlist.Rows(0).DefaultCellStyle.BackColor.ToArgb)
+            ' La couleur est enregistrée aussitôt, et « Annuler » n'en pose aucune.
+            Dim base As New Dts_Config
+            base.ReadXml(Path.Combine(Programme.Dossier, "Database", "Database.mrm"), XmlReadMode.IgnoreSchema)
+            Assert.Equal(Color.SteelBlue.ToArgb, CInt(base.Categories.Rows.Cast(Of Dts_Config.CategoriesRow).Single(Function(c) c.Cat_Nom = "Jazz manouche").Cat_Fond))
+            bdd.ColorDialog1.Color = Color.Black
+            Repondre("Color", "Cancel")
+            Cliquer(bdd.Pb_BackCat)
             Assert.Equal(Color.SteelBlue.ToArgb, f.playlist.Rows(0).DefaultCellStyle.BackColor.ToArgb)
 
             bdd.Button3.PerformClick()
@@ -225,10 +241,20 @@ Public Class ModulesTests
         Programme.Executer(Sub()
             Dim f = Programme.Principale
             Dim fichiers = DeuxCategories("RotA", "RotB")
+            ' Une seule règle, active, dans le dossier : l'abandon d'une création la laisse active.
+            Dim dossier = Directory.CreateDirectory(Path.Combine(Programme.Dossier, "Playlists")).FullName
+            For Each mrp In Directory.GetFiles(dossier, "*.mrp")
+                File.Delete(mrp)
+            Next
+            File.WriteAllLines(Path.Combine(dossier, "Autre rotation.mrp"), {"Clear_Pl()"})
+            f.Loading_Rules("Autre rotation")
             f.Timer_Rotation.Stop()
             f.Button3.PerformClick()
             Dim rr = Global.MyRadiomatisme.My.MyProject.Forms.Frm_RotationRules
             Assert.True(rr.Visible)
+            Repondre("Nouvelle règle de rotation", "Cancel")
+            rr.Button9.PerformClick()
+            Assert.Equal({"Clear_Pl()"}, f.rules)
             Repondre("Nouvelle règle de rotation", "OK", "Test rotation")
             rr.Button9.PerformClick()
             rr.cb_rules.SelectedItem = "Test rotation"
@@ -258,11 +284,22 @@ Public Class ModulesTests
             Appeler("Timer_Rotation_Tick", Nothing, EventArgs.Empty)
             Assert.Equal("RotA", f.playlist.Rows.Cast(Of DataGridViewRow).Single.Cells(10).Value)
 
+            ' Une ligne non enregistrée, puis une nouvelle règle : le « Oui » à la question l'enregistre.
+            rr.Button5.PerformClick()
+            Repondre("Nouvelle règle de rotation", "OK", "Test rotation bis")
+            Repondre("Règles de rotation", "Yes")
+            rr.Button9.PerformClick()
+            Assert.Equal({"Clear_Pl()", "From_Cat(RotA)", "Clear_Pl()"}, File.ReadAllLines(regle))
+            File.Delete(Path.Combine(dossier, "Test rotation bis.mrp"))
+            rr.cb_rules.SelectedItem = "Test rotation"
+
+            ' Après la suppression, la liste montre la règle restante, qui devient courante.
             Repondre("Avertissement", "Yes")
             rr.Button10.PerformClick()
             Assert.False(File.Exists(regle))
             Assert.Equal("Aucune", f.lbl_rot_rules.Text)
             Assert.Null(f.rules)
+            Assert.Equal({"Clear_Pl()"}, rr.lb_rules.Items.Cast(Of String))
             rr.Close()
             f.playlist.Rows.Clear()
             f.Timer_Rotation.Start()
@@ -371,12 +408,19 @@ Public Class ModulesTests
             ev.lv_events.Rows(0).Selected = True
             Dim heure = Date.Now.AddSeconds(3)
             ev.txtNom.Text = "Soirée"
-            DirectCast(ev.Panel3.Controls("cb_" & f.NumToDay(heure.DayOfWeek)), CheckBox).Checked = True
+            Dim jour = DirectCast(ev.Panel3.Controls("cb_" & f.NumToDay(heure.DayOfWeek)), CheckBox)
+            jour.Checked = True
             ev.nud_heure.Value = heure.Hour
             ev.nud_minute.Value = heure.Minute
             ev.nud_seconde.Value = heure.Second
             ev.TC_Type.SelectedIndex = 2
             ev.cb_rules.SelectedItem = "Soirée"
+            ' Tous les jours décochés, l'évènement se rouvre (puis retrouve son jour).
+            jour.Checked = False
+            ev.lv_events.ClearSelection()
+            ev.lv_events.Rows(0).Selected = True
+            Assert.False(jour.Checked)
+            jour.Checked = True
             ev.Close()
 
             MRM_Database.Load_Database()
@@ -475,9 +519,14 @@ Public Class ModulesTests
     Public Sub Le_volume_du_micro_regle_dans_sa_fenetre_reste_a_enregistrer_apres_sa_fermeture()
         Programme.Executer(Sub()
             Dim f = Programme.Principale
+            ' Une carte enregistrée qui n'existe plus laisse la fenêtre s'ouvrir, sans carte choisie.
+            Global.MyRadiomatisme.My.MyProject.Forms.Frm_Mic.Dispose()
+            f.Data.Config(0).Mic_Card = 5
             f.MicroToolStripMenuItem.PerformClick()
+            f.Data.Config(0).Mic_Card = 0
             Dim mic = Global.MyRadiomatisme.My.MyProject.Forms.Frm_Mic
             Assert.True(mic.Visible)
+            Assert.Equal(-1, mic.cb_cartes.SelectedIndex)
             mic.cb_Mic.Checked = True
             mic.MicBar.Value = 25
             Programme.Appeler(mic.MicBar, "OnScroll", EventArgs.Empty)

@@ -4,6 +4,7 @@ Namespace Un4seen.Bass.Misc
 
     ''' <summary>Multiplies the samples of its channel by Gain while started.</summary>
     Public Class DSP_Gain
+        Implements IDisposable
         Private ReadOnly handle As Integer
         Public Property Gain As Double = 1
 
@@ -23,6 +24,10 @@ Namespace Un4seen.Bass.Misc
                 Dim c = Engine.Get(handle)
                 If c IsNot Nothing Then c.Dsps.Remove(Me)
             End SyncLock
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            [Stop]()
         End Sub
 
         Friend Sub Apply(buf As Short(), count As Integer)
