@@ -64,9 +64,10 @@ Public Class DemarrageTests
                 Assert.False(Directory.Exists(Path.Combine(dossier, "Database Save")))
             Finally
                 programme.Kill()
+                programme.WaitForExit()
+                Directory.Delete(dossier, True)
             End Try
         End Using
-        Directory.Delete(dossier, True)
     End Sub
 
     <Fact>
