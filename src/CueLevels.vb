@@ -3,14 +3,9 @@
 ''' it, by reading levels from a BASS channel.
 ''' </summary>
 Public Class CueLevels
-    Private Thr As Threading.Thread
     Private Channel As Integer
-    Private _Running As Boolean = True
-    Private _CueIn As Long
-    Private _CueOut As Long
     Private tempLevel As Double
     Private Buffer() As Byte
-    Private CreatedHere As Boolean = False
 
     ''' <summary>
     ''' Create CueLevels for an existing Bass Channel
@@ -36,7 +31,6 @@ Public Class CueLevels
         ' A decode stream is only read through these calls, never played. The prescan flag
         ' asks BASS to scan the file so that seeking and the length are exact.
         Channel = Un4seen.Bass.Bass.BASS_StreamCreateFile(Filename, 0, 0, Un4seen.Bass.BASSFlag.BASS_STREAM_DECODE Or Un4seen.Bass.BASSFlag.BASS_MUSIC_PRESCAN)
-        CreatedHere = True
         ReDim Buffer(BufferSize)
     End Sub
 
