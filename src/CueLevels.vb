@@ -98,7 +98,7 @@ Public Class CueLevels
     ''' example, both at 16384 gives about -6 dB.
     ''' </summary>
     Private Function GetDB(ByVal Level As Int64) As Double
-        Return CDbl(Un4seen.Bass.Utils.LevelToDB((Un4seen.Bass.Utils.LowWord32(Level) + Un4seen.Bass.Utils.HighWord32(Level)) \ 2, 32768))
+        Return Un4seen.Bass.Utils.LevelToDB((Un4seen.Bass.Utils.LowWord32(Level) + Un4seen.Bass.Utils.HighWord32(Level)) \ 2, 32768)
     End Function
 
 End Class

@@ -25,11 +25,11 @@ Module MRM_Lib
                 Dim proxyob As New WebProxy(proxy, proxyport)
                 ' This sets the process-wide default proxy, which stays in place for later
                 ' requests.
-                WebRequest.DefaultWebProxy = CType(proxyob, System.Net.IWebProxy)
+                WebRequest.DefaultWebProxy = proxyob
             End If
             If login <> "" Then
                 Dim logincrede As New NetworkCredential(login, pass)
-                req.Credentials = CType(logincrede, System.Net.ICredentials)
+                req.Credentials = logincrede
             End If
             If cookies <> "" Then
                 'if the page requires forms authentication,
@@ -89,12 +89,12 @@ Module MRM_Lib
 
             If proxy <> "" Then
                 Dim proxyob As New WebProxy(proxy, proxyport)
-                WebRequest.DefaultWebProxy = CType(proxyob, System.Net.IWebProxy)
+                WebRequest.DefaultWebProxy = proxyob
             End If
 
             If login <> "" Then
                 Dim logincrede As New NetworkCredential(login, pass)
-                req.Credentials = CType(logincrede, System.Net.ICredentials)
+                req.Credentials = logincrede
             End If
 
             If cookies <> "" Then
