@@ -134,7 +134,7 @@ Module MRM_Lib
 
     Function Get_Filter() As String
 
-        Dim plugins As New Dictionary(Of Integer, String)()
+        Dim plugins As Dictionary(Of Integer, String)
         Dim filter As String
 
         ' Loads every BASS plugin in the program folder on each call.

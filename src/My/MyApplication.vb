@@ -4,7 +4,6 @@ Namespace My
         ''' Set while the command line is read, before the main form is created.
         ''' </summary>
         Public StartAudio As Boolean
-        Public StartEncode As Boolean
 
         'add the startup handler
         Public Sub Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles MyBase.Startup

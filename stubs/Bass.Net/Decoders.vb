@@ -142,7 +142,6 @@ Namespace Un4seen.Bass
                 got += k
             Loop
             Dim samples As Integer = (got \ align) * Chans
-            Dim bps As Integer = bits \ 8
             For i As Integer = 0 To samples - 1
                 Select Case bits
                     Case 8 : buf(offset + i) = CShort((raw(i) - 128) << 8)
