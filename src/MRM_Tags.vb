@@ -7,25 +7,25 @@ Imports Un4seen.Bass.AddOn
 Public Class MRM_Tags
     Private Channel As Integer
     Private currentFile As String
-    Private str As String
+    Private adresse As String
     Private tagInfo As Tags.TAG_INFO
-    Private table_str() As String
+    Private partiesNom() As String
 
     Public ReadOnly Property Artiste As String
         Get
             If Not IsNothing(tagInfo) AndAlso tagInfo.artist <> "" Then
                 Return tagInfo.artist
             ElseIf currentFile.ToLower.StartsWith("http://") Then
-                str = currentFile.Replace("http://", Nothing)
-                If str.Contains("/") Then
-                    Return str.Substring(0, str.LastIndexOf("/"))
+                adresse = currentFile.Replace("http://", Nothing)
+                If adresse.Contains("/") Then
+                    Return adresse.Substring(0, adresse.LastIndexOf("/"))
                 Else
-                    Return str
+                    Return adresse
                 End If
             Else
                 ' A file named "Artist - Title" gives the text before the first dash.
-                table_str = IO.Path.GetFileNameWithoutExtension(currentFile).Split("-")
-                Return table_str(0).Trim
+                partiesNom = IO.Path.GetFileNameWithoutExtension(currentFile).Split("-")
+                Return partiesNom(0).Trim
             End If
         End Get
     End Property
@@ -37,12 +37,12 @@ Public Class MRM_Tags
             ElseIf currentFile.ToLower.StartsWith("http://") Then
                 Return "Flux Internet"
             Else
-                table_str = IO.Path.GetFileNameWithoutExtension(currentFile).Split("-")
+                partiesNom = IO.Path.GetFileNameWithoutExtension(currentFile).Split("-")
                 ' Without a dash the whole file name serves as the title too.
-                If table_str.Length > 1 Then
-                    Return table_str(1).Trim
+                If partiesNom.Length > 1 Then
+                    Return partiesNom(1).Trim
                 Else
-                    Return table_str(0).Trim
+                    Return partiesNom(0).Trim
                 End If
             End If
         End Get
@@ -89,13 +89,13 @@ Public Class MRM_Tags
         End Get
     End Property
 
-    Public Sub New(ByVal Fichier As String, Optional ByVal Cannal As Integer = 0)
-        If Cannal = 0 Then
+    Public Sub New(ByVal Fichier As String, Optional ByVal Canal As Integer = 0)
+        If Canal = 0 Then
             ' With no channel given, one is loaded with auto-free, so BASS frees it once it
             ' stops.
             Channel = Frm_Main.Load_File(Fichier, Un4seen.Bass.BASSFlag.BASS_STREAM_AUTOFREE)
         Else
-            Channel = Cannal
+            Channel = Canal
         End If
 
         currentFile = Fichier
