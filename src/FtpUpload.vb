@@ -9,12 +9,12 @@ Public Class FtpUpload
     Private fichier As String
     Private distant As String
 
-    Public Sub New(ByVal u As String, ByVal p As String, ByVal s As String, ByVal f As String, ByVal d As String)
-        user = u
-        pass = p
-        serveur = s
-        fichier = f
-        distant = d
+    Public Sub New(ByVal Utilisateur As String, ByVal MotDePasse As String, ByVal Hote As String, ByVal FichierLocal As String, ByVal DossierDistant As String)
+        user = Utilisateur
+        pass = MotDePasse
+        serveur = Hote
+        fichier = FichierLocal
+        distant = DossierDistant
         thr.Start()
     End Sub
 

@@ -151,8 +151,8 @@ Module MRM_Lib
     Function VerifyExtension(ByVal fichier As String) As Boolean
 
         Dim exten As String
-        Dim test As String = Get_Filter.ToLower
-        Dim tabExten() As String = test.Split(CChar(";"))
+        Dim filtre As String = Get_Filter.ToLower
+        Dim tabExten() As String = filtre.Split(CChar(";"))
 
         ' The extension keeps its dot and is lowercased; a name without a dot makes Substring
         ' throw.
@@ -171,26 +171,26 @@ Module MRM_Lib
 
     Function CheckForDBNull(ByVal Values() As Object) As Object
 
-        ' tmp is Static: every call returns the same array, so a caller's earlier result is
+        ' resultat is Static: every call returns the same array, so a caller's earlier result is
         ' overwritten by the next call.
-        Static tmp() As Object
+        Static resultat() As Object
         Static i As Integer
 
-        ReDim Preserve tmp(Values.Length - 1)
+        ReDim Preserve resultat(Values.Length - 1)
 
         For i = 0 To Values.Length - 1
             Try
                 If IsDBNull(Values(i)) Then
-                    tmp(i) = ""
+                    resultat(i) = ""
                 Else
-                    tmp(i) = Values(i)
+                    resultat(i) = Values(i)
                 End If
             Catch
-                tmp(i) = ""
+                resultat(i) = ""
             End Try
         Next
 
-        Return tmp
+        Return resultat
 
     End Function
 
