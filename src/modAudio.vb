@@ -1,7 +1,6 @@
 Option Strict Off
 
 Imports Un4seen.Bass
-Imports Un4seen.BassWasapi
 Imports Un4seen.Bass.Misc
 Imports Un4seen.Bass.AddOn
 Imports Un4seen.Bass.AddOn.Mix
