@@ -10,9 +10,6 @@ Imports Un4seen.Bass.Misc
 ''' <summary>Options (journal, export, FTP), mise à jour et sortie du programme.</summary>
 Public Class OptionsTests
 
-    ''' <summary>Port du dossier de mise à jour fixé par tests/app.config (MAJ_Dossier).</summary>
-    Private Const PortMaj As Integer = 48213
-
     <Fact>
     Public Sub Un_titre_joue_s_ajoute_au_fichier_du_jour()
         Dim dossier = DossierTemp("journal")

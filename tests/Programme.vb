@@ -106,10 +106,10 @@ Public Module Programme
 
     ''' <summary>Un port TCP où rien n'écoute, sur la boucle locale.</summary>
     Public Function PortLibre() As Integer
-        Dim l As New TcpListener(IPAddress.Loopback, 0)
-        l.Start()
-        PortLibre = CType(l.LocalEndpoint, IPEndPoint).Port
-        l.Stop()
+        Dim ecouteur As New TcpListener(IPAddress.Loopback, 0)
+        ecouteur.Start()
+        PortLibre = CType(ecouteur.LocalEndpoint, IPEndPoint).Port
+        ecouteur.Stop()
     End Function
 
     ''' <summary>Laisse tourner la boucle de messages (minuteries) pendant la durée donnée.</summary>
