@@ -13,7 +13,7 @@ Public Class Frm_DialogRebootQuit
 		Close()
 	End Sub
 
-    Private Sub LinkLabel1_LinkClicked_1(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' Opens the link's own text, so editing LinkLabel1.Text changes the target.
         MRM_Lib.Ouvrir_Page(sender.Text)
     End Sub
