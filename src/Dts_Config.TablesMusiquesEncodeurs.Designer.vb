@@ -72,8 +72,6 @@ Partial Public Class Dts_Config
          System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Count() As Integer
             Get
-                ' Hidden from property browsers. The count includes rows that are marked deleted
-                ' but whose changes have not been accepted yet.
                 Return Me.Rows.Count
             End Get
         End Property
@@ -81,7 +79,6 @@ Partial Public Class Dts_Config
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Default ReadOnly Property Item(ByVal index As Integer) As MusiquesRow
             Get
-                ' An index outside 0 to Count - 1 throws from the underlying row collection.
                 Return CType(Me.Rows(index),MusiquesRow)
             End Get
         End Property
@@ -101,32 +98,23 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddMusiquesRow(ByVal Mus_Titre As String, ByVal Mus_Artiste As String, ByVal Mus_Album As String, ByVal Mus_Genre As String, ByVal Mus_Année As String, ByVal Mus_IsJingle As String, ByVal Mus_JingleHoverMusic As String, ByVal Mus_Debut As Decimal, ByVal Mus_Fin As Decimal, ByVal Mus_Hook As Decimal, ByVal Mus_Cat As String, ByVal Mus_Fichier As String, ByVal Mus_LastDiff As String, ByVal Mus_LastOnPlaylist As String) As MusiquesRow
-            ' NewRow goes through NewRowFromBuilder, so the cast to the typed row always succeeds.
             Dim rowMusiquesRow As MusiquesRow = CType(Me.NewRow,MusiquesRow)
             ' Values are assigned by position, so this array must follow the order in which
             ' InitClass adds the columns: fourteen values, title first and last-on-playlist last.
             ' Debut, Fin and Hook take Decimal values; all the others are strings.
             Dim columnValuesArray() As Object = New Object() {Mus_Titre, Mus_Artiste, Mus_Album, Mus_Genre, Mus_Année, Mus_IsJingle, Mus_JingleHoverMusic, Mus_Debut, Mus_Fin, Mus_Hook, Mus_Cat, Mus_Fichier, Mus_LastDiff, Mus_LastOnPlaylist}
             rowMusiquesRow.ItemArray = columnValuesArray
-            ' Adding throws if the row breaks a table constraint, and the row is then not in the
-            ' table.
             Me.Rows.Add(rowMusiquesRow)
             Return rowMusiquesRow
         End Function
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overridable Function GetEnumerator() As System.Collections.IEnumerator Implements System.Collections.IEnumerable.GetEnumerator
-            ' Enumerates the untyped row collection, so each item comes back as a DataRow and must
-            ' be cast to MusiquesRow.
             Return Me.Rows.GetEnumerator
         End Function
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overrides Function Clone() As DataTable
-            ' The base clone builds the new instance through CreateInstance and gives it copies of
-            ' this table's columns, so the column fields are rebound by name. Without InitVars,
-            ' the clone's typed column properties would return columns that are not in its own
-            ' collection.
             Dim cln As MusiquesDataTable = CType(MyBase.Clone,MusiquesDataTable)
             cln.InitVars
             Return cln
@@ -139,9 +127,6 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            ' Lookups are by name, so each name here must match the one the column was created
-            ' with. A name that is not found leaves the field Nothing, and the matching property
-            ' then returns Nothing instead of throwing.
             Me.columnMus_Titre = MyBase.Columns("Mus_Titre")
             Me.columnMus_Artiste = MyBase.Columns("Mus_Artiste")
             Me.columnMus_Album = MyBase.Columns("Mus_Album")
@@ -160,9 +145,6 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            ' Each column is written as a child element in XML and accepts null by default. Its
-            ' position follows the order of these Add calls, which the positional AddMusiquesRow
-            ' relies on.
             Me.columnMus_Titre = New DataColumn("Mus_Titre", GetType(String), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMus_Titre)
             Me.columnMus_Artiste = New DataColumn("Mus_Artiste", GetType(String), Nothing, System.Data.MappingType.Element)
@@ -209,23 +191,17 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
-            ' Every row this table creates is a MusiquesRow. The typed casts in the indexer and
-            ' the event overrides depend on this.
             Return New MusiquesRow(builder)
         End Function
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Function GetRowType() As System.Type
-            ' Tells the base table which row type it holds, so typed row arrays use MusiquesRow.
             Return GetType(MusiquesRow)
         End Function
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            ' The typed event is raised after the base event and only when a handler is attached,
-            ' so handlers of the untyped RowChanged event run first. The cast holds because this
-            ' table only creates MusiquesRow rows.
             If (Not (Me.MusiquesRowChangedEvent) Is Nothing) Then
                 RaiseEvent MusiquesRowChanged(Me, New MusiquesRowChangeEvent(CType(e.Row,MusiquesRow), e.Action))
             End If
@@ -234,8 +210,6 @@ Partial Public Class Dts_Config
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanging(ByVal e As DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            ' An exception thrown by a handler of this event propagates to the code that made the
-            ' change.
             If (Not (Me.MusiquesRowChangingEvent) Is Nothing) Then
                 RaiseEvent MusiquesRowChanging(Me, New MusiquesRowChangeEvent(CType(e.Row,MusiquesRow), e.Action))
             End If
@@ -259,8 +233,6 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub RemoveMusiquesRow(ByVal row As MusiquesRow)
-            ' Remove takes the row out at once instead of marking it deleted, so the table's
-            ' change tracking does not report the removal.
             Me.Rows.Remove(row)
         End Sub
         
@@ -278,21 +250,16 @@ Partial Public Class Dts_Config
             Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
-            ' Decimal.MaxValue is how this schema API expresses an unbounded maxOccurs.
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any1)
             Dim any2 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny
             any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            ' The diffgram element must appear at least once, and its maxOccurs keeps the default
-            ' of one.
             any2.MinOccurs = New Decimal(1)
             any2.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any2)
             Dim attribute1 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute
             attribute1.Name = "namespace"
-            ' Read from a new dataset instance, so the fixed value is the dataset's default
-            ' namespace and not that of any instance already loaded.
             attribute1.FixedValue = ds.Namespace
             type.Attributes.Add(attribute1)
             Dim attribute2 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute
@@ -301,9 +268,6 @@ Partial Public Class Dts_Config
             type.Attributes.Add(attribute2)
             type.Particle = sequence
             Dim dsSchema As System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            ' If a schema identical byte for byte is already registered under the dataset's target
-            ' namespace, the method returns without adding another, so calling it for several
-            ' tables of the same dataset does not register the dataset schema twice.
             If xs.Contains(dsSchema.TargetNamespace) Then
                 Dim s1 As System.IO.MemoryStream = New System.IO.MemoryStream
                 Dim s2 As System.IO.MemoryStream = New System.IO.MemoryStream
@@ -313,29 +277,17 @@ Partial Public Class Dts_Config
                     Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                     Do While schemas.MoveNext
                         schema = CType(schemas.Current,System.Xml.Schema.XmlSchema)
-                        ' The second stream is reused for every candidate schema, so it is emptied
-                        ' before each write. Otherwise bytes left from an earlier, longer schema
-                        ' would remain and the comparison would read stale data.
                         s2.SetLength(0)
                         schema.Write(s2)
-                        ' Length is compared first as a cheap filter. Only schemas that serialize
-                        ' to the same number of bytes are compared byte by byte.
                         If (s1.Length = s2.Length) Then
                             s1.Position = 0
                             s2.Position = 0
                             
-                            ' Stops at the first differing byte or at the end of the first stream.
-                            ' Both streams have the same length here, so reaching the end means
-                            ' every byte matched. For two 120-byte schemas that differ at byte 40,
-                            ' the loop exits with the position well short of 120, so there is no
-                            ' match.
                             Do While ((s1.Position <> s1.Length)  _
                                         AndAlso (s1.ReadByte = s2.ReadByte))
                                 
                                 
                             Loop
-                            ' Reaching the end of the first stream means an identical schema is
-                            ' already in the set, so the type is returned as is.
                             If (s1.Position = s1.Length) Then
                                 Return type
                             End If
@@ -343,8 +295,6 @@ Partial Public Class Dts_Config
                         
                     Loop
                 Finally
-                    ' Both streams are closed even when a schema write throws or the loop returns
-                    ' early.
                     If (Not (s1) Is Nothing) Then
                         s1.Close
                     End If
@@ -353,8 +303,6 @@ Partial Public Class Dts_Config
                     End If
                 End Try
             End If
-            ' Reached when the set holds no schema for this namespace, or none of those it holds
-            ' matched byte for byte.
             xs.Add(dsSchema)
             Return type
         End Function
@@ -374,8 +322,6 @@ Partial Public Class Dts_Config
         Public Sub New()
             MyBase.New
             Me.TableName = "Encodeurs"
-            ' Column creation is bracketed by BeginInit and EndInit, so the table completes its
-            ' initialization once, after every column exists.
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -389,14 +335,9 @@ Partial Public Class Dts_Config
         Friend Sub New(ByVal table As DataTable)
             MyBase.New
             Me.TableName = table.TableName
-            ' Case sensitivity, locale and namespace are copied only when the source table
-            ' overrides its dataset's value. A setting the source inherited is left unset here, so
-            ' it keeps inheriting from the dataset this table joins. The source must belong to a
-            ' dataset, because its DataSet is read in each test.
             If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
                 Me.CaseSensitive = table.CaseSensitive
             End If
-            ' Locales are compared by their culture names, not by reference.
             If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
                 Me.Locale = table.Locale
             End If
@@ -409,8 +350,6 @@ Partial Public Class Dts_Config
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Sub New(ByVal info As System.Runtime.Serialization.SerializationInfo, ByVal context As System.Runtime.Serialization.StreamingContext)
-            ' Deserialization restores the columns in the base constructor, so only the column
-            ' fields need binding here.
             MyBase.New(info, context)
             Me.InitVars
         End Sub
