@@ -12,7 +12,7 @@ Public Class Frm_Bdd
     ''' loop's counter. This is why the batch add counts with i41/i42: the per-file add and
     ''' MajNumFiles use neither.
     ''' </summary>
-    Private i1, i11, i12, i13, i2, i21, i22, i31, i41, i42 As Integer
+    Private i1, i11, i12, i2, i22, i31, i41, i42 As Integer
     Private objTab() As Object
     Private l1 As Long
     Public currentCat As String
@@ -522,10 +522,8 @@ renommer:
     End Sub
 
 
-    Dim h As String
     Private Function GetTime()
-        h = DateTime.Now.ToString.Replace(":", Nothing)
-        Return h.Replace("/", Nothing).Replace(" ", Nothing)
+        Return DateTime.Now.ToString.Replace(":", Nothing).Replace("/", Nothing).Replace(" ", Nothing)
     End Function
 
 

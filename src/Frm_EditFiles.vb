@@ -1,12 +1,10 @@
 Public Class Frm_EditFiles
 
     Public Fichiers As DataGridViewSelectedRowCollection
-    Public indexes As New ArrayList
     Private i1 As Integer
     Private l1 As Long, l2 As Long
     Private testChannel As Integer
 
-    Private str As String
     Private table() As String
     Private currentIndex As Integer = -1
     ''' <summary>
@@ -95,12 +93,9 @@ Public Class Frm_EditFiles
                 cb_jingle.Checked = (.Cells(5).Value)
                 cb_jinglehovermusic.Checked = (.Cells(6).Value)
 
-                str = Un4seen.Bass.Utils.FixTimespan(.Cells(7).Value, "HHMMSSFF")
-                Set_HMS(start_heure, start_minute, start_seconde, start_milliseconde, str)
-                str = Un4seen.Bass.Utils.FixTimespan(.Cells(8).Value, "HHMMSSFF")
-                Set_HMS(fin_heure, fin_minute, fin_seconde, fin_milliseconde, str)
-                str = Un4seen.Bass.Utils.FixTimespan(.Cells(9).Value, "HHMMSSFF")
-                Set_HMS(hook_heure, hook_minute, hook_seconde, hook_milliseconde, str)
+                Set_HMS(start_heure, start_minute, start_seconde, start_milliseconde, Un4seen.Bass.Utils.FixTimespan(.Cells(7).Value, "HHMMSSFF"))
+                Set_HMS(fin_heure, fin_minute, fin_seconde, fin_milliseconde, Un4seen.Bass.Utils.FixTimespan(.Cells(8).Value, "HHMMSSFF"))
+                Set_HMS(hook_heure, hook_minute, hook_seconde, hook_milliseconde, Un4seen.Bass.Utils.FixTimespan(.Cells(9).Value, "HHMMSSFF"))
 
 
                 ' If no item matches, index stays 0 and the first category is selected.

@@ -1,6 +1,5 @@
 Public Class Frm_Evenements
-    Dim i1, i2, i22, i3 As Integer
-    Dim i41, i42, i43 As Integer
+    Dim i1, i2, i3 As Integer
     Dim str1 As String
     Dim table_str1() As String
     Dim Adding As Boolean = False
