@@ -9,14 +9,14 @@ Imports Un4seen
 Public Class Frm_Bdd
     ''' <summary>
     ''' The loop counters are shared fields, so a method called inside a loop must not use that
-    ''' loop's counter. This is why the batch add counts with i41/i42: the per-file add and
-    ''' MajNumFiles use neither.
+    ''' loop's counter. This is why the batch add counts with iFichier/iDernierFichier: the
+    ''' per-file add and MajNumFiles use neither.
     ''' </summary>
-    Private i1, i11, i12, i2, i22, i31, i41, i42 As Integer
-    Private objTab() As Object
-    Private l1 As Long
+    Private i1, iMusique, iDerniereSelection, nbSupprimees, dureeFlux, iPlaylist, iFichier, iDernierFichier As Integer
+    Private valeurs() As Object
+    Private dureeTotale As Long
     Public currentCat As String
-    Private str As String
+    Private nomCategorie As String
     Private ofd As OpenFileDialog
     Private fbd As FolderBrowserDialog
     Private tags As MRM_Tags
@@ -31,10 +31,10 @@ Public Class Frm_Bdd
             AddHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
             For i1 = 0 To Frm_main.Data.Categories.Count - 1
                 With Frm_main.Data.Categories(i1)
-                    objTab = CheckForDBNull(.ItemArray)
-                    list_cats.Rows.Add(objTab(0))
+                    valeurs = CheckForDBNull(.ItemArray)
+                    list_cats.Rows.Add(valeurs(0))
                     ' Column 1 holds the background as an ARGB integer stored as text.
-                    list_cats.Rows(list_cats.Rows.Count - 1).DefaultCellStyle.BackColor = Color.FromArgb(CInt(objTab(1)))
+                    list_cats.Rows(list_cats.Rows.Count - 1).DefaultCellStyle.BackColor = Color.FromArgb(CInt(valeurs(1)))
                 End With
             Next
         Else
@@ -47,8 +47,8 @@ Public Class Frm_Bdd
                 dgv_musiques.Rows.Clear()
                 For i1 = 0 To Frm_main.Data.Categories.Count - 1
                     With Frm_main.Data.Categories(i1)
-                        objTab = CheckForDBNull(.ItemArray)
-                        cb_cats.Items.Add(objTab(0))
+                        valeurs = CheckForDBNull(.ItemArray)
+                        cb_cats.Items.Add(valeurs(0))
                     End With
                 Next
                 If cb_cats.Items.Count > 0 Then cb_cats.SelectedIndex = 0
@@ -57,22 +57,22 @@ Public Class Frm_Bdd
     End Sub
 
     Private Sub Add_Categorie(Optional ByVal cbcats_MAJ As Boolean = False)
-        str = InputBox("Entrer le nom de la catégorie : ", "", "")
-        str = str.Trim
+        nomCategorie = InputBox("Entrer le nom de la catégorie : ", "", "")
+        nomCategorie = nomCategorie.Trim
         ' InputBox gives "" on cancel, so a cancel or a blank name adds nothing. The duplicate
         ' check ignores case.
-        If Not str = "" Then
+        If Not nomCategorie = "" Then
             For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                objTab = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
-                If objTab(0).ToString.ToLower = str.ToLower Then
+                valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+                If valeurs(0).ToString.ToLower = nomCategorie.ToLower Then
                     MessageBox.Show("Cette catégorie existe déjà." & vbCrLf & "Veuillez choisir un autre nom.", "Catégories")
                     Exit Sub
                 End If
             Next
             ' Colour "-1" is ARGB 0xFFFFFFFF, opaque white, read back by
             ' Color.FromArgb(CInt(...)).
-            Frm_main.Data.Categories.AddCategoriesRow(str, CStr(-1))
-            If cbcats_MAJ Then cb_cats.Items.Add(str)
+            Frm_main.Data.Categories.AddCategoriesRow(nomCategorie, CStr(-1))
+            If cbcats_MAJ Then cb_cats.Items.Add(nomCategorie)
             Save_Database()
             MAJ_Categories()
         End If
@@ -82,13 +82,13 @@ Public Class Frm_Bdd
         If list_cats.SelectedRows.Count > 0 Then
 ' Re-entered after a clash to ask again, pre-filled with the current name.
 renommer:
-            str = InputBox("Entrer le nouveau nom pour la catégorie :", "Renommer une catégorie", CStr(list_cats.SelectedRows(0).Cells(0).Value))
-            str = str.Trim
-            If list_cats.SelectedRows(0).Cells(0).Value = str Then Exit Sub
-            If Not str = "" Then
+            nomCategorie = InputBox("Entrer le nouveau nom pour la catégorie :", "Renommer une catégorie", CStr(list_cats.SelectedRows(0).Cells(0).Value))
+            nomCategorie = nomCategorie.Trim
+            If list_cats.SelectedRows(0).Cells(0).Value = nomCategorie Then Exit Sub
+            If Not nomCategorie = "" Then
                 For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                    objTab = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
-                    If objTab(0).ToString.ToLower = str.ToLower Then
+                    valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+                    If valeurs(0).ToString.ToLower = nomCategorie.ToLower Then
                         If MessageBox.Show("La catégorie éxiste déjà." & vbCrLf & _
                                         "Voulez-vous choisir un autre nom ?", "Catégories", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
                             GoTo renommer
@@ -103,22 +103,22 @@ renommer:
                 For i1 = 0 To Frm_main.playlist.Rows.Count - 1
                     If Frm_main.playlist.Rows(i1).Cells(10).Value.ToString.ToLower = _
                        list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.playlist.Rows(i1).Cells(10).Value = str
+                        Frm_main.playlist.Rows(i1).Cells(10).Value = nomCategorie
                         Application.DoEvents()
                     End If
                 Next
                 For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                    objTab = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
-                    If objTab(0).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.Data.Categories(i1).Cat_Nom = str
+                    valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+                    If valeurs(0).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
+                        Frm_main.Data.Categories(i1).Cat_Nom = nomCategorie
                         Exit For
                     End If
                     Application.DoEvents()
                 Next
                 For i1 = 0 To Frm_main.Data.Musiques.Count - 1
-                    objTab = CheckForDBNull(Frm_main.Data.Musiques(i1).ItemArray)
-                    If objTab(10).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.Data.Musiques(i1).Mus_Cat = str
+                    valeurs = CheckForDBNull(Frm_main.Data.Musiques(i1).ItemArray)
+                    If valeurs(10).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
+                        Frm_main.Data.Musiques(i1).Mus_Cat = nomCategorie
                     End If
                     Application.DoEvents()
                 Next
@@ -131,13 +131,14 @@ renommer:
 
     Private Sub Supprimer_Categorie()
         If list_cats.SelectedRows.Count > 0 Then
-            i2 = 0
+            nbSupprimees = 0
             For i1 = 0 To Frm_main.Data.Musiques.Count - 1
-                ' i2 counts the rows deleted so far. The index i1 - i2 expects each Delete to take
-                ' its row out of the table, so the next row moves into the same index.
-                If Frm_main.Data.Musiques(i1 - i2).Mus_Cat.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                    Frm_main.Data.Musiques(i1 - i2).Delete()
-                    i2 += 1
+                ' nbSupprimees counts the rows deleted so far. The index i1 - nbSupprimees expects
+                ' each Delete to take its row out of the table, so the next row moves into the same
+                ' index.
+                If Frm_main.Data.Musiques(i1 - nbSupprimees).Mus_Cat.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
+                    Frm_main.Data.Musiques(i1 - nbSupprimees).Delete()
+                    nbSupprimees += 1
                 End If
                 Application.DoEvents()
             Next
@@ -197,7 +198,7 @@ renommer:
             If Frm_AddFlux.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' A stream starts at 0 and ends at the entered duration, and its tags come from
                 ' the address.
-                i22 = Frm_AddFlux.Durée
+                dureeFlux = Frm_AddFlux.Durée
                 tags = New MRM_Tags(Frm_AddFlux.Adresse, 0)
                 dgv_musiques.Rows.Add(tags.Titre, _
                                       tags.Artiste, _
@@ -207,7 +208,7 @@ renommer:
                                       False, _
                                       False, _
                                       0, _
-                                      i22, _
+                                      dureeFlux, _
                                       0, _
                                       cb_cats.Items(cb_cats.SelectedIndex), _
                                       Frm_AddFlux.Adresse)
@@ -220,7 +221,7 @@ renommer:
                               CStr(False), _
                               CStr(False), _
                               0, _
-                              i22, _
+                              dureeFlux, _
                               0, _
                               CStr(cb_cats.Items(cb_cats.SelectedIndex)), _
                               Frm_AddFlux.Adresse, _
@@ -243,21 +244,21 @@ renommer:
             For i1 = 0 To Frm_main.Data.Musiques.Count - 1
                 With Frm_main.Data.Musiques(i1)
                     If .Mus_Cat = Catégorie Then
-                        objTab = CheckForDBNull(.ItemArray)
+                        valeurs = CheckForDBNull(.ItemArray)
                         ' Une valeur par colonne de la grille (13) : Mono refuse les valeurs en trop.
-                        dgv_musiques.Rows.Add(objTab(0), _
-                                              objTab(1), _
-                                              objTab(2), _
-                                              objTab(3), _
-                                              objTab(4), _
-                                              objTab(5), _
-                                              objTab(6), _
-                                              objTab(7), _
-                                              objTab(8), _
-                                              objTab(9), _
-                                              objTab(10), _
-                                              objTab(11), _
-                                              objTab(12))
+                        dgv_musiques.Rows.Add(valeurs(0), _
+                                              valeurs(1), _
+                                              valeurs(2), _
+                                              valeurs(3), _
+                                              valeurs(4), _
+                                              valeurs(5), _
+                                              valeurs(6), _
+                                              valeurs(7), _
+                                              valeurs(8), _
+                                              valeurs(9), _
+                                              valeurs(10), _
+                                              valeurs(11), _
+                                              valeurs(12))
                     End If
                 End With
             Next
@@ -286,16 +287,16 @@ renommer:
             isRunning = True
             ' The count is taken once. Each pass handles SelectedRows(0) and then removes it from
             ' the grid, so the next selected row becomes item 0.
-            i12 = dgv_musiques.SelectedRows.Count - 1
-            For i1 = 0 To i12
-                For i11 = 0 To Frm_main.Data.Musiques.Count - 1
-                    objTab = CheckForDBNull(Frm_main.Data.Musiques(i11).ItemArray)
+            iDerniereSelection = dgv_musiques.SelectedRows.Count - 1
+            For i1 = 0 To iDerniereSelection
+                For iMusique = 0 To Frm_main.Data.Musiques.Count - 1
+                    valeurs = CheckForDBNull(Frm_main.Data.Musiques(iMusique).ItemArray)
                     ' A track is matched by file (11) and category (10), since one file may sit in
                     ' several categories. Only the first matching data row is removed per grid
                     ' row.
-                    If objTab(11) = dgv_musiques.SelectedRows(0).Cells(11).Value AndAlso _
-                       objTab(10) = dgv_musiques.SelectedRows(0).Cells(10).Value Then
-                        Frm_main.Data.Musiques.RemoveMusiquesRow(Frm_main.Data.Musiques(i11))
+                    If valeurs(11) = dgv_musiques.SelectedRows(0).Cells(11).Value AndAlso _
+                       valeurs(10) = dgv_musiques.SelectedRows(0).Cells(10).Value Then
+                        Frm_main.Data.Musiques.RemoveMusiquesRow(Frm_main.Data.Musiques(iMusique))
                         Exit For
                     End If
                 Next
@@ -303,7 +304,7 @@ renommer:
                 ' Progress shows on every fifth row: i1 = 0, 5, 10 display "Fichier 1", "Fichier
                 ' 6", "Fichier 11".
                 If i1 Mod 5 = 0 Then
-                    LblNumFiles.Text = "Fichier " & (i1 + 1) & " sur " & (i12 + 1)
+                    LblNumFiles.Text = "Fichier " & (i1 + 1) & " sur " & (iDerniereSelection + 1)
                     Application.DoEvents()
                 End If
             Next
@@ -315,26 +316,26 @@ renommer:
     End Sub
 
     Public Sub MajNumFiles()
-        l1 = 0
+        dureeTotale = 0
         For i1 = 0 To dgv_musiques.Rows.Count - 1
             ' Column 8 is pl_Fin: the end point from GetSilenceLength for files, the entered
             ' duration for streams. For example, 180 and 240 give 420 seconds, shown as seven
             ' minutes.
-            l1 += dgv_musiques.Rows(i1).Cells(8).Value
+            dureeTotale += dgv_musiques.Rows(i1).Cells(8).Value
         Next
-        LblNumFiles.Text = "Durée : " & Bass.Utils.FixTimespan(l1, "HHMMSS") & _
+        LblNumFiles.Text = "Durée : " & Bass.Utils.FixTimespan(dureeTotale, "HHMMSS") & _
                            "     " & dgv_musiques.Rows.Count & " fichier"
         ' Zero and one file stay singular.
         If dgv_musiques.Rows.Count > 1 Then LblNumFiles.Text &= "s"
     End Sub
 
     Private Sub AddToMusicList(ByVal Fichier As String)
-        Dim s1, e1 As Single
+        Dim debut, fin As Single
         ' Contains tests a substring of the extensions filter text, so ".mp3" matches inside a
         ' pattern list. A file without extension, which any text would contain, is not added.
         If IO.Path.GetExtension(Fichier) <> "" AndAlso Frm_main.extensions.Contains(IO.Path.GetExtension(Fichier)) Then
-            ' s1 and e1 start at 0 and are stored as start and end points after this call.
-            Frm_main.GetSilenceLength(Fichier, s1, e1)
+            ' debut and fin start at 0 and are stored as start and end points after this call.
+            Frm_main.GetSilenceLength(Fichier, debut, fin)
             tags = New MRM_Tags(Fichier, 0)
             dgv_musiques.Rows.Add(tags.Titre, _
                                   tags.Artiste, _
@@ -343,8 +344,8 @@ renommer:
                                   tags.Année, _
                                   False, _
                                   False, _
-                                  s1, _
-                                  e1, _
+                                  debut, _
+                                  fin, _
                                   0, _
                                   cb_cats.Items(cb_cats.SelectedIndex), _
                                   Fichier)
@@ -358,8 +359,8 @@ renommer:
                                                   tags.Année, _
                                                   CStr(False), _
                                                   CStr(False), _
-                                                  CDec(s1), _
-                                                  CDec(e1), _
+                                                  CDec(debut), _
+                                                  CDec(fin), _
                                                   0, _
                                                   CStr(cb_cats.Items(cb_cats.SelectedIndex)), _
                                                   Fichier, _
@@ -374,11 +375,11 @@ renommer:
     ''' Only the folder scan asks for progress; the dialog add shows none.
     ''' </summary>
     Private Sub AddToMusicList(ByVal Fichiers() As String, Optional ByVal ShowProgress As Boolean = False)
-        i42 = Fichiers.Length - 1
-        For i41 = 0 To i42
-            AddToMusicList(Fichiers(i41))
-            If ShowProgress And i41 Mod 5 = 0 Then
-                LblNumFiles.Text = "Fichier " & (i41 + 1) & " sur " & (i42 + 1)
+        iDernierFichier = Fichiers.Length - 1
+        For iFichier = 0 To iDernierFichier
+            AddToMusicList(Fichiers(iFichier))
+            If ShowProgress And iFichier Mod 5 = 0 Then
+                LblNumFiles.Text = "Fichier " & (iFichier + 1) & " sur " & (iDernierFichier + 1)
                 Application.DoEvents()
             End If
         Next
@@ -536,9 +537,9 @@ renommer:
             ' Categories are indexed by list_cats row index. This holds only because
             ' MAJ_Categories adds rows in table order.
             Frm_main.Data.Categories(list_cats.SelectedRows(0).Index).Cat_Fond = CStr(ColorDialog1.Color.ToArgb)
-            For i31 = 0 To Frm_main.playlist.Rows.Count - 1
-                If Frm_main.playlist.Rows(i31).Cells(10).Value = list_cats.SelectedRows(0).Cells(0).Value Then
-                    Frm_main.playlist.Rows(i31).DefaultCellStyle.BackColor = ColorDialog1.Color
+            For iPlaylist = 0 To Frm_main.playlist.Rows.Count - 1
+                If Frm_main.playlist.Rows(iPlaylist).Cells(10).Value = list_cats.SelectedRows(0).Cells(0).Value Then
+                    Frm_main.playlist.Rows(iPlaylist).DefaultCellStyle.BackColor = ColorDialog1.Color
                 End If
             Next
             ' Saved at once, like every other change to the categories.
