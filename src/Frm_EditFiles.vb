@@ -2,16 +2,16 @@ Public Class Frm_EditFiles
 
     Public Fichiers As DataGridViewSelectedRowCollection
     Private i1 As Integer
-    Private l1 As Long, l2 As Long
+    Private progression As Long, positionOctets As Long
     Private testChannel As Integer
 
-    Private table() As String
+    Private parties() As String
     Private currentIndex As Integer = -1
     ''' <summary>
     ''' Splitting on both ':' and '.' turns a FixTimespan "HH:MM:SS.FF" string into four parts:
     ''' hours, minutes, seconds and hundredths. Set_HMS reads all four.
     ''' </summary>
-    Private chr() As Char = New Char() {":"c, "."c} 'Le . est pour pas que les millisecondes soient pas prises en compte
+    Private separateurs() As Char = New Char() {":"c, "."c} 'Le . est pour pas que les millisecondes soient pas prises en compte
 
     Private Loading As Object = False
     Private Saved As Object = True
@@ -251,14 +251,14 @@ Public Class Frm_EditFiles
         End If
     End Sub
 
-    Private Sub Set_HMS(ByRef heures As NumericUpDown, ByRef minutes As NumericUpDown, ByRef secondes As NumericUpDown, ByRef millisecondes As NumericUpDown, ByVal Str As String)
-        table = Str.Split(chr)
+    Private Sub Set_HMS(ByRef heures As NumericUpDown, ByRef minutes As NumericUpDown, ByRef secondes As NumericUpDown, ByRef millisecondes As NumericUpDown, ByVal texteTemps As String)
+        parties = texteTemps.Split(separateurs)
         ' Each value must fit its control's Maximum (23, 59, 59, 99), and the string must have
         ' four parts.
-        heures.Value = CDec(table(0))
-        minutes.Value = CDec(table(1))
-        secondes.Value = CDec(table(2))
-        millisecondes.Value = CDec(table(3))
+        heures.Value = CDec(parties(0))
+        minutes.Value = CDec(parties(1))
+        secondes.Value = CDec(parties(2))
+        millisecondes.Value = CDec(parties(3))
     End Sub
 
     ''' <summary>
@@ -415,13 +415,13 @@ Public Class Frm_EditFiles
     End Sub
 
     Private Sub Timer_Time_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_Time.Tick
-        ' l1 is the position in thousandths of the length. For example, 1,000,000 of 4,000,000
-        ' bytes gives 250. At 1000 the preview stops and rewinds.
-        l1 = (Un4seen.Bass.Bass.BASS_ChannelGetPosition(testChannel) / Un4seen.Bass.Bass.BASS_ChannelGetLength(testChannel)) * 1000
-        If l1 >= 1000 Then
+        ' progression is the position in thousandths of the length. For example, 1,000,000 of
+        ' 4,000,000 bytes gives 250. At 1000 the preview stops and rewinds.
+        progression = (Un4seen.Bass.Bass.BASS_ChannelGetPosition(testChannel) / Un4seen.Bass.Bass.BASS_ChannelGetLength(testChannel)) * 1000
+        If progression >= 1000 Then
             Stop_Test(False)
         Else
-            tb_progress.Value = l1 'Affichage
+            tb_progress.Value = progression 'Affichage
             Lbl_TestTime.Text = Un4seen.Bass.Utils.FixTimespan(Un4seen.Bass.Bass.BASS_ChannelBytes2Seconds(testChannel, Un4seen.Bass.Bass.BASS_ChannelGetPosition(testChannel)), "HHMMSSFF")
         End If
     End Sub
@@ -429,9 +429,9 @@ Public Class Frm_EditFiles
     Private Sub tb_progress_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles tb_progress.Scroll
         ' This maps the bar back to bytes. For example, 250 of a 4,000,000-byte stream gives
         ' 1,000,000.
-        l2 = (e.NewValue / 1000) * Un4seen.Bass.Bass.BASS_ChannelGetLength(testChannel)
-        Un4seen.Bass.Bass.BASS_ChannelSetPosition(testChannel, l2)
-        Lbl_TestTime.Text = Un4seen.Bass.Utils.FixTimespan(Un4seen.Bass.Bass.BASS_ChannelBytes2Seconds(testChannel, l2), "HHMMSSFF")
+        positionOctets = (e.NewValue / 1000) * Un4seen.Bass.Bass.BASS_ChannelGetLength(testChannel)
+        Un4seen.Bass.Bass.BASS_ChannelSetPosition(testChannel, positionOctets)
+        Lbl_TestTime.Text = Un4seen.Bass.Utils.FixTimespan(Un4seen.Bass.Bass.BASS_ChannelBytes2Seconds(testChannel, positionOctets), "HHMMSSFF")
     End Sub
 
     Private Sub Test_NUDStart()
