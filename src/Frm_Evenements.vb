@@ -1,9 +1,9 @@
 Public Class Frm_Evenements
-    Dim i1, i2, i3 As Integer
+    Dim i1, iEvenement, totalSecondes As Integer
     Dim str1 As String
     Dim table_str1() As String
     Dim Adding As Boolean = False
-    Dim objTab() As Object
+    Dim valeurs() As Object
     Dim Check As CheckBox
     Dim Current As DataGridViewRow
     Private ofd As OpenFileDialog
@@ -15,12 +15,12 @@ Public Class Frm_Evenements
             ' Sous Mono, la ligne ajoutée est sélectionnée avant de recevoir ses valeurs : la ligne
             ' sélectionnée est chargée une fois la liste remplie.
             RemoveHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
-            For i2 = 0 To Frm_Main.Data.Evenements.Count - 1
-                With Frm_Main.Data.Evenements.Item(i2)
+            For iEvenement = 0 To Frm_Main.Data.Evenements.Count - 1
+                With Frm_Main.Data.Evenements.Item(iEvenement)
                     ' Rows are added in table order, so grid index i matches Evenements index i.
-                    objTab = CheckForDBNull(.ItemArray)
+                    valeurs = CheckForDBNull(.ItemArray)
                     ' Une valeur par colonne de la grille : Mono refuse les valeurs en trop.
-                    lv_events.Rows.Add(objTab.Take(lv_events.ColumnCount).ToArray)
+                    lv_events.Rows.Add(valeurs.Take(lv_events.ColumnCount).ToArray)
                 End With
             Next
             AddHandler lv_events.SelectionChanged, AddressOf lv_events_SelectedIndexChanged
@@ -223,11 +223,11 @@ Public Class Frm_Evenements
     ''' The flux controls cap the result at 23*3600 + 59*60 + 59 = 86399 seconds.
     ''' </summary>
     Private Function MakeSeconds(ByVal Heure As Integer, ByVal Minute As Integer, ByVal Seconde As Integer) As Integer
-        i3 = 0
-        i3 += Heure * 3600
-        i3 += Minute * 60
-        i3 += Seconde
-        Return i3
+        totalSecondes = 0
+        totalSecondes += Heure * 3600
+        totalSecondes += Minute * 60
+        totalSecondes += Seconde
+        Return totalSecondes
     End Function
     Private Sub Make_HMS(ByVal Secondes As Integer, ByVal Heure As NumericUpDown, ByVal Minute As NumericUpDown, ByVal Seconde As NumericUpDown)
         ' This is the inverse of MakeSeconds: 3723 gives 1 h, then 123 remains, giving 2 min and 3
