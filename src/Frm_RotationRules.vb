@@ -4,15 +4,16 @@ Imports System.IO
 
 Public Class Frm_RotationRules
     ''' <summary>
-    ''' i1, str, temp and temp_index are shared by several methods and hold no state between calls.
+    ''' i1, str, ligneDeplacee and indexDeplace are shared by several methods and hold no state
+    ''' between calls.
     ''' </summary>
     Dim files() As String
     Dim current As String
     Dim str As String
     Dim i1 As Integer
     Dim Saved As Boolean = True
-    Dim temp As Object
-    Dim temp_index As Integer
+    Dim ligneDeplacee As Object
+    Dim indexDeplace As Integer
     Private reader As StreamReader
     Private writer As StreamWriter
     Dim ofd As OpenFileDialog
@@ -55,12 +56,12 @@ Public Class Frm_RotationRules
             ' file has one.
             reader = New StreamReader(My.Application.Info.DirectoryPath & "\Playlists\" & rule & ".mrp", True)
             Do Until reader.EndOfStream
-                Dim str As String = reader.ReadLine
+                Dim ligne As String = reader.ReadLine
                 ' Lines starting with # are headers and are never shown. Save_Rule writes the
                 ' header back only for the rule named exactly "Générale" (case-sensitive).
-                If Not str.StartsWith("#") Then lb_rules.Items.Add(str)
+                If Not ligne.StartsWith("#") Then lb_rules.Items.Add(ligne)
                 Application.DoEvents()
-                str = Nothing
+                ligne = Nothing
             Loop
             reader.Close()
             reader.Dispose()
@@ -190,12 +191,12 @@ Public Class Frm_RotationRules
         ' lines in the same order relative to each other.
         If lb_rules.SelectedIndices(0) = 0 Then Exit Sub
         For i1 As Integer = 0 To lb_rules.SelectedIndices.Count - 1
-            temp_index = lb_rules.SelectedIndices(i1)
-            temp = lb_rules.Items(temp_index)
-            If temp_index > 0 Then
-                lb_rules.Items.RemoveAt(temp_index)
-                lb_rules.Items.Insert(temp_index - 1, temp)
-                lb_rules.SelectedIndices.Add(temp_index - 1)
+            indexDeplace = lb_rules.SelectedIndices(i1)
+            ligneDeplacee = lb_rules.Items(indexDeplace)
+            If indexDeplace > 0 Then
+                lb_rules.Items.RemoveAt(indexDeplace)
+                lb_rules.Items.Insert(indexDeplace - 1, ligneDeplacee)
+                lb_rules.SelectedIndices.Add(indexDeplace - 1)
             End If
         Next
         Saved = False
@@ -205,12 +206,12 @@ Public Class Frm_RotationRules
     Private Sub Down_Lines()
         If lb_rules.SelectedItems.Count = 0 Then Exit Sub
         ' Only the first selected line is moved down, by one place.
-        temp_index = lb_rules.SelectedIndices(0)
-        temp = lb_rules.Items(temp_index)
-        If temp_index < lb_rules.Items.Count - 1 Then
-            lb_rules.Items.RemoveAt(temp_index)
-            lb_rules.Items.Insert(temp_index + 1, temp)
-            lb_rules.SelectedIndices.Add(temp_index + 1)
+        indexDeplace = lb_rules.SelectedIndices(0)
+        ligneDeplacee = lb_rules.Items(indexDeplace)
+        If indexDeplace < lb_rules.Items.Count - 1 Then
+            lb_rules.Items.RemoveAt(indexDeplace)
+            lb_rules.Items.Insert(indexDeplace + 1, ligneDeplacee)
+            lb_rules.SelectedIndices.Add(indexDeplace + 1)
         End If
         Saved = False
 
