@@ -3,8 +3,8 @@ Imports Un4seen
 
 ''' <summary>
 ''' Database form with categories, each with a playlist background colour, and the tracks in each
-''' category. Every change is written to Frm_main.Data and saved at once. Rows already in
-''' Frm_main.playlist are patched to match.
+''' category. Every change is written to Frm_Main.Data and saved at once. Rows already in
+''' Frm_Main.playlist are patched to match.
 ''' </summary>
 Public Class Frm_Bdd
     ''' <summary>
@@ -29,8 +29,8 @@ Public Class Frm_Bdd
             RemoveHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
             list_cats.Rows.Clear()
             AddHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
-            For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                With Frm_main.Data.Categories(i1)
+            For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                With Frm_Main.Data.Categories(i1)
                     valeurs = CheckForDBNull(.ItemArray)
                     list_cats.Rows.Add(valeurs(0))
                     ' Column 1 holds the background as an ARGB integer stored as text.
@@ -45,8 +45,8 @@ Public Class Frm_Bdd
                 cb_cats.Items.Clear()
                 cb_cats.Text = Nothing
                 dgv_musiques.Rows.Clear()
-                For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                    With Frm_main.Data.Categories(i1)
+                For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                    With Frm_Main.Data.Categories(i1)
                         valeurs = CheckForDBNull(.ItemArray)
                         cb_cats.Items.Add(valeurs(0))
                     End With
@@ -62,8 +62,8 @@ Public Class Frm_Bdd
         ' InputBox gives "" on cancel, so a cancel or a blank name adds nothing. The duplicate
         ' check ignores case.
         If Not nomCategorie = "" Then
-            For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+            For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                valeurs = CheckForDBNull(Frm_Main.Data.Categories(i1).ItemArray)
                 If valeurs(0).ToString.ToLower = nomCategorie.ToLower Then
                     MessageBox.Show("Cette catégorie existe déjà." & vbCrLf & "Veuillez choisir un autre nom.", "Catégories")
                     Exit Sub
@@ -71,7 +71,7 @@ Public Class Frm_Bdd
             Next
             ' Colour "-1" is ARGB 0xFFFFFFFF, opaque white, read back by
             ' Color.FromArgb(CInt(...)).
-            Frm_main.Data.Categories.AddCategoriesRow(nomCategorie, CStr(-1))
+            Frm_Main.Data.Categories.AddCategoriesRow(nomCategorie, CStr(-1))
             If cbcats_MAJ Then cb_cats.Items.Add(nomCategorie)
             Save_Database()
             MAJ_Categories()
@@ -86,8 +86,8 @@ renommer:
             nomCategorie = nomCategorie.Trim
             If list_cats.SelectedRows(0).Cells(0).Value = nomCategorie Then Exit Sub
             If Not nomCategorie = "" Then
-                For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                    valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+                For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                    valeurs = CheckForDBNull(Frm_Main.Data.Categories(i1).ItemArray)
                     If valeurs(0).ToString.ToLower = nomCategorie.ToLower Then
                         If MessageBox.Show("La catégorie éxiste déjà." & vbCrLf & _
                                         "Voulez-vous choisir un autre nom ?", "Catégories", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
@@ -100,25 +100,25 @@ renommer:
                 ' Playlist column 10 holds the category name. The old name is read from the
                 ' selected list_cats cell, which keeps it until MAJ_Categories runs after saving,
                 ' so that refresh must stay last.
-                For i1 = 0 To Frm_main.playlist.Rows.Count - 1
-                    If Frm_main.playlist.Rows(i1).Cells(10).Value.ToString.ToLower = _
+                For i1 = 0 To Frm_Main.playlist.Rows.Count - 1
+                    If Frm_Main.playlist.Rows(i1).Cells(10).Value.ToString.ToLower = _
                        list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.playlist.Rows(i1).Cells(10).Value = nomCategorie
+                        Frm_Main.playlist.Rows(i1).Cells(10).Value = nomCategorie
                         Application.DoEvents()
                     End If
                 Next
-                For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                    valeurs = CheckForDBNull(Frm_main.Data.Categories(i1).ItemArray)
+                For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                    valeurs = CheckForDBNull(Frm_Main.Data.Categories(i1).ItemArray)
                     If valeurs(0).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.Data.Categories(i1).Cat_Nom = nomCategorie
+                        Frm_Main.Data.Categories(i1).Cat_Nom = nomCategorie
                         Exit For
                     End If
                     Application.DoEvents()
                 Next
-                For i1 = 0 To Frm_main.Data.Musiques.Count - 1
-                    valeurs = CheckForDBNull(Frm_main.Data.Musiques(i1).ItemArray)
+                For i1 = 0 To Frm_Main.Data.Musiques.Count - 1
+                    valeurs = CheckForDBNull(Frm_Main.Data.Musiques(i1).ItemArray)
                     If valeurs(10).ToString.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                        Frm_main.Data.Musiques(i1).Mus_Cat = nomCategorie
+                        Frm_Main.Data.Musiques(i1).Mus_Cat = nomCategorie
                     End If
                     Application.DoEvents()
                 Next
@@ -132,37 +132,37 @@ renommer:
     Private Sub Supprimer_Categorie()
         If list_cats.SelectedRows.Count > 0 Then
             nbSupprimees = 0
-            For i1 = 0 To Frm_main.Data.Musiques.Count - 1
+            For i1 = 0 To Frm_Main.Data.Musiques.Count - 1
                 ' nbSupprimees counts the rows deleted so far. The index i1 - nbSupprimees expects
                 ' each Delete to take its row out of the table, so the next row moves into the same
                 ' index.
-                If Frm_main.Data.Musiques(i1 - nbSupprimees).Mus_Cat.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                    Frm_main.Data.Musiques(i1 - nbSupprimees).Delete()
+                If Frm_Main.Data.Musiques(i1 - nbSupprimees).Mus_Cat.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
+                    Frm_Main.Data.Musiques(i1 - nbSupprimees).Delete()
                     nbSupprimees += 1
                 End If
                 Application.DoEvents()
             Next
             ' Rotation is held while playlist rows are removed. The DoEvents calls below would
             ' otherwise let its ticks run against a shrinking playlist.
-            Frm_main.Timer_Rotation.Stop()
-            For i1 = 0 To Frm_main.playlist.Rows.Count - 1
+            Frm_Main.Timer_Rotation.Stop()
+            For i1 = 0 To Frm_Main.playlist.Rows.Count - 1
                 ' The For bound was fixed before any removal, so this stops the loop once the
                 ' index passes the new last row.
-                If i1 > Frm_main.playlist.Rows.Count - 1 Then Exit For
-                If Frm_main.playlist.Rows(i1).Cells(10).Value.ToString.ToLower = _
+                If i1 > Frm_Main.playlist.Rows.Count - 1 Then Exit For
+                If Frm_Main.playlist.Rows(i1).Cells(10).Value.ToString.ToLower = _
                    list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                    Frm_main.playlist.Rows.Remove(Frm_main.playlist.Rows(i1))
+                    Frm_Main.playlist.Rows.Remove(Frm_Main.playlist.Rows(i1))
                     ' Step back so the row that slid into the freed position is checked too.
                     i1 -= 1
                     Application.DoEvents()
                 End If
             Next
-            Frm_main.Timer_Rotation.Start()
+            Frm_Main.Timer_Rotation.Start()
             ' The category row goes last; the loops above match on the name still shown in
             ' list_cats.
-            For i1 = 0 To Frm_main.Data.Categories.Count - 1
-                If Frm_main.Data.Categories(i1).Cat_Nom.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
-                    Frm_main.Data.Categories(i1).Delete()
+            For i1 = 0 To Frm_Main.Data.Categories.Count - 1
+                If Frm_Main.Data.Categories(i1).Cat_Nom.ToLower = list_cats.SelectedRows(0).Cells(0).Value.ToString.ToLower Then
+                    Frm_Main.Data.Categories(i1).Delete()
                     Exit For
                 End If
                 Application.DoEvents()
@@ -176,8 +176,8 @@ renommer:
     Private Sub Add_Files()
         If cb_cats.SelectedIndex > -1 Then
             ofd = New OpenFileDialog
-            ofd.Filter = Frm_main.extensions & "|" & _
-                         "Playlists|" & Frm_main.extensions_playlist
+            ofd.Filter = Frm_Main.extensions & "|" & _
+                         "Playlists|" & Frm_Main.extensions_playlist
             ofd.Multiselect = True
             ofd.FileName = Nothing
             If ofd.ShowDialog = Windows.Forms.DialogResult.Cancel Then
@@ -213,7 +213,7 @@ renommer:
                                       cb_cats.Items(cb_cats.SelectedIndex), _
                                       Frm_AddFlux.Adresse)
 
-                Frm_main.Data.Musiques.AddMusiquesRow(tags.Titre, _
+                Frm_Main.Data.Musiques.AddMusiquesRow(tags.Titre, _
                               tags.Artiste, _
                               tags.Album, _
                               tags.Genre, _
@@ -241,8 +241,8 @@ renommer:
             dgv_musiques.Rows.Clear()
             lblWaitPlease.Show()
             Application.DoEvents()
-            For i1 = 0 To Frm_main.Data.Musiques.Count - 1
-                With Frm_main.Data.Musiques(i1)
+            For i1 = 0 To Frm_Main.Data.Musiques.Count - 1
+                With Frm_Main.Data.Musiques(i1)
                     If .Mus_Cat = Catégorie Then
                         valeurs = CheckForDBNull(.ItemArray)
                         ' Une valeur par colonne de la grille (13) : Mono refuse les valeurs en trop.
@@ -289,14 +289,14 @@ renommer:
             ' the grid, so the next selected row becomes item 0.
             iDerniereSelection = dgv_musiques.SelectedRows.Count - 1
             For i1 = 0 To iDerniereSelection
-                For iMusique = 0 To Frm_main.Data.Musiques.Count - 1
-                    valeurs = CheckForDBNull(Frm_main.Data.Musiques(iMusique).ItemArray)
+                For iMusique = 0 To Frm_Main.Data.Musiques.Count - 1
+                    valeurs = CheckForDBNull(Frm_Main.Data.Musiques(iMusique).ItemArray)
                     ' A track is matched by file (11) and category (10), since one file may sit in
                     ' several categories. Only the first matching data row is removed per grid
                     ' row.
                     If valeurs(11) = dgv_musiques.SelectedRows(0).Cells(11).Value AndAlso _
                        valeurs(10) = dgv_musiques.SelectedRows(0).Cells(10).Value Then
-                        Frm_main.Data.Musiques.RemoveMusiquesRow(Frm_main.Data.Musiques(iMusique))
+                        Frm_Main.Data.Musiques.RemoveMusiquesRow(Frm_Main.Data.Musiques(iMusique))
                         Exit For
                     End If
                 Next
@@ -333,9 +333,9 @@ renommer:
         Dim debut, fin As Single
         ' Contains tests a substring of the extensions filter text, so ".mp3" matches inside a
         ' pattern list. A file without extension, which any text would contain, is not added.
-        If IO.Path.GetExtension(Fichier) <> "" AndAlso Frm_main.extensions.Contains(IO.Path.GetExtension(Fichier)) Then
+        If IO.Path.GetExtension(Fichier) <> "" AndAlso Frm_Main.extensions.Contains(IO.Path.GetExtension(Fichier)) Then
             ' debut and fin start at 0 and are stored as start and end points after this call.
-            Frm_main.GetSilenceLength(Fichier, debut, fin)
+            Frm_Main.GetSilenceLength(Fichier, debut, fin)
             tags = New MRM_Tags(Fichier, 0)
             dgv_musiques.Rows.Add(tags.Titre, _
                                   tags.Artiste, _
@@ -352,7 +352,7 @@ renommer:
 
             ' The data row mirrors the grid row: booleans as text, start and end as Decimal, hook
             ' 0, and a fixed "1970,1,1" in both trailing fields.
-            Frm_main.Data.Musiques.AddMusiquesRow(tags.Titre, _
+            Frm_Main.Data.Musiques.AddMusiquesRow(tags.Titre, _
                                                   tags.Artiste, _
                                                   tags.Album, _
                                                   tags.Genre, _
@@ -498,7 +498,7 @@ renommer:
         Frm_EditFiles.Close()
         ' La grille est aussi vidée à la libération de la fenêtre (voir MAJ_Categories).
         RemoveHandler list_cats.SelectionChanged, AddressOf list_cats_SelectionChanged
-        Frm_main.Focus()
+        Frm_Main.Focus()
     End Sub
 
 
@@ -536,10 +536,10 @@ renommer:
             list_cats.SelectedRows(0).DefaultCellStyle.BackColor = ColorDialog1.Color
             ' Categories are indexed by list_cats row index. This holds only because
             ' MAJ_Categories adds rows in table order.
-            Frm_main.Data.Categories(list_cats.SelectedRows(0).Index).Cat_Fond = CStr(ColorDialog1.Color.ToArgb)
-            For iPlaylist = 0 To Frm_main.playlist.Rows.Count - 1
-                If Frm_main.playlist.Rows(iPlaylist).Cells(10).Value = list_cats.SelectedRows(0).Cells(0).Value Then
-                    Frm_main.playlist.Rows(iPlaylist).DefaultCellStyle.BackColor = ColorDialog1.Color
+            Frm_Main.Data.Categories(list_cats.SelectedRows(0).Index).Cat_Fond = CStr(ColorDialog1.Color.ToArgb)
+            For iPlaylist = 0 To Frm_Main.playlist.Rows.Count - 1
+                If Frm_Main.playlist.Rows(iPlaylist).Cells(10).Value = list_cats.SelectedRows(0).Cells(0).Value Then
+                    Frm_Main.playlist.Rows(iPlaylist).DefaultCellStyle.BackColor = ColorDialog1.Color
                 End If
             Next
             ' Saved at once, like every other change to the categories.
@@ -551,9 +551,9 @@ renommer:
         If list_cats.Rows.Count > 0 Then
             ' Keeps one row selected so the colour box always belongs to a category.
             If list_cats.SelectedRows.Count <= 0 Then list_cats.Rows(0).Selected = True
-            If Frm_main.Data.Categories.Count > 0 Then
+            If Frm_Main.Data.Categories.Count > 0 Then
                 ' Same row-index-to-table mapping as in Pb_BackCat_Click.
-                Pb_BackCat.BackColor = Color.FromArgb(CInt(Frm_main.Data.Categories(list_cats.SelectedRows(0).Index).Cat_Fond))
+                Pb_BackCat.BackColor = Color.FromArgb(CInt(Frm_Main.Data.Categories(list_cats.SelectedRows(0).Index).Cat_Fond))
             End If
         End If
     End Sub
