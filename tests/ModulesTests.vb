@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports MyRadiomatisme
 
 ''' <summary>Modules : base de données, règles de rotation, évènements, plages de publicité et micro.</summary>
