@@ -4,12 +4,12 @@ Imports System.IO
 
 Public Class Frm_RotationRules
     ''' <summary>
-    ''' i1, str, ligneDeplacee and indexDeplace are shared by several methods and hold no state
+    ''' i1, saisie, ligneDeplacee and indexDeplace are shared by several methods and hold no state
     ''' between calls.
     ''' </summary>
     Dim files() As String
     Dim current As String
-    Dim str As String
+    Dim saisie As String
     Dim i1 As Integer
     Dim Saved As Boolean = True
     Dim ligneDeplacee As Object
@@ -21,13 +21,13 @@ Public Class Frm_RotationRules
 #Region "Functions / Sub"
     'Gestion de la playlist
     Private Sub Add_Rule()
-        str = InputBox("Veuillez entrer le nom de la règle de rotation", "Nouvelle règle de rotation")
+        saisie = InputBox("Veuillez entrer le nom de la règle de rotation", "Nouvelle règle de rotation")
         ' InputBox returns an empty string on cancel. Because Nothing compares equal to "", this
         ' rejects cancel, empty names and blank names.
-        If str.Trim <> Nothing Then
-            If Not File.Exists(My.Application.Info.DirectoryPath & "\Playlists\" & str & ".mrp") Then
+        If saisie.Trim <> Nothing Then
+            If Not File.Exists(My.Application.Info.DirectoryPath & "\Playlists\" & saisie & ".mrp") Then
                 ' Writing Nothing creates an empty rule file.
-                File.WriteAllText(My.Application.Info.DirectoryPath & "\Playlists\" & str & ".mrp", Nothing)
+                File.WriteAllText(My.Application.Info.DirectoryPath & "\Playlists\" & saisie & ".mrp", Nothing)
                 Application.DoEvents()
                 If cb_rules.Items.Count = 0 Then
                     Load_Cb_Rules()
@@ -39,14 +39,14 @@ Public Class Frm_RotationRules
                 ' This counts every file in Playlists, not only .mrp files. When the new rule is the
                 ' only file in the folder, it is made active right away.
                 If Directory.GetFiles(My.Application.Info.DirectoryPath & "\Playlists\").Length = 1 Then
-                    Frm_Main.Loading_Rules(str)
+                    Frm_Main.Loading_Rules(saisie)
                     bt_Active.Enabled = False
                 End If
             Else
                 MessageBox.Show("La règle de rotation éxiste déjà." & vbNewLine & "Veuillez choisir un autre nom.", "Règles de rotation")
             End If
         End If
-        str = Nothing
+        saisie = Nothing
     End Sub
 
     Private Sub Load_Rule(ByVal rule As String)
@@ -147,12 +147,12 @@ Public Class Frm_RotationRules
 
     Private Sub Add_Flux_To_Rule()
         If current <> Nothing AndAlso cb_rules.SelectedIndex > -1 Then
-            str = InputBox("Entrer l'adresse du flux à ajouter : ", "Ajouter un flux")
-            If str.Trim <> Nothing Then
-                lb_rules.Items.Add("Add_File(" & str & ")")
+            saisie = InputBox("Entrer l'adresse du flux à ajouter : ", "Ajouter un flux")
+            If saisie.Trim <> Nothing Then
+                lb_rules.Items.Add("Add_File(" & saisie & ")")
                 Saved = False
             End If
-            str = Nothing
+            saisie = Nothing
         End If
     End Sub
 
