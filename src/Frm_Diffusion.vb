@@ -10,17 +10,6 @@ Public Class Frm_Diffusion
     Dim i1 As Integer, objTab() As Object
     Public serveur As IStreamingServer, encodeur As IBaseEncoder
 
-    Dim castTampon As BroadCast
-    Dim Broad As BroadCast
-    Public shoutcast As SHOUTcast
-    Public icecast As ICEcast
-    Public mp3 As EncoderLAME
-    Public mp3ACM As EncoderACM
-    Public aac As EncoderWinampAACplus
-    Public ogg As EncoderOGG
-
-    Dim Thread As Threading.Thread
-
 #Region "Fonctions"
     ''' <summary>
     ''' Loads the selected row into the edit panels. Each assignment raises that control's change

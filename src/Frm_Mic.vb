@@ -66,7 +66,6 @@ Public Class Frm_Mic
         End If
     End Sub
 
-    Dim str As String()
     Dim i As Integer
     Dim selectedCard As Integer = 0
     Private Sub cb_cartes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb_cartes.SelectedIndexChanged

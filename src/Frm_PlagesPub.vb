@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Frm_PlagesPub
 
-    Dim i1, i2 As Integer
+    Dim i1 As Integer
     Dim table_str1() As String
     Dim tampon As String
     Dim ofd As OpenFileDialog
