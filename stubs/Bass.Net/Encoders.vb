@@ -255,12 +255,4 @@ Namespace Un4seen.Bass.Misc
         End Function
     End Class
 
-    ' Déclaré par le programme mais jamais créé : sans programme d'encodage, son démarrage échoue.
-    Public Class EncoderACM
-        Inherits BaseEncoder
-        Public Sub New(ByVal channel As Integer)
-            MyBase.New(channel)
-        End Sub
-    End Class
-
 End Namespace
