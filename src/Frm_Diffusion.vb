@@ -4,10 +4,10 @@ Public Class Frm_Diffusion
     Dim imgOff As Image = My.Resources.Diff_Off
     Dim imgOn As Image = My.Resources.Diff_On
     ''' <summary>
-    ''' i1 and objTab are shared by every method. Start_Encodeur keeps the selected row index in i1,
+    ''' ligne and valeurs are shared by every method. Start_Encodeur keeps the selected row index in ligne,
     ''' while loops elsewhere use it as a counter.
     ''' </summary>
-    Dim i1 As Integer, objTab() As Object
+    Dim ligne As Integer, valeurs() As Object
     Public serveur As IStreamingServer, encodeur As IBaseEncoder
 
 #Region "Fonctions"
@@ -98,27 +98,27 @@ Public Class Frm_Diffusion
         ' keeps running broadcasts for rows that still exist. With no rows the upper bound is -1,
         ' which gives an empty array.
         ReDim Preserve Frm_Main.broadcast(Frm_Main.Data.Encodeurs.Count - 1)
-        For i1 = 0 To Frm_Main.Data.Encodeurs.Count - 1
-            With Frm_Main.Data.Encodeurs(i1)
-                objTab = CheckForDBNull(.ItemArray)
+        For ligne = 0 To Frm_Main.Data.Encodeurs.Count - 1
+            With Frm_Main.Data.Encodeurs(ligne)
+                valeurs = CheckForDBNull(.ItemArray)
                 ' A zero bitrate is shown as 128 so that Change_Server finds "128 kbps" in
                 ' cb_debit.
-                If objTab(13) = 0 Then objTab(13) = 128
-                If Not IsNothing(Frm_Main.broadcast(i1)) Then
-                    If Frm_Main.broadcast(i1).IsConnected = True Then
+                If valeurs(13) = 0 Then valeurs(13) = 128
+                If Not IsNothing(Frm_Main.broadcast(ligne)) Then
+                    If Frm_Main.broadcast(ligne).IsConnected = True Then
                         ' The grid's column order differs from the table's. Table columns 4 to 7
                         ' hold name, genre, web and mount, but grid cells 5 to 8 hold mount, name,
-                        ' genre and web, so objTab(7) is placed before objTab(4). Every other cell
+                        ' genre and web, so valeurs(7) is placed before valeurs(4). Every other cell
                         ' is the table index plus one, because cell 0 holds the status image.
-                        dgv_encodeurs.Rows.Add(imgOn, objTab(0), objTab(1), objTab(2), objTab(3), objTab(7), objTab(4), objTab(5), objTab(6), objTab(8), objTab(9), objTab(10), objTab(11), objTab(12), objTab(13), objTab(14), objTab(15), objTab(16), objTab(17), objTab(18), objTab(19))
+                        dgv_encodeurs.Rows.Add(imgOn, valeurs(0), valeurs(1), valeurs(2), valeurs(3), valeurs(7), valeurs(4), valeurs(5), valeurs(6), valeurs(8), valeurs(9), valeurs(10), valeurs(11), valeurs(12), valeurs(13), valeurs(14), valeurs(15), valeurs(16), valeurs(17), valeurs(18), valeurs(19))
                     Else
-                        dgv_encodeurs.Rows.Add(imgOff, objTab(0), objTab(1), objTab(2), objTab(3), objTab(7), objTab(4), objTab(5), objTab(6), objTab(8), objTab(9), objTab(10), objTab(11), objTab(12), objTab(13), objTab(14), objTab(15), objTab(16), objTab(17), objTab(18), objTab(19))
+                        dgv_encodeurs.Rows.Add(imgOff, valeurs(0), valeurs(1), valeurs(2), valeurs(3), valeurs(7), valeurs(4), valeurs(5), valeurs(6), valeurs(8), valeurs(9), valeurs(10), valeurs(11), valeurs(12), valeurs(13), valeurs(14), valeurs(15), valeurs(16), valeurs(17), valeurs(18), valeurs(19))
                     End If
                 Else
-                    dgv_encodeurs.Rows.Add(imgOff, objTab(0), objTab(1), objTab(2), objTab(3), objTab(7), objTab(4), objTab(5), objTab(6), objTab(8), objTab(9), objTab(10), objTab(11), objTab(12), objTab(13), objTab(14), objTab(15), objTab(16), objTab(17), objTab(18), objTab(19))
+                    dgv_encodeurs.Rows.Add(imgOff, valeurs(0), valeurs(1), valeurs(2), valeurs(3), valeurs(7), valeurs(4), valeurs(5), valeurs(6), valeurs(8), valeurs(9), valeurs(10), valeurs(11), valeurs(12), valeurs(13), valeurs(14), valeurs(15), valeurs(16), valeurs(17), valeurs(18), valeurs(19))
                 End If
             End With
-        Next i1
+        Next ligne
         Change_Server()
     End Sub
     ''' <summary>
@@ -127,33 +127,33 @@ Public Class Frm_Diffusion
     ''' </summary>
     Private Sub Save_Encodeurs()
         'Sauvegarder l'intégralité des données dans la base
-        For i1 = 0 To dgv_encodeurs.Rows.Count - 1
-            With dgv_encodeurs.Rows(i1)
-                Frm_Main.Data.Encodeurs(i1).Enc_ServType = .Cells(1).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServAdresse = .Cells(2).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServPort = .Cells(3).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServPass = .Cells(4).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServMount = .Cells(5).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServNom = .Cells(6).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServGenre = .Cells(7).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServWeb = .Cells(8).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServIsPublic = .Cells(9).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServIRC = .Cells(10).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServICQ = .Cells(11).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_ServAIM = .Cells(12).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_Format = .Cells(13).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_Bitrate = .Cells(14).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_AutoReconnect = .Cells(15).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_AutoReconnectDelay = .Cells(16).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_TitleFormat1 = .Cells(17).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_TitleFormat2 = .Cells(18).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_Freq = .Cells(19).Value
-                Frm_Main.Data.Encodeurs(i1).Enc_Mode = .Cells(20).Value
+        For ligne = 0 To dgv_encodeurs.Rows.Count - 1
+            With dgv_encodeurs.Rows(ligne)
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServType = .Cells(1).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServAdresse = .Cells(2).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServPort = .Cells(3).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServPass = .Cells(4).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServMount = .Cells(5).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServNom = .Cells(6).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServGenre = .Cells(7).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServWeb = .Cells(8).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServIsPublic = .Cells(9).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServIRC = .Cells(10).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServICQ = .Cells(11).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_ServAIM = .Cells(12).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_Format = .Cells(13).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_Bitrate = .Cells(14).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_AutoReconnect = .Cells(15).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_AutoReconnectDelay = .Cells(16).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_TitleFormat1 = .Cells(17).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_TitleFormat2 = .Cells(18).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_Freq = .Cells(19).Value
+                Frm_Main.Data.Encodeurs(ligne).Enc_Mode = .Cells(20).Value
             End With
             ' Processes pending window messages after each row, so other handlers can run while
             ' the loop is still writing.
             Application.DoEvents()
-        Next i1
+        Next ligne
         'On sauvegarde dans la base
         Save_Database()
     End Sub
@@ -169,8 +169,8 @@ Public Class Frm_Diffusion
             ' Moves the broadcasts after the removed row down one slot so their indices still
             ' match the grid rows, whether a row is left selected or not. Example: with three rows,
             ' deleting row 0 leaves Rows.Count at 2, so slots 1 and 2 move to 0 and 1.
-            For i1 = indexSupprime + 1 To dgv_encodeurs.Rows.Count
-                Frm_Main.broadcast(i1 - 1) = Frm_Main.broadcast(i1)
+            For ligne = indexSupprime + 1 To dgv_encodeurs.Rows.Count
+                Frm_Main.broadcast(ligne - 1) = Frm_Main.broadcast(ligne)
             Next
             ' An upper bound of Length - 2 drops one slot, so a length of 3 becomes 2.
             ReDim Preserve Frm_Main.broadcast(Frm_Main.broadcast.Length - 2)
@@ -200,15 +200,15 @@ Public Class Frm_Diffusion
             encodeur.EncoderDirectory = My.Application.Info.DirectoryPath & "\Encodeurs\"
             serveur = CreateServer(encodeur)
             If serveur Is Nothing Then Return
-            i1 = dgv_encodeurs.SelectedRows(0).Index
+            ligne = dgv_encodeurs.SelectedRows(0).Index
             GC.Collect()
             Try
-                ' Grows the array so that slot i1 exists when the row has no slot yet.
-                If Frm_Main.broadcast.Length <= i1 Then ReDim Preserve Frm_Main.broadcast(i1)
-                If Frm_Main.broadcast.Length - 1 < i1 Then ReDim Preserve Frm_Main.broadcast(i1)
+                ' Grows the array so that slot ligne exists when the row has no slot yet.
+                If Frm_Main.broadcast.Length <= ligne Then ReDim Preserve Frm_Main.broadcast(ligne)
+                If Frm_Main.broadcast.Length - 1 < ligne Then ReDim Preserve Frm_Main.broadcast(ligne)
                 ' A new BroadCast replaces whatever the slot held.
-                Frm_Main.broadcast(i1) = New BroadCast(serveur)
-                With Frm_Main.broadcast(i1)
+                Frm_Main.broadcast(ligne) = New BroadCast(serveur)
+                With Frm_Main.broadcast(ligne)
                     .AutoReconnect = False
                     ' The delay is in seconds, per the panel label.
                     .ReconnectTimeout = Convert.ToInt32(Me.nud_ardelay.Value)
@@ -219,7 +219,7 @@ Public Class Frm_Diffusion
                         dgv_encodeurs.SelectedRows(0).Cells(0).Value = imgOn
                         Me.Button4.Text = "Arrêter la diffusion"
                     Else
-                        MsgBox("Erreur générale : " & vbCrLf & Frm_Main.broadcast(i1).Server.LastErrorMessage)
+                        MsgBox("Erreur générale : " & vbCrLf & Frm_Main.broadcast(ligne).Server.LastErrorMessage)
                         Panel1.Enabled = True
                         Panel2.Enabled = True
                     End If
@@ -230,14 +230,14 @@ Public Class Frm_Diffusion
                 ' The failure is told, and no title is sent for a broadcast that did not start.
                 MsgBox("Erreur générale : " & vbCrLf & ex.Message)
                 If Not IsNothing(Frm_Main.broadcast) Then
-                    Frm_Main.broadcast(i1).AutoReconnect = False
+                    Frm_Main.broadcast(ligne).AutoReconnect = False
                 End If
                 Return
             End Try
             ' Sends an initial title of "Vous écoutez" plus the station name. Any exception here
             ' is ignored.
             Try
-                Frm_Main.broadcast(i1).UpdateTitle("Vous écoutez " & Me.txtNom.Text.Trim, Nothing)
+                Frm_Main.broadcast(ligne).UpdateTitle("Vous écoutez " & Me.txtNom.Text.Trim, Nothing)
                 Frm_Main.MAJ_Diffusion(Frm_Main.DIFFUSION_STATE.DIFFUSION_TITLE_1, False)
             Catch
             End Try
@@ -359,8 +359,8 @@ Public Class Frm_Diffusion
     End Sub
 
     Private Sub VerifyShoutIce()
-        For i1 = 0 To Frm_Main.Data.Encodeurs.Count - 1
-            With Frm_Main.Data.Encodeurs(i1)
+        For ligne = 0 To Frm_Main.Data.Encodeurs.Count - 1
+            With Frm_Main.Data.Encodeurs(ligne)
                 ' Returns at the first row that already holds a server name, so rows are converted
                 ' only while the leading ones still hold a code. The code "0" becomes Shoutcast
                 ' and any other code becomes Icecast.
@@ -371,7 +371,7 @@ Public Class Frm_Diffusion
                     .Enc_ServType = "Icecast"
                 End If
             End With
-        Next i1
+        Next ligne
     End Sub
 
     Private Sub dgv_encodeurs_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgv_encodeurs.SelectionChanged
