@@ -4,42 +4,42 @@
 ''' </summary>
 Public Class Frm_PlagesPub
 
-    Dim i1 As Integer
-    Dim table_str1() As String
+    Dim i As Integer
+    Dim champs() As String
     Dim tampon As String
     Dim ofd As OpenFileDialog
     Dim changing As Boolean = False
-    Dim objTab As Object()
+    Dim valeurs As Object()
 
 
     Private Sub Load_Decro()
         ' Items are appended in row order, which keeps list index i matching row i for the remove
         ' and edit handlers.
-        For i1 = 0 To Frm_Main.Data.FilesDecro.Count - 1
-            objTab = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesDecro(i1).ItemArray)
-            lb_decro.Items.Add(objTab(0))
+        For i = 0 To Frm_Main.Data.FilesDecro.Count - 1
+            valeurs = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesDecro(i).ItemArray)
+            lb_decro.Items.Add(valeurs(0))
         Next
     End Sub
     Private Sub Load_Spots()
-        For i1 = 0 To Frm_Main.Data.FilesSpots.Count - 1
-            objTab = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesSpots(i1).ItemArray)
-            lb_spots.Items.Add(objTab(0))
+        For i = 0 To Frm_Main.Data.FilesSpots.Count - 1
+            valeurs = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesSpots(i).ItemArray)
+            lb_spots.Items.Add(valeurs(0))
         Next
     End Sub
     Private Sub Load_Raccro()
-        For i1 = 0 To Frm_Main.Data.FilesRaccro.Count - 1
-            objTab = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesRaccro(i1).ItemArray)
-            lb_raccro.Items.Add(objTab(0))
+        For i = 0 To Frm_Main.Data.FilesRaccro.Count - 1
+            valeurs = MRM_Lib.CheckForDBNull(Frm_Main.Data.FilesRaccro(i).ItemArray)
+            lb_raccro.Items.Add(valeurs(0))
         Next
     End Sub
     Private Sub Load_Plages()
-        For i1 = 0 To Frm_Main.Data.PlagesPub.Count - 1
-            objTab = MRM_Lib.CheckForDBNull(Frm_Main.Data.PlagesPub(i1).ItemArray)
+        For i = 0 To Frm_Main.Data.PlagesPub.Count - 1
+            valeurs = MRM_Lib.CheckForDBNull(Frm_Main.Data.PlagesPub(i).ItemArray)
             ' Each line reads "HH:MM:SS - N spot(s)", e.g. 8, 30, 0, 3 gives "08:30:00 - 3
             ' spot(s)". lb_horaires_SelectedIndexChanged parses this exact text, so this format,
             ' the one in Button8_Click and the ones in the ValueChanged handlers must stay the
             ' same.
-            lb_horaires.Items.Add(Format((objTab(0)), "00") & ":" & Format((objTab(1)), "00") & ":" & Format((objTab(2)), "00") & " - " & objTab(3) & " spot(s)")
+            lb_horaires.Items.Add(Format((valeurs(0)), "00") & ":" & Format((valeurs(1)), "00") & ":" & Format((valeurs(2)), "00") & " - " & valeurs(3) & " spot(s)")
         Next
     End Sub
 
@@ -60,9 +60,9 @@ Public Class Frm_PlagesPub
         ' Any result other than Cancel adds the chosen files. Each file goes into both the list
         ' and the table, so the two stay aligned.
         If ofd.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
-            For i1 = 0 To ofd.FileNames.Length - 1
-                lb_decro.Items.Add(ofd.FileNames(i1))
-                Frm_Main.Data.FilesDecro.AddFilesDecroRow(ofd.FileNames(i1))
+            For i = 0 To ofd.FileNames.Length - 1
+                lb_decro.Items.Add(ofd.FileNames(i))
+                Frm_Main.Data.FilesDecro.AddFilesDecroRow(ofd.FileNames(i))
             Next
         End If
         ofd.Dispose()
@@ -72,17 +72,17 @@ Public Class Frm_PlagesPub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        For i1 = 0 To lb_decro.SelectedItems.Count - 1
-            Frm_Main.Data.FilesDecro.RemoveFilesDecroRow(Frm_Main.Data.FilesDecro(lb_decro.SelectedIndices(i1)))
-            lb_decro.Items.Remove(lb_decro.SelectedItems(i1))
+        For i = 0 To lb_decro.SelectedItems.Count - 1
+            Frm_Main.Data.FilesDecro.RemoveFilesDecroRow(Frm_Main.Data.FilesDecro(lb_decro.SelectedIndices(i)))
+            lb_decro.Items.Remove(lb_decro.SelectedItems(i))
         Next
 
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        For i1 = 0 To lb_spots.SelectedItems.Count - 1
-            Frm_Main.Data.FilesSpots.RemoveFilesSpotsRow(Frm_Main.Data.FilesSpots(lb_spots.SelectedIndices(i1)))
-            lb_spots.Items.Remove(lb_spots.SelectedItems(i1))
+        For i = 0 To lb_spots.SelectedItems.Count - 1
+            Frm_Main.Data.FilesSpots.RemoveFilesSpotsRow(Frm_Main.Data.FilesSpots(lb_spots.SelectedIndices(i)))
+            lb_spots.Items.Remove(lb_spots.SelectedItems(i))
         Next
     End Sub
 
@@ -93,9 +93,9 @@ Public Class Frm_PlagesPub
         ofd.FileName = Nothing
 
         If ofd.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
-            For i1 = 0 To ofd.FileNames.Length - 1
-                lb_spots.Items.Add(ofd.FileNames(i1))
-                Frm_Main.Data.FilesSpots.AddFilesSpotsRow(ofd.FileNames(i1))
+            For i = 0 To ofd.FileNames.Length - 1
+                lb_spots.Items.Add(ofd.FileNames(i))
+                Frm_Main.Data.FilesSpots.AddFilesSpotsRow(ofd.FileNames(i))
             Next
         End If
         ofd.Dispose()
@@ -103,8 +103,8 @@ Public Class Frm_PlagesPub
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        For i1 = 0 To lb_raccro.SelectedItems.Count - 1
-            Frm_Main.Data.FilesRaccro.RemoveFilesRaccroRow(Frm_Main.Data.FilesRaccro(lb_raccro.SelectedIndices(i1)))
+        For i = 0 To lb_raccro.SelectedItems.Count - 1
+            Frm_Main.Data.FilesRaccro.RemoveFilesRaccroRow(Frm_Main.Data.FilesRaccro(lb_raccro.SelectedIndices(i)))
             lb_raccro.Items.Remove(lb_raccro.SelectedItems(0))
         Next
     End Sub
@@ -116,9 +116,9 @@ Public Class Frm_PlagesPub
         ofd.FileName = Nothing
 
         If ofd.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
-            For i1 = 0 To ofd.FileNames.Length - 1
-                lb_raccro.Items.Add(ofd.FileNames(i1))
-                Frm_Main.Data.FilesRaccro.AddFilesRaccroRow(ofd.FileNames(i1))
+            For i = 0 To ofd.FileNames.Length - 1
+                lb_raccro.Items.Add(ofd.FileNames(i))
+                Frm_Main.Data.FilesRaccro.AddFilesRaccroRow(ofd.FileNames(i))
             Next
         End If
         ofd.Dispose()
@@ -127,7 +127,7 @@ Public Class Frm_PlagesPub
 
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        For i1 = 0 To lb_horaires.SelectedItems.Count - 1
+        For i = 0 To lb_horaires.SelectedItems.Count - 1
             ' Index 0 is used on every pass because each removal drops that line from the
             ' selection. The next selected line then becomes index 0. The row is removed before
             ' the list item, while the index still points at it.
@@ -197,12 +197,12 @@ Public Class Frm_PlagesPub
             ' "08:30:00 - 3" splits on '-' into "08:30:00 " and " 3". The later split on ':' gives
             ' "08", "30" and "00 ". These strings are converted implicitly when assigned to the
             ' Decimal Value properties.
-            table_str1 = tampon.Split("-"c)
-            nud_nbspots.Value = table_str1(1)
-            table_str1 = table_str1(0).Split(":"c)
-            nud_heures.Value = table_str1(0)
-            nud_minutes.Value = table_str1(1)
-            nud_secondes.Value = table_str1(2)
+            champs = tampon.Split("-"c)
+            nud_nbspots.Value = champs(1)
+            champs = champs(0).Split(":"c)
+            nud_heures.Value = champs(0)
+            nud_minutes.Value = champs(1)
+            nud_secondes.Value = champs(2)
             changing = False
         End If
     End Sub
