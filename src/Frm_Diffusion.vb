@@ -205,7 +205,6 @@ Public Class Frm_Diffusion
             Try
                 ' Grows the array so that slot ligne exists when the row has no slot yet.
                 If Frm_Main.broadcast.Length <= ligne Then ReDim Preserve Frm_Main.broadcast(ligne)
-                If Frm_Main.broadcast.Length - 1 < ligne Then ReDim Preserve Frm_Main.broadcast(ligne)
                 ' A new BroadCast replaces whatever the slot held.
                 Frm_Main.broadcast(ligne) = New BroadCast(serveur)
                 With Frm_Main.broadcast(ligne)
