@@ -7,7 +7,7 @@ Public Class Frm_Mic
     Public Sub Start_Mic()
         ' The music is only lowered, never raised: it slides over 500 ms to Mic_Vol/100 (e.g. 40 →
         ' 0.4) when that is at or below the current music volume.
-        If Frm_Main.data.Config(0).Aud_Vol >= Frm_Main.Data.Config(0).Mic_Vol Then
+        If Frm_Main.Data.Config(0).Aud_Vol >= Frm_Main.Data.Config(0).Mic_Vol Then
             Bass.BASS_ChannelSlideAttribute(Frm_Main.Channels(Frm_Main.currentChannel), BASSAttribute.BASS_ATTRIB_VOL, Frm_Main.Data.Config(0).Mic_Vol / 100, 500)
         Else
             ' Otherwise Mic_Vol is clamped to Aud_Vol, e.g. Aud_Vol 30 and Mic_Vol 40 both become
@@ -17,7 +17,7 @@ Public Class Frm_Mic
             Bass.BASS_ChannelSlideAttribute(Frm_Main.Channels(Frm_Main.currentChannel), BASSAttribute.BASS_ATTRIB_VOL, Frm_Main.Data.Config(0).Aud_Vol / 100, 500)
         End If
 
-        Bass.BASS_RecordInit(Frm_Main.data.Config(0).Mic_Card)
+        Bass.BASS_RecordInit(Frm_Main.Data.Config(0).Mic_Card)
         ' Records at 44100 Hz, mono, with no callback.
         ChanRec = Bass.BASS_RecordStart(44100, 1, BASSFlag.BASS_DEFAULT, Nothing, IntPtr.Zero)
         AddChannel(ChanRec)
