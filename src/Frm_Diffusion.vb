@@ -172,7 +172,6 @@ Public Class Frm_Diffusion
             For ligne = indexSupprime + 1 To dgv_encodeurs.Rows.Count
                 Frm_Main.broadcast(ligne - 1) = Frm_Main.broadcast(ligne)
             Next
-            ' An upper bound of Length - 2 drops one slot, so a length of 3 becomes 2.
             ReDim Preserve Frm_Main.broadcast(Frm_Main.broadcast.Length - 2)
         End If
     End Sub

@@ -195,8 +195,7 @@ Public Class Frm_PlagesPub
             tampon = lb_horaires.SelectedItems(0)
             tampon = tampon.Replace(" spot(s)", Nothing)
             ' "08:30:00 - 3" splits on '-' into "08:30:00 " and " 3". The later split on ':' gives
-            ' "08", "30" and "00 ". These strings are converted implicitly when assigned to the
-            ' Decimal Value properties.
+            ' "08", "30" and "00 ".
             champs = tampon.Split("-"c)
             nud_nbspots.Value = champs(1)
             champs = champs(0).Split(":"c)
