@@ -25,7 +25,6 @@ Partial Public Class Frm_Main
     Public extensions_playlist As String = "*.m3u;*.pls"
     Dim next_ver As String = "1.x.x.x"
     Dim mustStop As Boolean = False
-    Dim buff(100) As Byte
     Private WithEvents TimerFree As New System.Windows.Forms.Timer
     Private WithEvents TimerSecurity As New System.Windows.Forms.Timer
     ''' <summary>

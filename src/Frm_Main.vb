@@ -47,13 +47,9 @@ Partial Public Class Frm_Main
     ''' All sixteen names take the one As Single, so each is a Single. Whole numbers above
     ''' 16,777,216 are not exact in a Single and get rounded when stored here.
     ''' </summary>
-    Dim i11, i12, i41, i42, i43, i51, i52, i53, i71, i72, i74, i81, i82, i91, i101, i111 As Single
+    Dim i11, i12, i41, i42, i43, i51, i52, i53, i81, i82, i101, i111 As Single
     Dim stateInfoDiff As Integer 'Variable de test sur les temps de diffusion de la radio en ligne
     Dim tempChannel As Integer
-    ''' <summary>
-    ''' All four are Long, the 64-bit signed type, so whole values pass through them unchanged.
-    ''' </summary>
-    Dim l11, l21, l33, l72 As Long
     ''' <summary>
     ''' Both are ULong and cannot hold a negative value. With integer overflow checks on, which is
     ''' the Visual Basic default, a result below zero throws OverflowException rather than wrapping.
@@ -79,23 +75,13 @@ Partial Public Class Frm_Main
     ''' </summary>
     Dim reader As StreamReader
     Dim strReader As StringReader
-    ''' <summary>
-    ''' Both names are DataGridViewRow. A row taken from the grid stays tied to that grid, so it
-    ''' cannot be added to another one as it is.
-    ''' </summary>
-    Dim dgv_row, dgv_row2 As DataGridViewRow
-    ''' <summary>
-    ''' The byte array is Nothing until it is assigned, as is buff below.
-    ''' </summary>
-    Dim b1() As Byte
+    Dim dgv_row As DataGridViewRow
     Dim bool1 As Boolean
     Dim list1 As ListView
     Dim ftpup As FtpUpload
     Dim tempLength As Long
     Dim level As Integer
-    Dim tempMinusVolume As Integer
     Dim tempDampS As Single
     '--------------------------------------------------
-    Dim current_rule As String
     Dim fichlog As String 'Fichier journal du jour des titres diffusés
 End Class
