@@ -43,36 +43,14 @@ Partial Public Class Frm_Main
     '--------------------------------------------------------------------------------------------------
     Dim chanTemp As Integer 'Channel actuellement en cours de lecture dans la BASS
     Dim objTab() As Object 'Variable de collecte des valeurs SQL
-    ''' <summary>
-    ''' All sixteen names take the one As Single, so each is a Single. Whole numbers above
-    ''' 16,777,216 are not exact in a Single and get rounded when stored here.
-    ''' </summary>
     Dim i11, i12, i41, i42, i43, i51, i52, i53, i81, i82, i101, i111 As Single
     Dim stateInfoDiff As Integer 'Variable de test sur les temps de diffusion de la radio en ligne
     Dim tempChannel As Integer
-    ''' <summary>
-    ''' Both are ULong and cannot hold a negative value. With integer overflow checks on, which is
-    ''' the Visual Basic default, a result below zero throws OverflowException rather than wrapping.
-    ''' </summary>
     Dim l31, l32 As ULong
-    ''' <summary>
-    ''' All three are Single; the As clause applies to the whole list.
-    ''' </summary>
     Dim s1, s2, s3 As Single
-    ''' <summary>
-    ''' Each of the three names is an array of String, and each is Nothing until it is assigned.
-    ''' </summary>
     Dim table_str2(), table_str41(), table_str42() As String
 
-    ''' <summary>
-    ''' All five are String and start as Nothing; calling a String method on one before it is
-    ''' assigned throws NullReferenceException.
-    ''' </summary>
     Dim str11, str21, str31, str41, str51 As String
-    ''' <summary>
-    ''' Held at class level, this reader keeps its source open from one method to the next until it
-    ''' is closed or disposed.
-    ''' </summary>
     Dim reader As StreamReader
     Dim strReader As StringReader
     Dim dgv_row As DataGridViewRow
