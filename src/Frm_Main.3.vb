@@ -16,24 +16,24 @@ Partial Public Class Frm_Main
         strReader = New StringReader(Content)
         i101 = 1
         Do
-            str41 = strReader.ReadLine
+            lignePlaylist = strReader.ReadLine
 
             ' Only the end of the content ends the read; a blank line reaches Add_To_Playlist, which
             ' ignores it.
-            If str41 Is Nothing Then 'Arrêt de la lecture à la fin du contenu (null)
+            If lignePlaylist Is Nothing Then 'Arrêt de la lecture à la fin du contenu (null)
                 Exit Do
             End If
 
             If Type = ".m3u" Then 'Si le fichier est un m3u
-                If str41.StartsWith("#") = False Then 'Si la ligne n'est pas une définiton de fichier
-                    Add_To_Playlist(str41)
+                If lignePlaylist.StartsWith("#") = False Then 'Si la ligne n'est pas une définiton de fichier
+                    Add_To_Playlist(lignePlaylist)
                 End If
             ElseIf Type = ".pls" Then 'Si le fichier est un pls
-                If str41.ToLower.StartsWith("file") = True Then 'Si la ligne est une définition de fichier (on recherche le chemin du fich. musi)
+                If lignePlaylist.ToLower.StartsWith("file") = True Then 'Si la ligne est une définition de fichier (on recherche le chemin du fich. musi)
                     ' The prefix length assumes entries are numbered 1, 2, 3 in file order.
                     ' "File1=" cuts 6 characters and "File10=" cuts 7, so a gap or a reordered
                     ' number cuts the path in the wrong place.
-                    Add_To_Playlist(str41.Substring(Len("File" & i101 & "=")))
+                    Add_To_Playlist(lignePlaylist.Substring(Len("File" & i101 & "=")))
                     i101 += 1
                 End If
             End If
@@ -44,25 +44,25 @@ Partial Public Class Frm_Main
         i101 = 1
         Do While Content.EndOfStream = False
 
-            str41 = Content.ReadLine
+            lignePlaylist = Content.ReadLine
 
             If Type = ".m3u" Then 'Si le fichier est un m3u
                 ' Blank lines reach Add_To_Playlist, which ignores names that are empty after
                 ' Trim.
-                If str41.StartsWith("#") = False Then 'Si la ligne n'est pas une définiton de fichier
-                    Add_To_Playlist(str41)
+                If lignePlaylist.StartsWith("#") = False Then 'Si la ligne n'est pas une définiton de fichier
+                    Add_To_Playlist(lignePlaylist)
                 End If
             ElseIf Type = ".pls" Then 'Si le fichier est un pls
-                If str41.ToLower.StartsWith("file") = True Then 'Si la ligne est une définition de fichier (on recherche le chemin du fich. musi)
+                If lignePlaylist.ToLower.StartsWith("file") = True Then 'Si la ligne est une définition de fichier (on recherche le chemin du fich. musi)
                     ' Same numbering rule as the string version: the cut length comes from i101,
                     ' not from where the "=" sits.
-                    str41 = str41.Substring(Len("File" & i101 & "="))
+                    lignePlaylist = lignePlaylist.Substring(Len("File" & i101 & "="))
                     ' An absolute path (drive letter, or "/" under Mono) is kept as it stands. Anything
                     ' else is joined to the playlist folder, e.g. "D:\Lists\" + "Music\a.mp3".
-                    If Not IO.Path.IsPathRooted(str41) Then
-                        str41 = Path + str41
+                    If Not IO.Path.IsPathRooted(lignePlaylist) Then
+                        lignePlaylist = Path + lignePlaylist
                     End If
-                    Add_To_Playlist(str41)
+                    Add_To_Playlist(lignePlaylist)
                     i101 += 1
                 End If
             End If
@@ -167,29 +167,29 @@ Partial Public Class Frm_Main
     End Sub
     Private Sub MAJ_Time_Playlist()
         'Mise à jour du temps restant de la playlist
-        i52 = 0
-        i53 = 0
+        tempsPlaylist = 0
+        nbrFlux = 0
         '---
         For i51 = 0 To playlist.Rows.Count - 1
             ' The count is checked again on every pass because DoEvents below can run other
             ' handlers that remove rows while the loop runs.
             If i51 <= playlist.Rows.Count - 1 Then
                 If playlist.Rows(i51).Cells(11).Value.ToString.StartsWith("http://") = False Then
-                    i52 += playlist.Rows(i51).Cells(8).Value
+                    tempsPlaylist += playlist.Rows(i51).Cells(8).Value
                     Application.DoEvents()
                 Else
-                    i52 += playlist.Rows(i51).Cells(8).Value
-                    i53 += 1
+                    tempsPlaylist += playlist.Rows(i51).Cells(8).Value
+                    nbrFlux += 1
                     Application.DoEvents()
                 End If
             End If
         Next
         i51 = 0
         '---
-        lbl_temps_pl.Text = Utils.FixTimespan(i52, "HHMMSS")
-        lbl_nbr_flux.Text = i53
-        i53 = 0
-        i52 = 0
+        lbl_temps_pl.Text = Utils.FixTimespan(tempsPlaylist, "HHMMSS")
+        lbl_nbr_flux.Text = nbrFlux
+        nbrFlux = 0
+        tempsPlaylist = 0
     End Sub
 
 #End Region
@@ -239,10 +239,10 @@ Partial Public Class Frm_Main
                 If Recursive = False Then
                     'Si la procédure à été appelée pour la première fois
                     If Forced = False Then
-                        ' The fade length is the time left on the current channel after l32,
+                        ' The fade length is the time left on the current channel after positionCanal,
                         ' capped at the fade setting. Example: 3 s left with a 5 s setting gives
                         ' 3000 ms; 20 s left gives 5000 ms.
-                        Dim FadeOutTime As Long = CLng(Bass.BASS_ChannelBytes2Seconds(Channels(currentChannel), Bass.BASS_ChannelGetLength(Channels(currentChannel)) - l32) * 1000)
+                        Dim FadeOutTime As Long = CLng(Bass.BASS_ChannelBytes2Seconds(Channels(currentChannel), Bass.BASS_ChannelGetLength(Channels(currentChannel)) - positionCanal) * 1000)
                         If FadeOutTime > Nud_FadeTime.Value * 1000 Then FadeOutTime = Nud_FadeTime.Value * 1000
                         Bass.BASS_ChannelSlideAttribute(Channels(currentChannel), BASSAttribute.BASS_ATTRIB_VOL, -2, FadeOutTime)
                     Else
@@ -276,10 +276,10 @@ Partial Public Class Frm_Main
                 isPlaying = True
 
                 'MAJ de la timeline
-                str51 = CStr(Date.Now.AddSeconds(currentRow(currentChannel).Cells(8).Value))
+                heureFin = CStr(Date.Now.AddSeconds(currentRow(currentChannel).Cells(8).Value))
                 ' Only the time part after the last space of the date string is kept.
-                str51 = str51.Substring(str51.LastIndexOf(" ") + 1)
-                lblEndPlay.Text = str51
+                heureFin = heureFin.Substring(heureFin.LastIndexOf(" ") + 1)
+                lblEndPlay.Text = heureFin
 
                 lb_played.Items.Insert(0, "[" & Format(Date.Now.Hour, "00") & ":" & Format(Date.Now.Minute, "00") & ":" & Format(Date.Now.Second, "00") & "]  " & currentRow(currentChannel).Cells(1).Value & " - " & currentRow(currentChannel).Cells(0).Value)
 
@@ -328,13 +328,13 @@ Partial Public Class Frm_Main
 
             ' Returns True whenever the playlist had rows, even if the stream failed to load. It
             ' returns False only for an empty playlist.
-            bool1 = True
+            playlistNonVide = True
         Else
-            bool1 = False
+            playlistNonVide = False
         End If
 
         GC.Collect()
-        Return bool1
+        Return playlistNonVide
 
     End Function
     Private Sub Maj_Playing_Labels(Optional ByVal enCours As String = Nothing)

@@ -374,17 +374,17 @@ L1:
             End If
         End If
 
-        i42 = 0
+        nbrEncodeursActifs = 0
         If Not IsNothing(broadcast) Then
 
             ' State is an enum, so IsNothing(State) is always False and this test always passes:
             ' the State argument is always replaced by TitleState.
             If Not IsNothing(State) = True Then State = TitleState
 
-            i43 = 0
-            Do While i43 <= broadcast.Length - 1
+            numEncodeurEnvoi = 0
+            Do While numEncodeurEnvoi <= broadcast.Length - 1
 
-                If i43 < broadcast.Length Then
+                If numEncodeurEnvoi < broadcast.Length Then
 
                     Application.DoEvents()
 
@@ -394,50 +394,50 @@ L1:
                         If currentRow(currentChannel).Cells(5).Value = False Then
                             'Si c'est pas un jingle
 
-                            If Not IsNothing(broadcast(i43)) AndAlso broadcast(i43).IsConnected Then
+                            If Not IsNothing(broadcast(numEncodeurEnvoi)) AndAlso broadcast(numEncodeurEnvoi).IsConnected Then
 
-                                MAJ_Informations(i43, broadcast(i43), State, Forced)
-                                i42 = i42 + 1 'On incrémente le compteur de fils actifs
+                                MAJ_Informations(numEncodeurEnvoi, broadcast(numEncodeurEnvoi), State, Forced)
+                                nbrEncodeursActifs = nbrEncodeursActifs + 1 'On incrémente le compteur de fils actifs
                             End If
                         End If
                     End If
                 End If
-                i43 = i43 + 1
+                numEncodeurEnvoi = numEncodeurEnvoi + 1
             Loop
         End If
 
-        i41 = 0
+        numEncodeurCompte = 0
         ' When no title was sent (jingle row, nothing loaded), connected encoders are counted
         ' again only for the label; with no encoder at all the label shows that nothing is sent.
-        If i42 = 0 AndAlso Not IsNothing(broadcast) Then
-            i41 = 0
-            Do While i41 <= broadcast.Length - 1
+        If nbrEncodeursActifs = 0 AndAlso Not IsNothing(broadcast) Then
+            numEncodeurCompte = 0
+            Do While numEncodeurCompte <= broadcast.Length - 1
 
                 Application.DoEvents()
 
-                If Not IsNothing(broadcast(i41)) Then
-                    If broadcast(i41).IsConnected Then
+                If Not IsNothing(broadcast(numEncodeurCompte)) Then
+                    If broadcast(numEncodeurCompte).IsConnected Then
 
-                        i42 = i42 + 1 'On incrémente le compteur de fils actifs
+                        nbrEncodeursActifs = nbrEncodeursActifs + 1 'On incrémente le compteur de fils actifs
 
                     End If
                 End If
-                i41 = i41 + 1
+                numEncodeurCompte = numEncodeurCompte + 1
             Loop
 
         End If
-        If i42 > 0 Then
+        If nbrEncodeursActifs > 0 Then
             ' Builds "1 encodeur actif" or "3 encodeurs actifs".
-            lbl_diffuse.Text = "Diffusion en cours. " & i42 & " encodeur"
-            If i42 > 1 Then lbl_diffuse.Text &= "s"
+            lbl_diffuse.Text = "Diffusion en cours. " & nbrEncodeursActifs & " encodeur"
+            If nbrEncodeursActifs > 1 Then lbl_diffuse.Text &= "s"
             lbl_diffuse.Text &= " actif"
-            If i42 > 1 Then lbl_diffuse.Text &= "s"
+            If nbrEncodeursActifs > 1 Then lbl_diffuse.Text &= "s"
             lbl_diffuse.ForeColor = Color.Green
         Else
             lbl_diffuse.Text = "My Radiomatisme ne diffuse pas sur Internet."
             lbl_diffuse.ForeColor = Color.Brown
         End If
-        i42 = 0
+        nbrEncodeursActifs = 0
         Exit Sub
 L0:
         Logger.LogMessage("Erreur " & Err.Number & " dans " & Err.Source & " (ligne " & Err.Erl & ") : " & Err.Description)
@@ -454,7 +454,7 @@ L0:
             ' format 1.
             If Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat2 = "" Then
                 If Forced = True Then
-                    str21 = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat1
+                    titreEncodeur = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat1
                 Else
                     Exit Sub
                 End If
@@ -462,10 +462,10 @@ L0:
                 ' Formats alternate between passes: TITLE_1 sends format 1 and leaves TITLE_2 for
                 ' next time, and the reverse.
                 If TitleState = DIFFUSION_STATE.DIFFUSION_TITLE_1 Then
-                    str21 = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat1
+                    titreEncodeur = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat1
                     TitleState = DIFFUSION_STATE.DIFFUSION_TITLE_2
                 Else
-                    str21 = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat2
+                    titreEncodeur = Data.Encodeurs.Item(NumEncodeur).Enc_TitleFormat2
                     TitleState = DIFFUSION_STATE.DIFFUSION_TITLE_1
                 End If
             End If
@@ -473,9 +473,9 @@ L0:
             'Modif par rapport à la première version de la diffusion internet ici : au lieu de lancer une nouvelle découpe des tags
             'on utilise ceux déjà découpés
 
-            str21 = Replace_DiffTags(str21)
-            Encodeur.UpdateTitle(str21, Nothing)
-            str21 = Nothing
+            titreEncodeur = Replace_DiffTags(titreEncodeur)
+            Encodeur.UpdateTitle(titreEncodeur, Nothing)
+            titreEncodeur = Nothing
         End If
         Exit Sub
 L0:
@@ -578,10 +578,10 @@ L0:
 
     Private Sub Add_SpotsPub(ByVal numSpot As Integer)
         On Error Resume Next
-        list1 = New ListView
+        listeSpots = New ListView
         ' Copying the spot list lets each spot be drawn at most once per call.
         For i81 = 0 To Data.FilesSpots.Count - 1
-            list1.Items.Add(Data.FilesSpots.Item(i81).Spot_Fichier)
+            listeSpots.Items.Add(Data.FilesSpots.Item(i81).Spot_Fichier)
         Next
         'Choix du fichier
 
@@ -591,20 +591,20 @@ L0:
         For i81 = 1 To numSpot
             ' With fewer spots than numSpot, each is added once and the remaining turns add
             ' nothing; numSpot of 0 or less adds none.
-            If list1.Items.Count > 0 Then
-                i82 = CInt(Int((list1.Items.Count * Rnd()) + 1)) - 1
+            If listeSpots.Items.Count > 0 Then
+                indexSpot = CInt(Int((listeSpots.Items.Count * Rnd()) + 1)) - 1
                 'Ajout du fichier à la playlist
-                Add_To_Playlist(list1.Items(CInt(i82)).Text, -1, True, -1, True)
+                Add_To_Playlist(listeSpots.Items(CInt(indexSpot)).Text, -1, True, -1, True)
 
                 'Colorisation de la ligne ajoutée
                 playlist.Rows(playlist.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Bisque
                 playlist.Rows(playlist.Rows.Count - 1).Cells(5).Value = True
 
-                list1.Items.RemoveAt(i82)
+                listeSpots.Items.RemoveAt(indexSpot)
             End If
         Next
-        list1.Dispose()
-        list1 = Nothing
+        listeSpots.Dispose()
+        listeSpots = Nothing
     End Sub
 
     Private Sub Add_RaccroPub()
@@ -705,10 +705,10 @@ L0:
 
 #Region " Gestion des cartouches"
     Private Function Get_NumCart(ByVal ControlName As String) As Integer
-        table_str41 = ControlName.Split("_")
+        partiesNom = ControlName.Split("_")
         ' Takes the part after the first "_", drops its first four characters and makes it
         ' zero-based: "Cart3" gives 2.
-        Return table_str41(1).Substring(4) - 1
+        Return partiesNom(1).Substring(4) - 1
     End Function
 
     Private Sub Clear_Cart(ByVal Cartouche As Integer, Optional ByVal clear As Boolean = True)

@@ -66,20 +66,20 @@ Partial Public Class Frm_Main
     End Sub
     Private Sub Cartouches_Drop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Temps_Cart1.DragDrop, Temps_Cart2.DragDrop, Temps_Cart3.DragDrop, Temps_Cart4.DragDrop, Temps_Cart5.DragDrop, Temps_Cart6.DragDrop, Temps_Cart7.DragDrop, Temps_Cart8.DragDrop, Temps_Cart9.DragDrop, Temps_Cart10.DragDrop, Temps_Cart11.DragDrop, Temps_Cart12.DragDrop, Titre_Cart1.DragDrop, Titre_Cart2.DragDrop, Titre_Cart3.DragDrop, Titre_Cart4.DragDrop, Titre_Cart5.DragDrop, Titre_Cart6.DragDrop, Titre_Cart7.DragDrop, Titre_Cart8.DragDrop, Titre_Cart9.DragDrop, Titre_Cart10.DragDrop, Titre_Cart11.DragDrop, Titre_Cart12.DragDrop
 
-        i111 = Get_NumCart(sender.Name)
-        table_str42 = e.Data.GetData(DataFormats.FileDrop)
-        Load_CartFile(i111, table_str42(0), False)
+        numCart = Get_NumCart(sender.Name)
+        fichiersCartDeposes = e.Data.GetData(DataFormats.FileDrop)
+        Load_CartFile(numCart, fichiersCartDeposes(0), False)
 
     End Sub
     Private Sub Cartouches_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Temps_Cart1.MouseDown, Temps_Cart2.MouseDown, Temps_Cart3.MouseDown, Temps_Cart4.MouseDown, Temps_Cart5.MouseDown, Temps_Cart6.MouseDown, Temps_Cart7.MouseDown, Temps_Cart8.MouseDown, Temps_Cart9.MouseDown, Temps_Cart10.MouseDown, Temps_Cart11.MouseDown, Temps_Cart12.MouseDown, Titre_Cart1.MouseDown, Titre_Cart2.MouseDown, Titre_Cart3.MouseDown, Titre_Cart4.MouseDown, Titre_Cart5.MouseDown, Titre_Cart6.MouseDown, Titre_Cart7.MouseDown, Titre_Cart8.MouseDown, Titre_Cart9.MouseDown, Titre_Cart10.MouseDown, Titre_Cart11.MouseDown, Titre_Cart12.MouseDown
 
-        i111 = Get_NumCart(sender.Name)
+        numCart = Get_NumCart(sender.Name)
 
         ' A left click plays or stops the slot. Any other mouse button opens the loader for it.
         If e.Button = Windows.Forms.MouseButtons.Left Then
-            Play_Cart(i111)
+            Play_Cart(numCart)
         Else
-            Load_CartFile(i111, Nothing, False)
+            Load_CartFile(numCart, Nothing, False)
         End If
     End Sub
 
@@ -512,10 +512,10 @@ Partial Public Class Frm_Main
         For i11 = 0 To i12
 
             With Data.Playlist(i11)
-                objTab = CheckForDBNull(.ItemArray)
-                playlist.Rows.Add(objTab)
+                valeursLigne = CheckForDBNull(.ItemArray)
+                playlist.Rows.Add(valeursLigne)
                 ' An unknown category gives -1, which FromArgb turns into opaque white.
-                playlist.Rows(playlist.Rows.Count - 1).DefaultCellStyle.BackColor = Color.FromArgb(GetColorByCat(objTab(10)))
+                playlist.Rows(playlist.Rows.Count - 1).DefaultCellStyle.BackColor = Color.FromArgb(GetColorByCat(valeursLigne(10)))
             End With
 
             ' A single row gives i12 = 0, and the check avoids dividing by zero. With 4 rows, i11
@@ -534,9 +534,9 @@ Partial Public Class Frm_Main
     Private Function GetColorByCat(ByVal Categorie As String) As Integer
 
         For i51 = 0 To Data.Categories.Count - 1
-            objTab = Data.Categories(i51).ItemArray
-            If Categorie.ToLower = objTab(0).ToString.ToLower Then
-                Return Integer.Parse(objTab(1))
+            valeursLigne = Data.Categories(i51).ItemArray
+            If Categorie.ToLower = valeursLigne(0).ToString.ToLower Then
+                Return Integer.Parse(valeursLigne(1))
             End If
         Next
 
@@ -570,10 +570,10 @@ Partial Public Class Frm_Main
         ' From the last row, since Delete removes the row at once and the next one takes its index.
         For i11 = i12 To 0 Step -1
 
-            objTab = CheckForDBNull(Data.Musiques(i11).ItemArray)
+            valeursLigne = CheckForDBNull(Data.Musiques(i11).ItemArray)
 
             ' Music entries whose file (column 11) no longer exists are removed from the table; streams are kept.
-            If Not objTab(11).ToString.ToLower.StartsWith("http://") AndAlso File.Exists(objTab(11)) = False Then
+            If Not valeursLigne(11).ToString.ToLower.StartsWith("http://") AndAlso File.Exists(valeursLigne(11)) = False Then
                 Data.Musiques(i11).Delete()
             End If
 
@@ -592,26 +592,26 @@ Partial Public Class Frm_Main
         End If
 
         With Data.Config(0)
-            objTab = CheckForDBNull(.ItemArray)
-            Me.cb_loop.Checked = objTab(0)
-            Me.cb_MuteOut.Checked = objTab(1)
-            Me.VolBar.Value = objTab(2)
+            valeursLigne = CheckForDBNull(.ItemArray)
+            Me.cb_loop.Checked = valeursLigne(0)
+            Me.cb_MuteOut.Checked = valeursLigne(1)
+            Me.VolBar.Value = valeursLigne(2)
 
-            Frm_Mic.MicBar.Value = objTab(3)
-            Frm_Mic.tb_gain_mic.Value = objTab(4)
+            Frm_Mic.MicBar.Value = valeursLigne(3)
+            Frm_Mic.tb_gain_mic.Value = valeursLigne(4)
 
-            Me.Nud_FadeTime.Value = objTab(8)
-            Me.nud_NumFilesPl.Value = objTab(9)
-            Me.cb_DAMP.Checked = objTab(6)
-            Me.cbLogFiles.Checked = objTab(11)
-            Me.txtLogDirectory.Text = objTab(12)
+            Me.Nud_FadeTime.Value = valeursLigne(8)
+            Me.nud_NumFilesPl.Value = valeursLigne(9)
+            Me.cb_DAMP.Checked = valeursLigne(6)
+            Me.cbLogFiles.Checked = valeursLigne(11)
+            Me.txtLogDirectory.Text = valeursLigne(12)
 
-            Me.cbExportTitle.Checked = objTab(13)
-            Me.txtExportDirectory.Text = objTab(14)
-            Me.txtExportTags.Text = objTab(15)
+            Me.cbExportTitle.Checked = valeursLigne(13)
+            Me.txtExportDirectory.Text = valeursLigne(14)
+            Me.txtExportTags.Text = valeursLigne(15)
             Me.cbExportToFTP.Enabled = Me.cbExportTitle.Checked
             Me.Button20.Enabled = Me.cbExportTitle.Checked
-            Me.cbExportToFTP.Checked = objTab(16)
+            Me.cbExportToFTP.Checked = valeursLigne(16)
         End With
 
         If Directory.Exists(My.Application.Info.DirectoryPath & "\Rotations") = False Then

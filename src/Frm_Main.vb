@@ -42,20 +42,20 @@ Partial Public Class Frm_Main
     '-------------------------------------------------------Variables Globales-------------------------
     '--------------------------------------------------------------------------------------------------
     Dim chanTemp As Integer 'Channel actuellement en cours de lecture dans la BASS
-    Dim objTab() As Object 'Variable de collecte des valeurs SQL
-    Dim i11, i12, i41, i42, i43, i51, i52, i53, i81, i82, i101, i111 As Single
+    Dim valeursLigne() As Object 'Variable de collecte des valeurs SQL
+    Dim i11, i12, numEncodeurCompte, nbrEncodeursActifs, numEncodeurEnvoi, i51, tempsPlaylist, nbrFlux, i81, indexSpot, i101, numCart As Single
     Dim stateInfoDiff As Integer 'Variable de test sur les temps de diffusion de la radio en ligne
     Dim tempChannel As Integer
-    Dim l31, l32 As ULong
-    Dim s1, s2, s3 As Single
-    Dim table_str2(), table_str41(), table_str42() As String
+    Dim longueurCanal, positionCanal As ULong
+    Dim tempsEcoule, tempsFin, tempsFondu As Single
+    Dim fichiersDeposes(), partiesNom(), fichiersCartDeposes() As String
 
-    Dim str11, str21, str31, str41, str51 As String
+    Dim str11, titreEncodeur, extensionFiltre, lignePlaylist, heureFin As String
     Dim reader As StreamReader
     Dim strReader As StringReader
-    Dim dgv_row As DataGridViewRow
-    Dim bool1 As Boolean
-    Dim list1 As ListView
+    Dim ligneDeplacee As DataGridViewRow
+    Dim playlistNonVide As Boolean
+    Dim listeSpots As ListView
     Dim ftpup As FtpUpload
     Dim tempLength As Long
     Dim level As Integer
