@@ -389,14 +389,14 @@ Partial Public Class Frm_Main
 
     Private Sub VerifyChannels()
         Dim bStatus As BASSActive
-        For i814 As Integer = 0 To 1
-            bStatus = Bass.BASS_ChannelIsActive(Channels(i814))
+        For i As Integer = 0 To 1
+            bStatus = Bass.BASS_ChannelIsActive(Channels(i))
             ' A stalled channel also counts as finished, so a web stream waiting for data is freed
             ' as well. The handle is reset to 0 afterwards.
             If bStatus = BASSActive.BASS_ACTIVE_STOPPED Or bStatus = BASSActive.BASS_ACTIVE_STALLED Then 'Si le canal est arrêté
-                BassMix.BASS_Mixer_ChannelRemove(Channels(i814))
-                Bass.BASS_StreamFree(Channels(i814))
-                Channels(i814) = Nothing
+                BassMix.BASS_Mixer_ChannelRemove(Channels(i))
+                Bass.BASS_StreamFree(Channels(i))
+                Channels(i) = Nothing
             End If
         Next
     End Sub
@@ -407,31 +407,31 @@ Partial Public Class Frm_Main
 
     Public Function Load_File(ByVal Fichier As String, Optional ByVal Flags As BASSFlag = BASSFlag.BASS_STREAM_AUTOFREE) As Integer
         'Charge un fichier, si l'argument est une URL alors la fonction lance le BASS_StreamCreateURL
-        Dim a901 As Integer
+        Dim canal As Integer
 
         ' Returning Nothing from an Integer function gives 0, the same value BASS returns when
         ' stream creation fails.
         If Fichier = Nothing Then Return Nothing
 
         If Fichier.ToLower.StartsWith("http://") Then
-            a901 = Bass.BASS_StreamCreateURL(Fichier, 0, Flags, Nothing, IntPtr.Zero)
+            canal = Bass.BASS_StreamCreateURL(Fichier, 0, Flags, Nothing, IntPtr.Zero)
         Else
-            a901 = Bass.BASS_StreamCreateFile(Fichier, 0, 0, Flags)
+            canal = Bass.BASS_StreamCreateFile(Fichier, 0, 0, Flags)
         End If
-        Return a901
+        Return canal
     End Function
     Public Function Load_File(ByVal PlaylistRow As DataGridViewRow, Optional ByVal Flags As BASSFlag = BASSFlag.BASS_STREAM_AUTOFREE) As Integer
         'Charge un fichier, si l'argument est une URL alors la fonction lance le BASS_StreamCreateURL
-        Dim a901 As Integer
+        Dim canal As Integer
 
         If IsNothing(PlaylistRow) = True Then Return Nothing
 
         If PlaylistRow.Cells(11).Value.ToString.ToLower.StartsWith("http://") Then
-            a901 = Bass.BASS_StreamCreateURL(PlaylistRow.Cells(11).Value, 0, Flags, Nothing, IntPtr.Zero)
+            canal = Bass.BASS_StreamCreateURL(PlaylistRow.Cells(11).Value, 0, Flags, Nothing, IntPtr.Zero)
         Else
-            a901 = Bass.BASS_StreamCreateFile(PlaylistRow.Cells(11).Value, 0, 0, Flags)
+            canal = Bass.BASS_StreamCreateFile(PlaylistRow.Cells(11).Value, 0, 0, Flags)
         End If
-        Return a901
+        Return canal
     End Function
     Public Sub GetSilenceLength(ByVal Fichier As String, ByRef startPos As Single, ByRef endPos As Single)
         'Analyse le fichier sélectionné et retourne les positions de début et fin du blanc de musique (en secondes)
