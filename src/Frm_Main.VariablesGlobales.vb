@@ -27,17 +27,10 @@ Partial Public Class Frm_Main
     Dim mustStop As Boolean = False
     Private WithEvents TimerFree As New System.Windows.Forms.Timer
     Private WithEvents TimerSecurity As New System.Windows.Forms.Timer
-    ''' <summary>
-    ''' Declared with upper bound -1, so the array is empty but not Nothing; Length is 0 until it is
-    ''' resized.
-    ''' </summary>
     Public rules(-1) As String
     Public rule As Integer = 0
     Dim thr_rules As New Thread(AddressOf Get_Rule)
 
-    ''' <summary>
-    ''' Also starts empty rather than Nothing.
-    ''' </summary>
     Public broadcast(-1) As BroadCast
 
     Enum DIFFUSION_STATE
