@@ -316,7 +316,7 @@ L1:
                     If showStr.StartsWith("#") Then
 
 
-                    ElseIf showStr.ToString = "Clear_Pl()" Then
+                    ElseIf showStr = "Clear_Pl()" Then
 
                         playlist.Rows.Clear()
 
@@ -327,7 +327,7 @@ L1:
                         ' there.
                         Add_To_Playlist(table_str(1).Substring(0, table_str(1).Length - 1), -1, False, -1, True)
 
-                    ElseIf showStr.ToString = "From_CatRandom()" Then
+                    ElseIf showStr = "From_CatRandom()" Then
 
                         Randomize_From_Cat(Nothing)
 
