@@ -52,10 +52,10 @@ Partial Public Class Frm_Main
 
     Private Sub Cartouches_Drag(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Temps_Cart1.DragEnter, Temps_Cart2.DragEnter, Temps_Cart3.DragEnter, Temps_Cart4.DragEnter, Temps_Cart5.DragEnter, Temps_Cart6.DragEnter, Temps_Cart7.DragEnter, Temps_Cart8.DragEnter, Temps_Cart9.DragEnter, Temps_Cart10.DragEnter, Temps_Cart11.DragEnter, Temps_Cart12.DragEnter, Titre_Cart1.DragEnter, Titre_Cart2.DragEnter, Titre_Cart3.DragEnter, Titre_Cart4.DragEnter, Titre_Cart5.DragEnter, Titre_Cart6.DragEnter, Titre_Cart7.DragEnter, Titre_Cart8.DragEnter, Titre_Cart9.DragEnter, Titre_Cart10.DragEnter, Titre_Cart11.DragEnter, Titre_Cart12.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-            Dim table_str As String() = e.Data.GetData(DataFormats.FileDrop)
+            Dim fichiers As String() = e.Data.GetData(DataFormats.FileDrop)
             ' Only the first dropped file is checked, against the filter list that is filled at
             ' the end of Frm_Main_Load.
-            If extensions.Contains(Path.GetExtension(table_str(0).ToLower)) Then
+            If extensions.Contains(Path.GetExtension(fichiers(0).ToLower)) Then
                 e.Effect = DragDropEffects.Copy
             Else
                 e.Effect = DragDropEffects.None

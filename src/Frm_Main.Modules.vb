@@ -300,7 +300,7 @@ L1:
     End Sub
 
     Private Sub Get_Rule()
-        Dim table_str() As String
+        Dim partiesRegle() As String
 
         If Not IsNothing(rules) Then
             ' Wraps the index if rules was reloaded with fewer lines.
@@ -321,20 +321,20 @@ L1:
                         playlist.Rows.Clear()
 
                     ElseIf showStr.StartsWith("Add_File(") Then
-                        table_str = showStr.Split("(")
+                        partiesRegle = showStr.Split("(")
                         ' The argument is the text after the first "(" minus its last character:
                         ' "Add_File(C:\a.mp3)" gives "C:\a.mp3". Any further "(" cuts the argument
                         ' there.
-                        Add_To_Playlist(table_str(1).Substring(0, table_str(1).Length - 1), -1, False, -1, True)
+                        Add_To_Playlist(partiesRegle(1).Substring(0, partiesRegle(1).Length - 1), -1, False, -1, True)
 
                     ElseIf showStr = "From_CatRandom()" Then
 
                         Randomize_From_Cat(Nothing)
 
                     ElseIf showStr.StartsWith("From_Cat(") Then
-                        table_str = showStr.Split("(")
+                        partiesRegle = showStr.Split("(")
 
-                        Randomize_From_Cat(table_str(1).Substring(0, table_str(1).Length - 1))
+                        Randomize_From_Cat(partiesRegle(1).Substring(0, partiesRegle(1).Length - 1))
 
                     End If
 
@@ -352,7 +352,7 @@ L1:
         End If
 
 
-        table_str = Nothing
+        partiesRegle = Nothing
 
     End Sub
 
